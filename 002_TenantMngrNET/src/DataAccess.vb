@@ -1,0 +1,252 @@
+Imports DPAPIHelper
+
+Module DataAccess
+
+    Private dp As New DataProtection(System.Windows.Forms.Application.ProductName)
+
+    Public Sub openDatabase(ByVal strDBName As String)
+        Try
+            closeDatabase()
+
+            objOleDB = New OleDb.OleDbConnection
+            objOleDB.ConnectionString = strConn & strDBName & ";"
+            objOleDB.Open()
+
+            objOleDB2 = New OleDb.OleDbConnection
+            objOleDB2.ConnectionString = strConn & strDBName & ";"
+            objOleDB2.Open()
+        Catch ex As OleDb.OleDbException
+            handleError(ex)
+        Catch ex As Exception
+            handleError(ex)
+        End Try
+    End Sub
+
+    Public Sub openDatabaseSQL(ByVal strDBName As String)
+        Try
+            closeDatabase()
+
+            objOleDB = New OleDb.OleDbConnection
+            objOleDB.ConnectionString = strDBName
+            objOleDB.Open()
+
+            objOleDB2 = New OleDb.OleDbConnection
+            objOleDB2.ConnectionString = strDBName
+            objOleDB2.Open()
+        Catch ex As OleDb.OleDbException
+            handleError(ex)
+        Catch ex As Exception
+            handleError(ex)
+        End Try
+    End Sub
+
+    Public Function retrieveDataSet(ByVal strSQL As String) As Boolean
+
+        Dim cmdCommand As OleDb.OleDbCommand
+
+        Try
+
+            If dp.Decrypt(retrieveRegKey("Software\DordeTia Software\@WorkTools\Settings", "Type"), DataProtection.Store.USE_LOCAL_MACHINE_STORE) = "SQL" Then
+                strSQL = strSQL.Replace("#", "'")
+            End If
+
+            cmdCommand = New OleDb.OleDbCommand(strSQL, objOleDB)
+
+            If Not IsNothing(objRows) Then
+                If objRows.IsClosed = False Then
+                    objRows.Close()
+                End If
+            End If
+
+            objRows = cmdCommand.ExecuteReader()
+
+            If objRows.IsClosed Then
+                retrieveDataSet = False
+            Else
+                retrieveDataSet = True
+            End If
+
+        Catch ex As OleDb.OleDbException
+            If Not IsNothing(objRows) Then objRows.Close()
+            cmdCommand = Nothing
+            handleError(ex)
+            retrieveDataSet = False
+        Catch ex As Exception
+            If Not IsNothing(objRows) Then objRows.Close()
+            cmdCommand = Nothing
+            handleError(ex)
+            retrieveDataSet = False
+        End Try
+
+    End Function
+
+    Public Function GetData(ByVal strSQL As String, ByVal strTable As String) As DataView
+
+        Try
+
+            Dim dbCommand As OleDb.OleDbCommand
+            Dim dsData As System.Data.DataTable
+            Dim daStart As OleDb.OleDbDataAdapter
+
+            dbCommand = New OleDb.OleDbCommand(strSQL, objOleDB)
+            dbCommand.CommandType = CommandType.Text
+
+            daStart = New OleDb.OleDbDataAdapter(dbCommand)
+
+            dsData = New System.Data.DataTable(strTable)
+
+            daStart.Fill(dsData)
+
+            GetData = dsData.DefaultView
+
+        Catch ex As OleDb.OleDbException
+            handleError(ex)
+            GetData = Nothing
+        Catch ex As Exception
+            handleError(ex)
+            GetData = Nothing
+        End Try
+
+    End Function
+
+    Public Function retrieveDataSet2(ByVal strSQL As String) As Boolean
+
+        Dim cmdCommand As OleDb.OleDbCommand
+
+        Try
+
+            If dp.Decrypt(retrieveRegKey("Software\DordeTia Software\@WorkTools\Settings", "Type"), DataProtection.Store.USE_LOCAL_MACHINE_STORE) = "SQL" Then
+                strSQL = strSQL.Replace("#", "'")
+            End If
+
+            cmdCommand = New OleDb.OleDbCommand(strSQL, objOleDB2)
+
+            If Not IsNothing(objRows2) Then
+                If objRows2.IsClosed = False Then
+                    objRows2.Close()
+                End If
+            End If
+
+            objRows2 = cmdCommand.ExecuteReader()
+
+            If objRows2.IsClosed Then
+                retrieveDataSet2 = False
+            Else
+                retrieveDataSet2 = True
+            End If
+
+        Catch ex As OleDb.OleDbException
+            If Not IsNothing(objRows2) Then objRows2.Close()
+            cmdCommand = Nothing
+            handleError(ex)
+            retrieveDataSet2 = False
+        Catch ex As Exception
+            If Not IsNothing(objRows2) Then objRows2.Close()
+            cmdCommand = Nothing
+            handleError(ex)
+            retrieveDataSet2 = False
+        End Try
+
+    End Function
+
+    Public Function updateDataSet(ByVal strSQL As String) As Integer
+
+        Try
+
+            Dim objCommand As OleDb.OleDbCommand
+            Dim intRes As Integer
+
+            If dp.Decrypt(retrieveRegKey("Software\DordeTia Software\@WorkTools\Settings", "Type"), DataProtection.Store.USE_LOCAL_MACHINE_STORE) = "SQL" Then
+                strSQL = strSQL.Replace("#", "'")
+            End If
+
+            objCommand = New OleDb.OleDbCommand(strSQL, objOleDB)
+
+            intRes = objCommand.ExecuteNonQuery()
+
+            objCommand.Dispose()
+
+            updateDataSet = intRes
+        Catch ex As OleDb.OleDbException
+            handleError(ex)
+            updateDataSet = -1
+        Catch ex As Exception
+            handleError(ex)
+            updateDataSet = -1
+        End Try
+
+    End Function
+
+    Public Sub insertDataSet(ByVal strSQL As String)
+
+    End Sub
+
+    Public Sub clearDataSet()
+        On Error Resume Next
+
+    End Sub
+    Public Sub closeDatabase()
+
+        Try
+            objOleDB.Close()
+            objOleDB2.Close()
+
+            objOleDB = Nothing
+            objOleDB2 = Nothing
+        Catch
+
+        End Try
+
+    End Sub
+
+    Public Function FileExists(ByRef sSource As String) As Boolean
+
+        Try
+
+            Dim lHandle As Integer, D As WIN32_FIND_DATA
+
+            lHandle = FindFirstFile(sSource, D)
+            FileExists = lHandle <> -1
+
+            Call FindClose(lHandle)
+
+        Catch ex As Exception
+            handleError(ex)
+        End Try
+
+    End Function
+
+    Public Function retrieveRegKey(ByVal strLocation As String, ByVal strName As String) As String
+
+        Try
+
+            Dim RegKey As Microsoft.Win32.RegistryKey
+            Dim strTemp As String
+
+            RegKey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey(strLocation, True)
+            strTemp = RegKey.GetValue(strName, "")
+            RegKey.Close()
+
+            retrieveRegKey = strTemp
+
+        Catch ex As Exception
+            handleError(ex, False)
+        End Try
+
+    End Function
+
+    Public Sub editRegKey(ByVal strLocation As String, ByVal strName As String, ByVal strValue As String)
+
+        Try
+
+            Dim RegKey As Microsoft.Win32.RegistryKey
+
+            RegKey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey(strLocation, True)
+            RegKey.SetValue(strName, strValue)
+
+        Catch ex As Exception
+            handleError(ex, False)
+        End Try
+
+    End Sub
+End Module
