@@ -296,7 +296,7 @@ Partial Class AddOccup
       Me.AltZip.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
       Me.AltZip.ForeColor = System.Drawing.SystemColors.WindowText
       Me.AltZip.Location = New System.Drawing.Point(128, 112)
-      Me.AltZip.MaskType = AcctControls.MaskedTextBox.MaskedTypes.Zip_Code
+      Me.AltZip.MaskType = AcctControls.MaskedTextBox.MaskedTypes.ZipCode
       Me.AltZip.MaxLength = 12
       Me.AltZip.Name = "AltZip"
       Me.AltZip.RightToLeft = System.Windows.Forms.RightToLeft.No
@@ -453,7 +453,7 @@ Partial Class AddOccup
       Me.SSN.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
       Me.SSN.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
       Me.SSN.Location = New System.Drawing.Point(128, 40)
-      Me.SSN.MaskType = AcctControls.MaskedTextBox.MaskedTypes.Social_Security
+      Me.SSN.MaskType = AcctControls.MaskedTextBox.MaskedTypes.SSN
       Me.SSN.MaxLength = 9
       Me.SSN.Name = "SSN"
       Me.SSN.Size = New System.Drawing.Size(104, 20)
@@ -480,7 +480,7 @@ Partial Class AddOccup
       Me.BalloonTip1.SetBalloonText(Me.HomePhone, "Enter in the home phone number of the potential tenant.")
       Me.HomePhone.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
       Me.HomePhone.Location = New System.Drawing.Point(128, 64)
-      Me.HomePhone.MaskType = AcctControls.MaskedTextBox.MaskedTypes.Phone_Number
+      Me.HomePhone.MaskType = AcctControls.MaskedTextBox.MaskedTypes.Phone
       Me.HomePhone.MaxLength = 12
       Me.HomePhone.Name = "HomePhone"
       Me.HomePhone.Size = New System.Drawing.Size(104, 20)
@@ -560,7 +560,7 @@ Partial Class AddOccup
       Me.EmpZip.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
       Me.EmpZip.ForeColor = System.Drawing.SystemColors.WindowText
       Me.EmpZip.Location = New System.Drawing.Point(128, 240)
-      Me.EmpZip.MaskType = AcctControls.MaskedTextBox.MaskedTypes.Zip_Code
+      Me.EmpZip.MaskType = AcctControls.MaskedTextBox.MaskedTypes.ZipCode
       Me.EmpZip.MaxLength = 12
       Me.EmpZip.Name = "EmpZip"
       Me.EmpZip.RightToLeft = System.Windows.Forms.RightToLeft.No
@@ -668,7 +668,7 @@ Partial Class AddOccup
       Me.BalloonTip1.SetBalloonText(Me.CellPhone, "Enter in the cell phone number of the potential tenant.")
       Me.CellPhone.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
       Me.CellPhone.Location = New System.Drawing.Point(128, 88)
-      Me.CellPhone.MaskType = AcctControls.MaskedTextBox.MaskedTypes.Phone_Number
+      Me.CellPhone.MaskType = AcctControls.MaskedTextBox.MaskedTypes.Phone
       Me.CellPhone.MaxLength = 12
       Me.CellPhone.Name = "CellPhone"
       Me.CellPhone.Size = New System.Drawing.Size(104, 20)
@@ -681,7 +681,7 @@ Partial Class AddOccup
       Me.BalloonTip1.SetBalloonText(Me.EmpWorkPhone, "Enter in the work phone of the company of the potential tenant.")
       Me.EmpWorkPhone.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
       Me.EmpWorkPhone.Location = New System.Drawing.Point(128, 272)
-      Me.EmpWorkPhone.MaskType = AcctControls.MaskedTextBox.MaskedTypes.Phone_Number
+      Me.EmpWorkPhone.MaskType = AcctControls.MaskedTextBox.MaskedTypes.Phone
       Me.EmpWorkPhone.MaxLength = 11
       Me.EmpWorkPhone.Name = "EmpWorkPhone"
       Me.EmpWorkPhone.Size = New System.Drawing.Size(128, 20)

@@ -240,7 +240,7 @@
         Me.TotalPaid.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TotalPaid.ForeColor = System.Drawing.SystemColors.WindowText
         Me.TotalPaid.Location = New System.Drawing.Point(288, 320)
-        Me.TotalPaid.MaskType = AcctControls.MaskedTextBox.MaskedTypes.PositiveDecimal
+        Me.TotalPaid.MaskType = AcctControls.MaskedTextBox.MaskedTypes.Currency
         Me.TotalPaid.MaxLength = 10
         Me.TotalPaid.Name = "TotalPaid"
         Me.TotalPaid.RightToLeft = System.Windows.Forms.RightToLeft.No
@@ -260,7 +260,7 @@
         Me.OtherPaid.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OtherPaid.ForeColor = System.Drawing.SystemColors.WindowText
         Me.OtherPaid.Location = New System.Drawing.Point(291, 283)
-        Me.OtherPaid.MaskType = AcctControls.MaskedTextBox.MaskedTypes.PositiveDecimal
+        Me.OtherPaid.MaskType = AcctControls.MaskedTextBox.MaskedTypes.Currency
         Me.OtherPaid.MaxLength = 10
         Me.OtherPaid.Name = "OtherPaid"
         Me.OtherPaid.RightToLeft = System.Windows.Forms.RightToLeft.No
@@ -280,7 +280,7 @@
         Me.LateCharge.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LateCharge.ForeColor = System.Drawing.SystemColors.WindowText
         Me.LateCharge.Location = New System.Drawing.Point(291, 259)
-        Me.LateCharge.MaskType = AcctControls.MaskedTextBox.MaskedTypes.PositiveDecimal
+        Me.LateCharge.MaskType = AcctControls.MaskedTextBox.MaskedTypes.Currency
         Me.LateCharge.MaxLength = 10
         Me.LateCharge.Name = "LateCharge"
         Me.LateCharge.RightToLeft = System.Windows.Forms.RightToLeft.No
@@ -300,7 +300,7 @@
         Me.DepositPaid.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.DepositPaid.ForeColor = System.Drawing.SystemColors.WindowText
         Me.DepositPaid.Location = New System.Drawing.Point(291, 235)
-        Me.DepositPaid.MaskType = AcctControls.MaskedTextBox.MaskedTypes.PositiveDecimal
+        Me.DepositPaid.MaskType = AcctControls.MaskedTextBox.MaskedTypes.Currency
         Me.DepositPaid.MaxLength = 10
         Me.DepositPaid.Name = "DepositPaid"
         Me.DepositPaid.RightToLeft = System.Windows.Forms.RightToLeft.No
@@ -320,7 +320,7 @@
         Me.RentPaid.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RentPaid.ForeColor = System.Drawing.SystemColors.WindowText
         Me.RentPaid.Location = New System.Drawing.Point(291, 211)
-        Me.RentPaid.MaskType = AcctControls.MaskedTextBox.MaskedTypes.PositiveDecimal
+        Me.RentPaid.MaskType = AcctControls.MaskedTextBox.MaskedTypes.Currency
         Me.RentPaid.MaxLength = 10
         Me.RentPaid.Name = "RentPaid"
         Me.RentPaid.RightToLeft = System.Windows.Forms.RightToLeft.No

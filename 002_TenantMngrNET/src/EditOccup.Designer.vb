@@ -319,7 +319,7 @@ Partial Class EditOccup
         Me.SSN.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.SSN.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SSN.Location = New System.Drawing.Point(128, 40)
-        Me.SSN.MaskType = AcctControls.MaskedTextBox.MaskedTypes.sSocialSecurity
+        Me.SSN.MaskType = AcctControls.MaskedTextBox.MaskedTypes.SSN
         Me.SSN.MaxLength = 9
         Me.SSN.Name = "SSN"
         Me.SSN.Size = New System.Drawing.Size(104, 20)
@@ -346,7 +346,7 @@ Partial Class EditOccup
         Me.BalloonTip1.SetBalloonText(Me.HomePhone, "Enter in the home phone number of the potential tenant.")
         Me.HomePhone.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.HomePhone.Location = New System.Drawing.Point(128, 64)
-        Me.HomePhone.MaskType = AcctControls.MaskedTextBox.MaskedTypes.sPhoneNumber
+        Me.HomePhone.MaskType = AcctControls.MaskedTextBox.MaskedTypes.Phone
         Me.HomePhone.MaxLength = 12
         Me.HomePhone.Name = "HomePhone"
         Me.HomePhone.Size = New System.Drawing.Size(104, 20)
@@ -426,7 +426,7 @@ Partial Class EditOccup
         Me.EmpZip.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.EmpZip.ForeColor = System.Drawing.SystemColors.WindowText
         Me.EmpZip.Location = New System.Drawing.Point(128, 240)
-        Me.EmpZip.MaskType = AcctControls.MaskedTextBox.MaskedTypes.sZipCode
+        Me.EmpZip.MaskType = AcctControls.MaskedTextBox.MaskedTypes.ZipCode
         Me.EmpZip.MaxLength = 12
         Me.EmpZip.Name = "EmpZip"
         Me.EmpZip.RightToLeft = System.Windows.Forms.RightToLeft.No
@@ -534,7 +534,7 @@ Partial Class EditOccup
         Me.BalloonTip1.SetBalloonText(Me.CellPhone, "Enter in the cell phone number of the potential tenant.")
         Me.CellPhone.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.CellPhone.Location = New System.Drawing.Point(128, 88)
-        Me.CellPhone.MaskType = AcctControls.MaskedTextBox.MaskedTypes.sPhoneNumber
+        Me.CellPhone.MaskType = AcctControls.MaskedTextBox.MaskedTypes.Phone
         Me.CellPhone.MaxLength = 12
         Me.CellPhone.Name = "CellPhone"
         Me.CellPhone.Size = New System.Drawing.Size(104, 20)
@@ -547,7 +547,7 @@ Partial Class EditOccup
         Me.BalloonTip1.SetBalloonText(Me.EmpWorkPhone, "Enter in the work phone of the company of the potential tenant.")
         Me.EmpWorkPhone.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.EmpWorkPhone.Location = New System.Drawing.Point(128, 272)
-        Me.EmpWorkPhone.MaskType = AcctControls.MaskedTextBox.MaskedTypes.sPhoneNumber
+        Me.EmpWorkPhone.MaskType = AcctControls.MaskedTextBox.MaskedTypes.Phone
         Me.EmpWorkPhone.MaxLength = 11
         Me.EmpWorkPhone.Name = "EmpWorkPhone"
         Me.EmpWorkPhone.Size = New System.Drawing.Size(128, 20)
@@ -738,7 +738,7 @@ Partial Class EditOccup
         Me.AltZip.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AltZip.ForeColor = System.Drawing.SystemColors.WindowText
         Me.AltZip.Location = New System.Drawing.Point(128, 112)
-        Me.AltZip.MaskType = AcctControls.MaskedTextBox.MaskedTypes.sZipCode
+        Me.AltZip.MaskType = AcctControls.MaskedTextBox.MaskedTypes.ZipCode
         Me.AltZip.MaxLength = 12
         Me.AltZip.Name = "AltZip"
         Me.AltZip.RightToLeft = System.Windows.Forms.RightToLeft.No

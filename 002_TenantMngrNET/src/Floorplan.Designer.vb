@@ -252,7 +252,7 @@ Partial Class Floorplan
         Me.BalloonTip1.SetBalloonText(Me.Bedrooms, "Enter in the number of bedrooms associated with this floorplan.")
         Me.Bedrooms.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Bedrooms.Location = New System.Drawing.Point(120, 224)
-        Me.Bedrooms.MaskType = AcctControls.MaskedTextBox.MaskedTypes.INTEGER
+        Me.Bedrooms.MaskType = AcctControls.MaskedTextBox.MaskedTypes.Digit
         Me.Bedrooms.MaxLength = 2
         Me.Bedrooms.Name = "Bedrooms"
         Me.Bedrooms.Size = New System.Drawing.Size(40, 20)
@@ -265,7 +265,7 @@ Partial Class Floorplan
         Me.BalloonTip1.SetBalloonText(Me.Bathrooms, "Enter in the number of bathrooms associated with this floorplan.")
         Me.Bathrooms.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Bathrooms.Location = New System.Drawing.Point(120, 248)
-        Me.Bathrooms.MaskType = AcctControls.MaskedTextBox.MaskedTypes.INTEGER
+        Me.Bathrooms.MaskType = AcctControls.MaskedTextBox.MaskedTypes.Digit
         Me.Bathrooms.MaxLength = 2
         Me.Bathrooms.Name = "Bathrooms"
         Me.Bathrooms.Size = New System.Drawing.Size(40, 20)
@@ -278,7 +278,7 @@ Partial Class Floorplan
         Me.BalloonTip1.SetBalloonText(Me.SquareFoot, "Enter in the square footage associated with this floorplan.")
         Me.SquareFoot.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.SquareFoot.Location = New System.Drawing.Point(120, 280)
-        Me.SquareFoot.MaskType = AcctControls.MaskedTextBox.MaskedTypes.NUMBER
+        Me.SquareFoot.MaskType = AcctControls.MaskedTextBox.MaskedTypes.Number
         Me.SquareFoot.MaxLength = 10
         Me.SquareFoot.Name = "SquareFoot"
         Me.SquareFoot.Size = New System.Drawing.Size(80, 20)
@@ -291,7 +291,7 @@ Partial Class Floorplan
         Me.BalloonTip1.SetBalloonText(Me.Rent, "Enter in the rent associated with this floorplan.")
         Me.Rent.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Rent.Location = New System.Drawing.Point(120, 304)
-        Me.Rent.MaskType = AcctControls.MaskedTextBox.MaskedTypes.NUMBER
+        Me.Rent.MaskType = AcctControls.MaskedTextBox.MaskedTypes.Number
         Me.Rent.MaxLength = 10
         Me.Rent.Name = "Rent"
         Me.Rent.Size = New System.Drawing.Size(80, 20)
@@ -328,7 +328,7 @@ Partial Class Floorplan
         Me.BalloonTip1.SetBalloonText(Me.Deposit, "Enter in the deposit associated with this floorplan.")
         Me.Deposit.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Deposit.Location = New System.Drawing.Point(120, 328)
-        Me.Deposit.MaskType = AcctControls.MaskedTextBox.MaskedTypes.NUMBER
+        Me.Deposit.MaskType = AcctControls.MaskedTextBox.MaskedTypes.Number
         Me.Deposit.MaxLength = 10
         Me.Deposit.Name = "Deposit"
         Me.Deposit.Size = New System.Drawing.Size(80, 20)

@@ -43,7 +43,7 @@ Public Class IncludeInfo
         Try
             ' Row index in Unit's ListView2. If it is out of range, the first write throws, the
             ' catch swallows it and the dialog stays open with nothing saved.
-            Dim item As Int64 = Unit.DefInstance.intInclude
+            Dim item As Integer = Unit.DefInstance.intInclude
             With Unit.DefInstance
                 ' Sub-items 1 to 7 get the fields in dialog order; sub-item 0 is left unchanged. A
                 ' row with fewer sub-items keeps the columns written before the throw.

@@ -299,7 +299,7 @@ Partial Class MonthlyCredit
         Me.BalloonTip1.SetBalloonText(Me.CreditAmt, "Enter in the amount of the credit that will be applied to this unit.")
         Me.CreditAmt.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.CreditAmt.Location = New System.Drawing.Point(120, 304)
-        Me.CreditAmt.MaskType = AcctControls.MaskedTextBox.MaskedTypes.Numeric
+        Me.CreditAmt.MaskType = AcctControls.MaskedTextBox.MaskedTypes.Currency
         Me.CreditAmt.MaxLength = 15
         Me.CreditAmt.Name = "CreditAmt"
         Me.CreditAmt.TabIndex = 87
@@ -314,7 +314,7 @@ Partial Class MonthlyCredit
         Me.MonthlyRent.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.MonthlyRent.Enabled = False
         Me.MonthlyRent.Location = New System.Drawing.Point(120, 64)
-        Me.MonthlyRent.MaskType = AcctControls.MaskedTextBox.MaskedTypes.Numeric
+        Me.MonthlyRent.MaskType = AcctControls.MaskedTextBox.MaskedTypes.Currency
         Me.MonthlyRent.MaxLength = 15
         Me.MonthlyRent.Name = "MonthlyRent"
         Me.MonthlyRent.ReadOnly = True

@@ -1,5 +1,5 @@
 Option Explicit On 
-Imports System.Data.SqlClient
+Imports SqlClient
 Imports System.IO
 
 Public Class SQLAdmin

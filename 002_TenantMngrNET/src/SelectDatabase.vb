@@ -1,5 +1,5 @@
 Option Explicit On 
-Imports System.Data.OleDb
+Imports OleDb
 
 
 Public Class SelectDatabase

@@ -166,7 +166,7 @@ Partial Class Setup_Wizard
         Me.CoFax.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.CoFax.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CoFax.Location = New System.Drawing.Point(152, 192)
-        Me.CoFax.MaskType = AcctControls.MaskedTextBox.MaskedTypes.UserDefined
+        Me.CoFax.MaskType = AcctControls.MaskedTextBox.MaskedTypes.Phone
         Me.CoFax.MaxLength = 15
         Me.CoFax.Name = "CoFax"
         Me.CoFax.Size = New System.Drawing.Size(112, 20)
@@ -189,7 +189,7 @@ Partial Class Setup_Wizard
         Me.CoPhone.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.CoPhone.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CoPhone.Location = New System.Drawing.Point(152, 168)
-        Me.CoPhone.MaskType = AcctControls.MaskedTextBox.MaskedTypes.UserDefined
+        Me.CoPhone.MaskType = AcctControls.MaskedTextBox.MaskedTypes.Phone
         Me.CoPhone.MaxLength = 15
         Me.CoPhone.Name = "CoPhone"
         Me.CoPhone.Size = New System.Drawing.Size(112, 20)

@@ -440,7 +440,7 @@ Partial Class TransferTenant
         Me.BalloonTip1.SetBalloonText(Me.children, "Enter in the number of children that will be moving in with this individual.")
         Me.children.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.children.Location = New System.Drawing.Point(360, 40)
-        Me.children.MaskType = AcctControls.MaskedTextBox.MaskedTypes.Integer
+        Me.children.MaskType = AcctControls.MaskedTextBox.MaskedTypes.Digit
         Me.children.MaxLength = 2
         Me.children.Name = "children"
         Me.children.Size = New System.Drawing.Size(48, 20)
@@ -453,7 +453,7 @@ Partial Class TransferTenant
         Me.BalloonTip1.SetBalloonText(Me.adults, "Enter in the number of adults that will be moving in with this individual.")
         Me.adults.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.adults.Location = New System.Drawing.Point(360, 16)
-        Me.adults.MaskType = AcctControls.MaskedTextBox.MaskedTypes.Integer
+        Me.adults.MaskType = AcctControls.MaskedTextBox.MaskedTypes.Digit
         Me.adults.MaxLength = 2
         Me.adults.Name = "adults"
         Me.adults.Size = New System.Drawing.Size(48, 20)
@@ -467,7 +467,7 @@ Partial Class TransferTenant
         "")
         Me.prorateddeposit.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.prorateddeposit.Location = New System.Drawing.Point(120, 208)
-        Me.prorateddeposit.MaskType = AcctControls.MaskedTextBox.MaskedTypes.Cash
+        Me.prorateddeposit.MaskType = AcctControls.MaskedTextBox.MaskedTypes.Currency
         Me.prorateddeposit.MaxLength = 12
         Me.prorateddeposit.Name = "prorateddeposit"
         Me.prorateddeposit.Size = New System.Drawing.Size(80, 20)
@@ -480,7 +480,7 @@ Partial Class TransferTenant
         Me.BalloonTip1.SetBalloonText(Me.petdeposit, "Enter in the pet deposit amount that this individual will need to pay.")
         Me.petdeposit.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.petdeposit.Location = New System.Drawing.Point(120, 184)
-        Me.petdeposit.MaskType = AcctControls.MaskedTextBox.MaskedTypes.Cash
+        Me.petdeposit.MaskType = AcctControls.MaskedTextBox.MaskedTypes.Currency
         Me.petdeposit.MaxLength = 12
         Me.petdeposit.Name = "petdeposit"
         Me.petdeposit.Size = New System.Drawing.Size(80, 20)
@@ -493,7 +493,7 @@ Partial Class TransferTenant
         Me.BalloonTip1.SetBalloonText(Me.deposit, "Enter in the deposit that this individual will need to pay.")
         Me.deposit.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.deposit.Location = New System.Drawing.Point(120, 160)
-        Me.deposit.MaskType = AcctControls.MaskedTextBox.MaskedTypes.Cash
+        Me.deposit.MaskType = AcctControls.MaskedTextBox.MaskedTypes.Currency
         Me.deposit.MaxLength = 12
         Me.deposit.Name = "deposit"
         Me.deposit.Size = New System.Drawing.Size(80, 20)
@@ -506,7 +506,7 @@ Partial Class TransferTenant
         Me.BalloonTip1.SetBalloonText(Me.rent, "Enter in the rent to be charged each month for this unit.")
         Me.rent.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.rent.Location = New System.Drawing.Point(120, 136)
-        Me.rent.MaskType = AcctControls.MaskedTextBox.MaskedTypes.Cash
+        Me.rent.MaskType = AcctControls.MaskedTextBox.MaskedTypes.Currency
         Me.rent.MaxLength = 12
         Me.rent.Name = "rent"
         Me.rent.Size = New System.Drawing.Size(80, 20)
@@ -677,7 +677,7 @@ Partial Class TransferTenant
         Me.BalloonTip1.SetBalloonText(Me.forwardzip, "Enter in the forwarding zip code for this individual.")
         Me.forwardzip.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.forwardzip.Location = New System.Drawing.Point(120, 216)
-        Me.forwardzip.MaskType = AcctControls.MaskedTextBox.MaskedTypes.Integer
+        Me.forwardzip.MaskType = AcctControls.MaskedTextBox.MaskedTypes.ZipCode
         Me.forwardzip.MaxLength = 10
         Me.forwardzip.Name = "forwardzip"
         Me.forwardzip.Size = New System.Drawing.Size(80, 20)

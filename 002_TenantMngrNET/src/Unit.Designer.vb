@@ -279,7 +279,7 @@ Partial Class Unit
         '
         Me.PetDeposit.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.PetDeposit.Location = New System.Drawing.Point(136, 224)
-        Me.PetDeposit.MaskType = AcctControls.MaskedTextBox.MaskedTypes.MS_date
+        Me.PetDeposit.MaskType = AcctControls.MaskedTextBox.MaskedTypes.Currency
         Me.PetDeposit.MaxLength = 10
         Me.PetDeposit.Name = "PetDeposit"
         Me.PetDeposit.Size = New System.Drawing.Size(80, 20)
@@ -303,7 +303,7 @@ Partial Class Unit
         '
         Me.Deposit.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Deposit.Location = New System.Drawing.Point(136, 200)
-        Me.Deposit.MaskType = AcctControls.MaskedTextBox.MaskedTypes.MS_date
+        Me.Deposit.MaskType = AcctControls.MaskedTextBox.MaskedTypes.Currency
         Me.Deposit.MaxLength = 10
         Me.Deposit.Name = "Deposit"
         Me.Deposit.Size = New System.Drawing.Size(80, 20)
@@ -314,7 +314,7 @@ Partial Class Unit
         '
         Me.Rent.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Rent.Location = New System.Drawing.Point(136, 176)
-        Me.Rent.MaskType = AcctControls.MaskedTextBox.MaskedTypes.MS_date
+        Me.Rent.MaskType = AcctControls.MaskedTextBox.MaskedTypes.Currency
         Me.Rent.MaxLength = 10
         Me.Rent.Name = "Rent"
         Me.Rent.Size = New System.Drawing.Size(80, 20)
@@ -325,7 +325,7 @@ Partial Class Unit
         '
         Me.SquareFoot.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.SquareFoot.Location = New System.Drawing.Point(136, 152)
-        Me.SquareFoot.MaskType = AcctControls.MaskedTextBox.MaskedTypes.MS_date
+        Me.SquareFoot.MaskType = AcctControls.MaskedTextBox.MaskedTypes.Currency
         Me.SquareFoot.MaxLength = 10
         Me.SquareFoot.Name = "SquareFoot"
         Me.SquareFoot.Size = New System.Drawing.Size(80, 20)

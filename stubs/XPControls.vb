@@ -1,0 +1,151 @@
+' Stand-in for the third-party WinForms controls the screens place: MyXPButton, TD.Eyefinder,
+' mdobler.XPCommonControls, LumiSoft.UI.Controls and mkccontrols. No registry serves them; each
+' class is a plain subclass of the matching WinForms control with only the members the project's
+' files call.
+Namespace MyXPButton
+    Public Class emunType
+        Public Enum BtnShape
+            Rectangle
+            Ellipse
+        End Enum
+        Public Enum XPStyle
+            [Default]
+            Standard
+            XP
+            Mac
+            Office_XP
+            OverlappedSystem
+            UseWinStyle
+            VistaStyle
+            VisualStudio2003
+            Wvista
+        End Enum
+    End Class
+
+    Public Class MyXPButton
+        Inherits System.Windows.Forms.Button
+        Public AdjustImageLocation As Point
+        Public BtnShape As emunType.BtnShape
+        Public BtnStyle As emunType.XPStyle
+    End Class
+End Namespace
+
+Namespace TD.Eyefinder
+    Public Class HeaderControl
+        Inherits System.Windows.Forms.Panel
+        Public HeaderFont As Font = SystemFonts.CaptionFont
+        Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
+            MyBase.OnPaint(e)
+            e.Graphics.DrawString(Text, HeaderFont, SystemBrushes.ControlText, 4, 2)
+        End Sub
+    End Class
+End Namespace
+
+Namespace mdobler.XPCommonControls
+    Public Class XPGradientPanel
+        Inherits System.Windows.Forms.Panel
+    End Class
+
+    Public Class XPTaskPanel
+        Inherits System.Windows.Forms.Panel
+    End Class
+
+    ''' <summary>A box with a header; Collapse leaves only the header, a click on it toggles.</summary>
+    Public Class XPTaskBox
+        Inherits System.Windows.Forms.Panel
+        Public Icon As Icon
+        Private ReadOnly lblHeader As New Label
+        Private intFullHeight As Integer
+
+        Public Sub New()
+            lblHeader.Dock = DockStyle.Top
+            lblHeader.Height = 22
+            lblHeader.BackColor = SystemColors.ActiveCaption
+            lblHeader.ForeColor = SystemColors.ActiveCaptionText
+            lblHeader.Font = New Font(lblHeader.Font, FontStyle.Bold)
+            AddHandler lblHeader.Click, Sub(s As Object, e As EventArgs) If Height <= lblHeader.Height Then Expand() Else Collapse()
+            Controls.Add(lblHeader)
+        End Sub
+
+        Public Property HeaderText() As String
+            Get
+                Return lblHeader.Text
+            End Get
+            Set(ByVal Value As String)
+                lblHeader.Text = Value
+            End Set
+        End Property
+
+        Public Sub Collapse()
+            If Height > lblHeader.Height Then intFullHeight = Height
+            Height = lblHeader.Height
+        End Sub
+
+        Public Sub Expand()
+            If intFullHeight > 0 Then Height = intFullHeight
+        End Sub
+    End Class
+End Namespace
+
+Namespace LumiSoft.UI.Controls
+    Public Class WComboItem
+        Public ReadOnly Text As String
+        Public Sub New(ByVal strText As String)
+            Text = strText
+        End Sub
+        Public Overrides Function ToString() As String
+            Return Text
+        End Function
+    End Class
+
+    Public Class WComboBox
+        Inherits System.Windows.Forms.ComboBox
+        Implements System.ComponentModel.ISupportInitialize
+        Public UseStaticViewStyle As Boolean
+
+        ''' <summary>The selected entry as an item with its display Text, as LumiSoft's items have.</summary>
+        Public Shadows ReadOnly Property SelectedItem() As WComboItem
+            Get
+                If SelectedIndex < 0 Then Return Nothing
+                Return New WComboItem(GetItemText(Items(SelectedIndex)))
+            End Get
+        End Property
+        Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
+        End Sub
+        Public Property VisibleItems() As Integer
+            Get
+                Return MaxDropDownItems
+            End Get
+            Set(ByVal Value As Integer)
+                MaxDropDownItems = Value
+            End Set
+        End Property
+    End Class
+End Namespace
+
+Namespace LumiSoft.UI.Controls.WDatePicker
+    Public Class WDatePicker
+        Inherits System.Windows.Forms.DateTimePicker
+        Implements System.ComponentModel.ISupportInitialize
+        Public Event DateChanged As EventHandler
+        Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
+        End Sub
+        Protected Overrides Sub OnValueChanged(ByVal e As EventArgs)
+            MyBase.OnValueChanged(e)
+            RaiseEvent DateChanged(Me, e)
+        End Sub
+    End Class
+End Namespace
+
+Namespace mkccontrols.windows.forms.control
+    Public Class mkc_ProgressBar
+        Inherits System.Windows.Forms.ProgressBar
+        Public ProgressBarColor, BorderColor As Color
+        Public Border As BorderStyle
+        Public TextItem As String
+    End Class
+End Namespace
