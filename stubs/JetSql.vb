@@ -99,8 +99,12 @@ Friend Module JetSql
     ''' program's setting SQLServerFolder names (relative to the program's folder), one SQLite file
     ''' per database. A server whose folder does not exist cannot be reached.
     ''' </summary>
+    Private ReadOnly LOCAL_SERVERS As String() = {"(local)", "localhost", "."}
+
     Public Function ServerFolder(ByVal strServer As String) As String
         Dim strFolder As String = System.IO.Path.Combine(ServerRoot(), strServer)
+        ' This machine's own server always answers, as an installed local SQL Server does.
+        If Array.IndexOf(LOCAL_SERVERS, strServer.ToLowerInvariant()) >= 0 Then System.IO.Directory.CreateDirectory(strFolder)
         If strServer = "" OrElse Not System.IO.Directory.Exists(strFolder) Then
             Throw New OleDb.OleDbException("[DBNETLIB][ConnectionOpen (Connect()).]SQL Server does not exist or access denied.")
         End If
@@ -136,7 +140,7 @@ Friend Module JetSql
         End If
         Dim objConn As New SqliteConnection("Data Source=" & strFile & ";Version=3;")
         objConn.Open()
-        Using objCmd As New SqliteCommand("PRAGMA journal_mode=WAL; PRAGMA busy_timeout=5000;", objConn)
+        Using objCmd As New SqliteCommand("PRAGMA busy_timeout=5000;", objConn)
             objCmd.ExecuteNonQuery()
         End Using
         Return objConn

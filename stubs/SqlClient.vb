@@ -82,11 +82,8 @@ Public Class SqlLocator
     ''' <summary>The servers this machine can reach: the folders under the SQL Server folder.</summary>
     Public Shared Function GetServers() As Object()
         Dim strRoot As String = JetSql.ServerRoot()
-        If Not System.IO.Directory.Exists(strRoot) Then Return New Object() {}
-        Dim colServers As New List(Of Object)
-        For Each strFolder As String In System.IO.Directory.GetDirectories(strRoot)
-            colServers.Add(System.IO.Path.GetFileName(strFolder))
-        Next
+        Dim colServers As New List(Of Object) From {"(local)"}
+        If System.IO.Directory.Exists(strRoot) Then colServers.AddRange(System.IO.Directory.GetDirectories(strRoot).Select(Function(f) System.IO.Path.GetFileName(f)).Where(Function(f) f <> "(local)"))
         Return colServers.ToArray()
     End Function
 End Class

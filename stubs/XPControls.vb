@@ -50,39 +50,50 @@ Namespace mdobler.XPCommonControls
         Inherits System.Windows.Forms.Panel
     End Class
 
-    ''' <summary>A box with a header; Collapse leaves only the header, a click on it toggles.</summary>
+    ''' <summary>A box with a header bar; Collapse leaves only the header, a click on it toggles.</summary>
     Public Class XPTaskBox
         Inherits System.Windows.Forms.Panel
         Public Icon As Icon
-        Private ReadOnly lblHeader As New Label
+        Public HeaderText As String
+        Private Const HEADER_HEIGHT As Integer = 25
         Private intFullHeight As Integer
+        Private ReadOnly colHidden As New List(Of Control)
 
-        Public Sub New()
-            lblHeader.Dock = DockStyle.Top
-            lblHeader.Height = 22
-            lblHeader.BackColor = SystemColors.ActiveCaption
-            lblHeader.ForeColor = SystemColors.ActiveCaptionText
-            lblHeader.Font = New Font(lblHeader.Font, FontStyle.Bold)
-            AddHandler lblHeader.Click, Sub(s As Object, e As EventArgs) If Height <= lblHeader.Height Then Expand() Else Collapse()
-            Controls.Add(lblHeader)
+        Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
+            MyBase.OnPaint(e)
+            e.Graphics.FillRectangle(SystemBrushes.ActiveCaption, 0, 0, Width, HEADER_HEIGHT)
+            Using objFont As New Font(Font, FontStyle.Bold)
+                e.Graphics.DrawString(HeaderText, objFont, SystemBrushes.ActiveCaptionText, 4, 5)
+            End Using
         End Sub
 
-        Public Property HeaderText() As String
-            Get
-                Return lblHeader.Text
-            End Get
-            Set(ByVal Value As String)
-                lblHeader.Text = Value
-            End Set
-        End Property
+        Protected Overrides Sub OnMouseClick(ByVal e As MouseEventArgs)
+            MyBase.OnMouseClick(e)
+            If e.Y >= HEADER_HEIGHT Then Exit Sub
+            If intFullHeight > 0 Then Expand() Else Collapse()
+        End Sub
 
         Public Sub Collapse()
-            If Height > lblHeader.Height Then intFullHeight = Height
-            Height = lblHeader.Height
+            If intFullHeight > 0 Then Exit Sub
+            intFullHeight = Height
+            ' Layout waits while collapsed, so the anchored contents keep their places.
+            SuspendLayout()
+            For Each objControl As Control In Controls
+                If objControl.Visible Then colHidden.Add(objControl)
+                objControl.Visible = False
+            Next
+            Height = HEADER_HEIGHT
         End Sub
 
         Public Sub Expand()
-            If intFullHeight > 0 Then Height = intFullHeight
+            If intFullHeight = 0 Then Exit Sub
+            Height = intFullHeight
+            intFullHeight = 0
+            For Each objControl As Control In colHidden
+                objControl.Visible = True
+            Next
+            colHidden.Clear()
+            ResumeLayout(True)
         End Sub
     End Class
 End Namespace

@@ -203,12 +203,8 @@ Module DataAccess
 
         Try
 
-            Dim lHandle As Integer, D As WIN32_FIND_DATA
-
-            lHandle = FindFirstFile(sSource, D)
-            FileExists = lHandle <> -1
-
-            Call FindClose(lHandle)
+            ' kernel32's FindFirstFile cannot be had here; System.IO answers the same question.
+            FileExists = System.IO.File.Exists(sSource)
 
         Catch ex As Exception
             handleError(ex)

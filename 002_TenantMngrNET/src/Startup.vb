@@ -58,6 +58,7 @@ Public Class Startup
                     ' path.
                     strResult = openAccessProperty("", True)
                     If strResult <> "" Then MsgBox(strResult)
+                    DefInst.Show()
                 Case "mnuOpen", "toolOpen"
                     ' An empty name always makes openAccessProperty show the open dialog.
                     strResult = openAccessProperty("")

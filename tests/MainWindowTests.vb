@@ -1,0 +1,140 @@
+''' <summary>Job 1 to the main window, and the main window's own tasks (jobs 6 to 8, 12, 39 to 42).</summary>
+<Collection("Program")>
+Public Class MainWindowTests
+
+    Private ReadOnly strToday As String = Format(Today, "MM/dd/yyyy")
+
+    ''' <summary>Two units: 1 occupied (rent 750) and 2 occupied (rent 900), both charged through last month.</summary>
+    Private Function PropertyWithUnits() As String
+        Dim strFile As String = NewProperty()
+        Dim strLast As String = Format(DateAdd(DateInterval.Month, -1, Today), "MM/01/yyyy")
+        Exec("INSERT INTO Units (Address, Unit, Rent, Occupied) VALUES ('10 Elm St', '1', 750, 1)")
+        Exec("INSERT INTO Units (Address, Unit, Rent, Occupied) VALUES ('10 Elm St', '2', 900, 1)")
+        Exec("INSERT INTO Units_Account (UnitId, RentForMonth, LeaseExpiration) VALUES (1, #" & strLast & "#, #12/31/2030#)")
+        Exec("INSERT INTO Units_Account (UnitId, RentForMonth) VALUES (2, #" & strLast & "#)")
+        Return strFile
+    End Function
+
+    <Fact>
+    Public Sub StartOpensTheConfiguredPropertyAndFillsTheTaskBoxes()
+        Dim strFile As String = PropertyWithUnits()
+        Exec("INSERT INTO Tenant_Info (UnitId, FirstName, LastName, OccType) VALUES (1, 'Ann', 'Lee', 1)")
+        Exec("INSERT INTO Tenant_UnitInfo (TenantId, UnitId, MoveOut) VALUES (1, 1, #" & strToday & "#)")
+        Exec("INSERT INTO Tenant_Info (UnitId, FirstName, LastName, OccType) VALUES (2, 'Bo', 'Park', 0)")
+        Exec("INSERT INTO Tenant_UnitInfo (TenantId, UnitId, MoveIn) VALUES (2, 2, #" & strToday & "#)")
+        closeDatabase()
+
+        OpenMainWindow()
+
+        Assert.Equal("@WorkTools [Maple Court]", Startup.DefInst.Text)
+        Assert.Equal({"10 Elm St, 1", "10 Elm St, 2"}, Startup.DefInst.ListBox1.Items.Cast(Of String)())
+        Assert.Equal("10 Elm St, 1 (Ann Lee)", Startup.DefInst.ListBox3.Items(0))
+        Assert.Equal("12/31/2030 (10 Elm St, 1) ", Startup.DefInst.ListBox6.Items(0))
+        Assert.StartsWith("Bo Park (", Startup.DefInst.ListBox8.Items(0))
+        Assert.Equal(strFile, strDatabaseLocation)
+    End Sub
+
+    <Fact>
+    Public Sub AccrueRentChargesEachOccupiedUnitLessItsCurrentCreditAndMovesTheRollOn()
+        Dim strFile As String = PropertyWithUnits()
+        Exec("INSERT INTO Units_Credit (UnitId, CreditName, Credit, StartDate, EndDate) VALUES (1, 'Employee', 50, #01/01/2000#, #12/31/2099#)")
+        OpenMainWindow()
+        Dim dtRoll As Date = dtRentRoll
+
+        Dim colMessages As List(Of String) = ClickTask(Startup.DefInst.XpTaskBox1, Startup.DefInst.MyXPButton1)
+
+        Assert.StartsWith("Are you sure you want to apply rent to each active unit for the month of ", colMessages.Single())
+        Assert.Equal(700.0, Scalar(strFile, "SELECT Rent FROM Units_Account WHERE UnitId = 1"))
+        Assert.Equal(900.0, Scalar(strFile, "SELECT Rent FROM Units_Account WHERE UnitId = 2"))
+        Assert.Equal(DateAdd(DateInterval.Month, 1, dtRoll), dtRentRoll)
+        Assert.Equal(dtRentRoll, Scalar(strFile, "SELECT LastRentRoll FROM Company_Info"))
+    End Sub
+
+    <Fact>
+    Public Sub ARollForAMonthAlreadyChargedChargesNothingAndKeepsTheLastRoll()
+        Dim strFile As String = PropertyWithUnits()
+        Exec("UPDATE Units_Account SET RentForMonth = #" & Format(Today, "MM/01/yyyy") & "#")
+        OpenMainWindow()
+        Dim dtRoll As Date = dtRentRoll
+
+        ClickTask(Startup.DefInst.XpTaskBox1, Startup.DefInst.MyXPButton1)
+
+        Assert.Equal(0L, Scalar(strFile, "SELECT Count(*) FROM Units_Account WHERE Rent <> 0"))
+        Assert.Equal(dtRoll, dtRentRoll)
+    End Sub
+
+    <Fact>
+    Public Sub MoveInOccupiesTheUnitOfTheSelectedTenant()
+        Dim strFile As String = NewProperty()
+        Exec("INSERT INTO Units (Address, Unit) VALUES ('10 Elm St', '1')")
+        Exec("INSERT INTO Tenant_Info (UnitId, FirstName, LastName, OccType) VALUES (1, 'Bo', 'Park', 0)")
+        Exec("INSERT INTO Tenant_UnitInfo (TenantId, UnitId, MoveIn) VALUES (1, 1, #" & strToday & "#)")
+        OpenMainWindow()
+        Startup.DefInst.ListBox8.SetSelected(0, True)
+
+        ClickTask(Startup.DefInst.MoveInTask, Startup.DefInst.MoveInButton)
+
+        Assert.Equal(1L, Scalar(strFile, "SELECT Occupied FROM Units WHERE UnitId = 1"))
+        Assert.Equal(1L, Scalar(strFile, "SELECT OccType FROM Tenant_Info WHERE TenantId = 1"))
+        Assert.Empty(Startup.DefInst.ListBox8.Items)
+    End Sub
+
+    <Fact>
+    Public Sub MoveOutMakesTodaysLeavingTenantsPastTenants()
+        Dim strFile As String = NewProperty()
+        Exec("INSERT INTO Units (Address, Unit, Occupied) VALUES ('10 Elm St', '1', 1)")
+        Exec("INSERT INTO Tenant_Info (UnitId, FirstName, LastName, OccType) VALUES (1, 'Ann', 'Lee', 1)")
+        Exec("INSERT INTO Tenant_UnitInfo (TenantId, UnitId, MoveOut) VALUES (1, 1, #" & strToday & "#)")
+        OpenMainWindow()
+
+        ClickTask(Startup.DefInst.moveOutTask, Startup.DefInst.MoveOutButton)
+
+        Assert.Equal(2L, Scalar(strFile, "SELECT OccType FROM Tenant_Info WHERE TenantId = 1"))
+    End Sub
+
+    <Fact>
+    Public Sub NewPropertyCopiesTheBlankFileOpensItAndRunsTheSetupWizard()
+        NewProperty()
+        Dim strNew As String = Path.Combine(Path.GetTempPath(), "wt-new-" & Guid.NewGuid().ToString("N") & ".mwt")
+        Dim objWizard As Action(Of Form) = Sub(f)
+                                                Dim objSetup As Setup_Wizard = f
+                                                objSetup.CoName.Text = "Birch Homes"
+                                                objSetup.LateAmt.Text = "30"
+                                                objSetup.blnLogon.Checked = False
+                                                objSetup.NextButton.PerformClick()
+                                            End Sub
+        Answering(DialogResult.OK, Sub() ClickItem("mnuNew"), strNew, objWizard)
+
+        Assert.Equal(strNew, strDatabaseLocation)
+        Assert.Equal(strNew, objConfig.GetAppSetting("DatabaseName", True))
+        Assert.Equal("Birch Homes", Scalar(strNew, "SELECT CompanyName FROM Company_Info"))
+        Assert.Equal("@WorkTools [Birch Homes]", Startup.DefInst.Text)
+        Assert.True(Startup.DefInst.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub BackupCopiesTheOpenPropertyToTheChosenFile()
+        Dim strFile As String = PropertyWithUnits()
+        OpenMainWindow()
+        Dim strBackup As String = Path.Combine(Path.GetTempPath(), "wt-" & Guid.NewGuid().ToString("N") & ".mbk")
+
+        Answering(DialogResult.OK, Sub() ClickItem("mnuBackup"), strBackup)
+
+        Assert.Equal(2L, Scalar(strBackup, "SELECT Count(*) FROM Units"))
+    End Sub
+
+    <Fact>
+    Public Sub TheLateFeesLinkOpensApplyCharges()
+        NewProperty()
+        Exec("UPDATE Company_Info SET LateChargeDay = 0, LastLateFees = #01/01/2000#")
+        OpenMainWindow()
+        Dim objLink As LinkLabel = If(CStr(Startup.DefInst.DateLink1.Tag) = "LateFees", Startup.DefInst.DateLink1, Startup.DefInst.DateLink2)
+        Assert.Equal("It is time to assess late fees.", objLink.Text)
+
+        GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(objLink, {New LinkLabelLinkClickedEventArgs(objLink.Links(0))})
+
+        Assert.True(ApplyCharges.DefInstance.Visible)
+        ApplyCharges.DefInstance.Close()
+    End Sub
+
+End Class

@@ -1,0 +1,133 @@
+Imports System.Reflection
+Imports Mono.Data.Sqlite
+
+''' <summary>
+''' What the tests share: the installer stand-in run as an install leaves the machine, a property
+''' made from Databases\NewBlank.mwt and opened the way the program opens it, dialogs answered, and
+''' plain reads of a property file.
+''' </summary>
+Module TestSupport
+
+    Public ReadOnly Root As String = Path.GetFullPath(Path.Combine(Application.StartupPath, "..", "..", ".."))
+
+    ''' <summary>Runs the installer stand-in; the trial marker of an earlier run is removed first.</summary>
+    Public Sub Install(Optional ByVal strType As String = "Access")
+        File.Delete("/msvb43.dll")
+        Dim objInfo As New ProcessStartInfo("mono", """" & Path.Combine(Root, "stubs", "Installer", "bin", "Debug", "Installer.exe") & """ " & strType)
+        objInfo.UseShellExecute = False
+        Using objProcess As Process = Process.Start(objInfo)
+            objProcess.WaitForExit()
+            Assert.Equal(0, objProcess.ExitCode)
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Copies the blank property to a new file, names it in the config as the property to open, and
+    ''' opens it; with a company name, Company_Info gets a row whose last rent roll and late fees
+    ''' were last month.
+    ''' </summary>
+    Public Function NewProperty(Optional ByVal strCompany As String = "Maple Court") As String
+        Install()
+        Dim strFile As String = Path.Combine(Path.GetTempPath(), "wt-" & Guid.NewGuid().ToString("N") & ".mwt")
+        File.Copy(Path.Combine(Application.StartupPath, "Databases", "NewBlank.mwt"), strFile)
+        objConfig.SetAppSetting("DatabaseName", strFile, True)
+        openDatabase(strFile)
+        strDatabaseLocation = strFile
+        If strCompany <> "" Then
+            Dim strLast As String = Format(DateAdd(DateInterval.Month, -1, Today), "MM/01/yyyy")
+            Exec("INSERT INTO Company_Info (CompanyName, LateCharge, LateChargeDay, UseSecurity, LastRentRoll, LastLateFees) VALUES ('" & strCompany & "', 25, 5, 0, #" & strLast & "#, #" & strLast & "#)")
+        End If
+        Return strFile
+    End Function
+
+    ''' <summary>Runs a statement through the program's own data access; it must succeed.</summary>
+    Public Sub Exec(ByVal strSQL As String)
+        Assert.NotEqual(-1, updateDataSet(strSQL))
+    End Sub
+
+    ''' <summary>
+    ''' Runs an action while the dialogs it opens are answered: message boxes with objAnswer (their
+    ''' texts come back), a file dialog with strFile (Cancel without one), any other modal form by
+    ''' objOnForm.
+    ''' </summary>
+    Public Function Answering(ByVal objAnswer As DialogResult, ByVal objAction As Action, Optional ByVal strFile As String = Nothing, Optional ByVal objOnForm As Action(Of Form) = Nothing) As List(Of String)
+        Dim colTexts As New List(Of String)
+        Dim colSeen As New List(Of Form)
+        Dim flags As BindingFlags = BindingFlags.NonPublic Or BindingFlags.Instance
+        Using objTimer As New Timer
+            objTimer.Interval = 50
+            AddHandler objTimer.Tick, Sub()
+                                          For Each objForm As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                              If Not objForm.Visible OrElse colSeen.Contains(objForm) Then Continue For
+                                              Select Case objForm.GetType().Name
+                                                  Case "MessageBoxForm"
+                                                      colTexts.Add(CStr(objForm.GetType().GetField("msgbox_text", flags).GetValue(objForm)))
+                                                      objForm.DialogResult = objAnswer
+                                                  Case "DialogForm"
+                                                      Dim objDialog As FileDialog = objForm.GetType().GetField("owner", flags).GetValue(objForm)
+                                                      If strFile Is Nothing Then
+                                                          objForm.DialogResult = DialogResult.Cancel
+                                                      Else
+                                                          CType(GetType(FileDialog).GetField("fileNameComboBox", flags).GetValue(objDialog), ComboBox).Text = strFile
+                                                          CType(GetType(FileDialog).GetField("openSaveButton", flags).GetValue(objDialog), Button).PerformClick()
+                                                      End If
+                                                  Case Else
+                                                      If objOnForm Is Nothing OrElse Not objForm.Modal Then Continue For
+                                                      colSeen.Add(objForm)
+                                                      objOnForm(objForm)
+                                              End Select
+                                          Next
+                                      End Sub
+            objTimer.Start()
+            objAction()
+        End Using
+        Return colTexts
+    End Function
+
+    ''' <summary>
+    ''' Shows the main window with the property the config names. The first time, the window's
+    ''' own start runs: the licence check, where the trial's Try is chosen, and the property opens.
+    ''' </summary>
+    Public Sub OpenMainWindow()
+        If Startup.DefInst.Created Then
+            Startup.DefInst.processPage()
+            Exit Sub
+        End If
+        Answering(DialogResult.OK, Sub() Startup.DefInst.Show(), Nothing, Sub(f) If TypeOf f Is ActivateProduct Then CType(f, ActivateProduct).MyXPButton2.PerformClick())
+    End Sub
+
+    ''' <summary>Clicks a menu or tool bar item of the main window, as the user does.</summary>
+    Public Sub ClickItem(ByVal strName As String)
+        Dim colItems As New List(Of ToolStripItem)
+        For Each objStrip As ToolStrip In Startup.DefInst.barTopDockSite.Controls.OfType(Of ToolStrip)()
+            colItems.AddRange(objStrip.Items.Cast(Of ToolStripItem)())
+        Next
+        While colItems.Count > 0
+            Dim objItem As ToolStripItem = colItems(0)
+            colItems.RemoveAt(0)
+            If objItem.Name = strName Then
+                objItem.PerformClick()
+                Exit Sub
+            End If
+            If TypeOf objItem Is ToolStripMenuItem Then colItems.AddRange(CType(objItem, ToolStripMenuItem).DropDownItems.Cast(Of ToolStripItem)())
+        End While
+        Throw New ArgumentException("No menu item " & strName)
+    End Sub
+
+    ''' <summary>Clicks a button of one of the main window's task boxes, opening the box first as the user does.</summary>
+    Public Function ClickTask(ByVal objBox As mdobler.XPCommonControls.XPTaskBox, ByVal objButton As Button) As List(Of String)
+        objBox.Expand()
+        Return Answering(DialogResult.Yes, Sub() objButton.PerformClick())
+    End Function
+
+    ''' <summary>The first column of the first row of a query on a property file, read apart from the program.</summary>
+    Public Function Scalar(ByVal strFile As String, ByVal strSQL As String) As Object
+        Using objConn As New SqliteConnection("Data Source=" & strFile & ";Version=3;")
+            objConn.Open()
+            Using objCmd As New SqliteCommand(strSQL, objConn)
+                Return objCmd.ExecuteScalar()
+            End Using
+        End Using
+    End Function
+
+End Module
