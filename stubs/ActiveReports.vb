@@ -46,6 +46,7 @@ Namespace DataDynamics.ActiveReports
                     objControl.Text = child.GetAttribute("Text")
                     objControl.DataField = child.GetAttribute("DataField")
                     objControl.SummaryType = child.GetAttribute("SummaryType")
+                    objControl.Top = Val(child.GetAttribute("Top"))
                     objControl.Left = Val(child.GetAttribute("Left"))
                     objControl.Width = Math.Max(1, Val(child.GetAttribute("Width")))
                     objSection.Controls.Add(objControl)
@@ -130,8 +131,8 @@ Namespace DataDynamics.ActiveReports
     End Class
 
     Public Class Section
-        Friend Const PAGE_NUMBER As String = "{PageNumber}"
-        Friend Const PAGE_COUNT As String = "{PageCount}"
+        Friend Const PAGE_NUMBER As String = ChrW(1)
+        Friend Const PAGE_COUNT As String = ChrW(2)
         Public Name As String
         Public DataField As String
         Public ReadOnly Controls As New List(Of ARControl)
@@ -153,26 +154,26 @@ Namespace DataDynamics.ActiveReports
             RaiseEvent Format(Me, EventArgs.Empty)
             RaiseEvent BeforePrint(Me, EventArgs.Empty)
 
-            Dim colOut As New List(Of String)
-            Dim strLine As String = ""
+            ' Each control stands at its row (Top) and column (Left), Width characters wide.
+            Dim colRows As New SortedDictionary(Of Integer, System.Text.StringBuilder)
             For Each objControl As ARControl In Controls
+                Dim arrLines As String() = {If(objControl.Text, "")}
                 If TypeOf objControl Is Line Then
-                    If strLine <> "" Then colOut.Add(strLine.TrimEnd())
-                    colOut.Add(New String("-"c, 100))
-                    strLine = ""
+                    arrLines = {New String("-"c, objControl.Width)}
                 ElseIf TypeOf objControl Is RichTextBox Then
-                    colOut.AddRange(objControl.Text.Replace(vbCr, "").Split(ChrW(10)))
-                Else
-                    Dim strText As String = If(objControl.Text, "").Replace(vbCrLf, " ").Replace(vbLf, " ")
-                    If objControl.Left < strLine.Length AndAlso strLine <> "" Then
-                        colOut.Add(strLine.TrimEnd())
-                        strLine = ""
-                    End If
-                    strLine = strLine.PadRight(objControl.Left) & strText.PadRight(objControl.Width).Substring(0, Math.Max(objControl.Width, 0)) & " "
+                    arrLines = arrLines(0).Replace(vbCr, "").Split(ChrW(10))
                 End If
+                For i As Integer = 0 To arrLines.Length - 1
+                    If Not colRows.ContainsKey(objControl.Top + i) Then colRows(objControl.Top + i) = New System.Text.StringBuilder
+                    Dim sb As System.Text.StringBuilder = colRows(objControl.Top + i)
+                    Dim strText As String = arrLines(i).Replace(vbLf, " ")
+                    If Not TypeOf objControl Is RichTextBox AndAlso strText.Length > objControl.Width Then strText = strText.Substring(0, objControl.Width)
+                    If sb.Length < objControl.Left Then sb.Append(" "c, objControl.Left - sb.Length)
+                    sb.Remove(objControl.Left, Math.Min(strText.Length, sb.Length - objControl.Left))
+                    sb.Insert(objControl.Left, strText)
+                Next
             Next
-            If strLine.Trim() <> "" Then colOut.Add(strLine.TrimEnd())
-            Return colOut
+            Return colRows.Values.Select(Function(sb) sb.ToString().TrimEnd()).ToList()
         End Function
 
         Friend Sub AddToTotals(ByVal ds As DataSources.XMLDataSource, ByVal objRecord As XmlNode)
@@ -209,7 +210,7 @@ Namespace DataDynamics.ActiveReports
 
     Public Class ARControl
         Public Name, Text, DataField, SummaryType As String
-        Public Left, Width As Integer
+        Public Top, Left, Width As Integer
         Friend Total As Decimal
     End Class
     Public Class Label

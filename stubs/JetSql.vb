@@ -13,9 +13,13 @@ Friend Module JetSql
     Private ReadOnly rxDate As New Regex("^\d{1,2}/\d{1,2}/\d{2,4}( .*)?$", RegexOptions.Compiled)
     Private ReadOnly dateCulture As CultureInfo = CultureInfo.GetCultureInfo("en-US")
 
-    ''' <summary>Jet date text (M/d/yyyy, with an optional time) as SQLite's sortable date text.</summary>
+    ''' <summary>
+    ''' Jet date text (M/d/yyyy, with an optional time; else the machine's own date form) as SQLite's
+    ''' sortable date text. A time alone takes today's date.
+    ''' </summary>
     Private Function isoDate(ByVal strDate As String) As String
-        Dim dt As Date = Date.Parse(strDate.Trim(), dateCulture)
+        Dim dt As Date
+        If Not Date.TryParse(strDate.Trim(), dateCulture, DateTimeStyles.None, dt) Then dt = Date.Parse(strDate.Trim())
         Return "'" & dt.ToString("yyyy-MM-dd HH:mm:ss", CultureInfo.InvariantCulture) & "'"
     End Function
 
@@ -25,7 +29,8 @@ Friend Module JetSql
 
     ''' <summary>
     ''' Rewrites one statement: #date# and quoted M/d/yyyy dates become ISO text, datevalue(x)
-    ''' becomes x, TOP n becomes LIMIT n, + beside a string literal becomes ||, and CREATE TABLE
+    ''' becomes x, TOP n becomes LIMIT n, + beside a string literal becomes ||, Table.Column is named
+    ''' by its column, and CREATE TABLE
     ''' gets SQLite's auto-increment keys and case-insensitive text columns.
     ''' </summary>
     Public Function Translate(ByVal strSQL As String) As String
@@ -68,13 +73,43 @@ Friend Module JetSql
             End If
         Next
 
-        Dim strOut As String = String.Join("", colTokens).Trim()
+        Dim strOut As String = nameColumns(String.Join("", colTokens).Trim())
         If intLimit >= 0 Then strOut = strOut.TrimEnd(";"c) & " LIMIT " & intLimit
         If Regex.IsMatch(strOut, "^\s*CREATE\s+TABLE", RegexOptions.IgnoreCase) Then
             strOut = Regex.Replace(strOut, "\bint\s+IDENTITY\s*\(\s*\d+\s*,\s*\d+\s*\)\s+PRIMARY\s+KEY", "INTEGER PRIMARY KEY AUTOINCREMENT", RegexOptions.IgnoreCase)
             strOut = Regex.Replace(strOut, "\b(n?varchar|n?char|ntext|text)\b(\s*\(\s*\d+\s*\))?", "$0 COLLATE NOCASE", RegexOptions.IgnoreCase)
         End If
         Return strOut
+    End Function
+
+    ''' <summary>
+    ''' Names each Table.Column of a select list by its column, as Jet does: SQLite would call a
+    ''' column of a parenthesised join "Rent:1" where another table's Rent is in the join.
+    ''' </summary>
+    Private Function nameColumns(ByVal strSQL As String) As String
+        Dim m As Match = Regex.Match(strSQL, "^\s*SELECT\s+(?:DISTINCT\s+)?", RegexOptions.IgnoreCase)
+        If Not m.Success Then Return strSQL
+        Dim intDepth As Integer = 0
+        Dim intStart As Integer = m.Length
+        Dim colItems As New List(Of String)
+        For i As Integer = intStart To strSQL.Length - 1
+            Dim ch As Char = strSQL(i)
+            If ch = "("c Then intDepth += 1
+            If ch = ")"c Then intDepth -= 1
+            If intDepth = 0 AndAlso ch = ","c Then
+                colItems.Add(strSQL.Substring(intStart, i - intStart))
+                intStart = i + 1
+            ElseIf intDepth = 0 AndAlso Regex.IsMatch(strSQL.Substring(i), "^\sFROM\s", RegexOptions.IgnoreCase) Then
+                colItems.Add(strSQL.Substring(intStart, i - intStart))
+                Dim colNames As List(Of String) = colItems.Select(Function(s) Regex.Match(s, "[\w\]]+\s*$").Value.Trim("]"c, " "c).ToLowerInvariant()).ToList()
+                For j As Integer = 0 To colItems.Count - 1
+                    Dim mc As Match = Regex.Match(colItems(j), "^\s*\[?\w+\]?\.\[?(\w+)\]?\s*$")
+                    If mc.Success AndAlso colNames.Where(Function(n) n = mc.Groups(1).Value.ToLowerInvariant()).Count() = 1 Then colItems(j) = colItems(j).TrimEnd() & " AS [" & mc.Groups(1).Value & "]"
+                Next
+                Return m.Value & String.Join(",", colItems) & strSQL.Substring(i)
+            End If
+        Next
+        Return strSQL
     End Function
 
     ''' <summary>The parts of an OLE DB or SqlClient connection string, keys in lower case.</summary>

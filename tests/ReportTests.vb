@@ -1,0 +1,79 @@
+''' <summary>Jobs 29 to 38 and the lease agreement: each report built, laid out and shown in the preview.</summary>
+<Collection("Program")>
+Public Class ReportTests
+
+    ''' <summary>Runs a report as the Reports menu does and returns the text of the pages the preview shows.</summary>
+    Private Function Preview(ByVal strReport As String, Optional ByVal strExtra As String = "") As String
+        Dim strText As String = Nothing
+        Answering(DialogResult.OK, Sub() handleReports(strReport, strExtra, ""), Nothing,
+                  Sub(f)
+                      strText = CType(f, PreviewReport).objViewer.Document.Text()
+                      f.Close()
+                  End Sub)
+        Return strText
+    End Function
+
+    ''' <summary>Unit 1 let to Ann Lee, who gave notice; unit 2 vacant ten days, Bo Park moving in.</summary>
+    Private Sub PropertyWithTenants()
+        NewProperty()
+        Dim strToday As String = Format(Today, "MM/dd/yyyy")
+        Exec("INSERT INTO Floorplan (Floorplan, Bedrooms, Bathrooms, SquareFoot, Rent, Deposit, Comments) VALUES ('A', 1, 1, 800, 1200, 500, 'Corner')")
+        Exec("INSERT INTO Units (Address, Unit, Floorplan, Rent, SquareFoot, Bedrooms, Bathrooms, Deposit, Occupied, CarpetColor) VALUES ('10 Elm St', '1', 'A', 1200, 800, 1, 1, 500, 1, 'Blue')")
+        Exec("INSERT INTO Units (Address, Unit, Floorplan, Rent, SquareFoot, Occupied, VacateDate) VALUES ('10 Elm St', '2', 'B', 900, 600, 0, #" & Format(DateAdd(DateInterval.Day, -10, Today), "MM/dd/yyyy") & "#)")
+        Exec("INSERT INTO Units_Account (UnitId, Rent, Deposit, LeaseBegins, LeaseExpiration, LeaseTerm, DateDue) VALUES (1, 1200, 200, #01/01/2026#, #12/31/2026#, 12, #12/01/2026#)")
+        Exec("INSERT INTO Units_Account (UnitId) VALUES (2)")
+        Exec("INSERT INTO Tenant_Info (UnitId, FirstName, LastName, OccType, HomePhone) VALUES (1, 'Ann', 'Lee', 1, '(555)123-4567')")
+        Exec("INSERT INTO Tenant_Info (UnitId, FirstName, LastName, OccType) VALUES (2, 'Bo', 'Park', 0)")
+        Exec("INSERT INTO Tenant_UnitInfo (TenantId, UnitId, NoticeGiven, MoveOut) VALUES (1, 1, 'Yes', #01/31/2027#)")
+        Exec("INSERT INTO Tenant_UnitInfo (TenantId, UnitId, MoveIn) VALUES (2, 2, #" & strToday & "#)")
+        Exec("INSERT INTO Tenant_Demo (TenantId, Firstname, Lastname, Phone, Media, [Date], Needed) VALUES (2, 'Bo', 'Park', '(555)765-4321', 'Newspaper', #" & strToday & "#, #" & strToday & "#)")
+        Exec("UPDATE Company_Info SET Address1 = '1 Main St', City = 'Springfield', State = 'IL', ZipCode = '62701'")
+        OpenMainWindow()
+    End Sub
+
+    <Theory>
+    <InlineData("UnitInfo", "10 Elm St, 1           $1,200.00   800.00     1     1      Blue       1.50       A")>
+    <InlineData("TenantInfo", "Ann Lee          10 Elm St, 1     01/01/2026 12/31/2026 12   $1,200.00  $500.00    (555)123-4567")>
+    <InlineData("TenantBalance", "Ann Lee            10 Elm St, 1       1,200.00   200.00     0.00       0.00       0.00       1,400.00")>
+    <InlineData("FloorPlanReport", "Total                                 800.00      1,200.00")>
+    <InlineData("VacancyReport", "Bo Park         10    0     0      600.00    B")>
+    <InlineData("SecurityDeposit", "10 Elm St, 1           Ann Lee                Current    500.00       $200.00      300.00")>
+    <InlineData("LeaseExpiration", "10 Elm St, 1           Ann Lee              12/31/2026  1,200.00    A            1     1")>
+    <InlineData("RentDue", "10 Elm St, 1             Ann Lee                Occupied   1,200.00     0.00         1,400.00")>
+    <InlineData("NoticeGiven", "10 Elm St, 1         01/31/2027  Lee           None                      $1,200.00   1     1      No")>
+    <InlineData("TrafficReport", "Bo Park            (555)765-4321               Newspaper")>
+    Public Sub EachReportShowsTheRowsItsBuilderRead(ByVal strReport As String, ByVal strLine As String)
+        PropertyWithTenants()
+        Dim strText As String = Preview(strReport)
+        Assert.Contains("Maple Court", strText)
+        Assert.Contains(strLine, strText)
+    End Sub
+
+    <Fact>
+    Public Sub AnEmptyPropertyGivesTheHeadingsAndNoRows()
+        NewProperty()
+        OpenMainWindow()
+        Dim arrLines As String() = Preview("UnitInfo").Split(ChrW(10))
+        Assert.StartsWith("Unit Information Report", arrLines(0))
+        Assert.StartsWith("Maple Court", arrLines(1))
+        Assert.StartsWith("Address", arrLines(2))
+        Assert.StartsWith("-----", arrLines(3))
+        Assert.Equal("", arrLines(4))
+        Assert.StartsWith("-----", arrLines(5))
+        Assert.EndsWith("Page 1    of 1", arrLines(6))
+    End Sub
+
+    <Fact>
+    Public Sub TheLeaseAgreementHasEveryPlaceholderFilled()
+        PropertyWithTenants()
+        Exec("INSERT INTO Tenant_Info (UnitId, FirstName, LastName, OccType) VALUES (1, 'Cy', 'Moss', 1)")
+        Dim strText As String = Preview("LeaseRenewalAgreement", "1")
+        Assert.Contains("1 Main St", strText)
+        Assert.Contains("Springfield, IL 62701", strText)
+        Assert.Contains("Resident(s): Ann Lee   Cy Moss", strText)
+        Assert.Contains("Premises: 10 Elm St, Unit 1", strText)
+        Assert.Contains("ending on the 31 day of December (12/31/2026), at a monthly rent of $1,200.00", strText)
+        Assert.DoesNotContain("{", strText)
+    End Sub
+
+End Class
