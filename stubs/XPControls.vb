@@ -141,6 +141,9 @@ Namespace LumiSoft.UI.Controls.WDatePicker
         Inherits System.Windows.Forms.DateTimePicker
         Implements System.ComponentModel.ISupportInitialize
         Public Event DateChanged As EventHandler
+        Public Sub New()
+            Format = DateTimePickerFormat.Short
+        End Sub
         Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
         End Sub
         Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit

@@ -120,6 +120,29 @@ Module TestSupport
         Return Answering(DialogResult.Yes, Sub() objButton.PerformClick())
     End Function
 
+    ''' <summary>Clicks an item of one of the main window's context menus, as the user does on a popup.</summary>
+    Public Sub ClickPopup(ByVal strMenu As String, ByVal strItem As String)
+        Startup.DefInst.DotNetBarManager1.ContextMenus(strMenu).SubItems(strItem).ToolItem.PerformClick()
+    End Sub
+
+    ''' <summary>Raises a control's event as the user's mouse would (Click, DoubleClick, MouseUp).</summary>
+    Public Sub Raise(ByVal objControl As Control, ByVal strEvent As String, Optional ByVal e As EventArgs = Nothing)
+        If e Is Nothing Then e = New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)
+        objControl.GetType().GetMethod("On" & strEvent, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {If(strEvent = "MouseUp", GetType(MouseEventArgs), GetType(EventArgs))}, Nothing).Invoke(objControl, {e})
+    End Sub
+
+    ''' <summary>Runs an action that prints a report, answering Yes to its questions; returns the preview's text.</summary>
+    Public Function Printed(ByVal objAction As Action) As String
+        Dim strText As String = Nothing
+        Answering(DialogResult.Yes, objAction, Nothing,
+                  Sub(f)
+                      If Not TypeOf f Is PreviewReport Then Exit Sub
+                      strText = CType(f, PreviewReport).objViewer.Document.Text()
+                      f.Close()
+                  End Sub)
+        Return strText
+    End Function
+
     ''' <summary>The first column of the first row of a query on a property file, read apart from the program.</summary>
     Public Function Scalar(ByVal strFile As String, ByVal strSQL As String) As Object
         Using objConn As New SqliteConnection("Data Source=" & strFile & ";Version=3;")

@@ -274,6 +274,9 @@ Public Class Adjustments
             If Not SaveAdjustment() Then
                 Exit Sub
             End If
+            If Not SavePostAccount() Then
+                Exit Sub
+            End If
             ' The receipt is printed before clearAllNow, because PrintReceiptNow reads the unit,
             ' resident and amount fields that clearing resets.
             If MsgBox("Do you wish to print a receipt for the tenant.", MsgBoxStyle.YesNo Or MsgBoxStyle.Question) = MsgBoxResult.Yes Then
