@@ -144,6 +144,16 @@ Namespace LumiSoft.UI.Controls.WDatePicker
         Public Sub New()
             Format = DateTimePickerFormat.Short
         End Sub
+
+        ''' <summary>The date as short date text, whether or not the control has been shown.</summary>
+        Public Overrides Property Text() As String
+            Get
+                Return Value.ToShortDateString()
+            End Get
+            Set(ByVal strValue As String)
+                Value = Date.Parse(strValue)
+            End Set
+        End Property
         Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
         End Sub
         Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit

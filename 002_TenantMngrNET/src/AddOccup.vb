@@ -233,6 +233,8 @@ Friend Class AddOccup
                     strSQL = "Delete from Tenant_Info Where TenantId = " & lngTenantID
                     DataAccess.updateDataSet(strSQL) 'Clean things up if we get an error
                 End If
+                ' The tenant's unit and lease row, which Transfer tenant fills in.
+                DataAccess.updateDataSet("Insert into Tenant_UnitInfo (TenantId) Values (" & lngTenantID & ")")
                 Return True
             End If
         Catch ex As Exception

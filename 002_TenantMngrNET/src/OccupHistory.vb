@@ -262,5 +262,18 @@ Friend Class OccupHistory
 
     Private Sub PrintHistory()
 
+        ' Prints the history the list shows through the report preview, as View payments does:
+        ' the unit and resident as the heading, one row per entry with its debit or credit.
+        Dim strParams As String = "<ExtraData><Field1>" & UnitNumber.Text & "</Field1><Field2>" & AddList.Text & "</Field2></ExtraData><ParamBlock>"
+        For Each objRow As ListViewItem In ListView1.Items
+            strParams &= "<Data><Param1>" & objRow.Text & "</Param1><Param2>" & objRow.SubItems(1).Text & "</Param2>"
+            If objRow.SubItems(2).Text <> "" Then
+                strParams &= "<Param3>" & objRow.SubItems(2).Text & "</Param3><Param4>Debit</Param4></Data>"
+            Else
+                strParams &= "<Param3>" & objRow.SubItems(3).Text & "</Param3><Param4>Credit</Param4></Data>"
+            End If
+        Next
+        handleReports("ViewPayment", strParams & "</ParamBlock>", "")
+
     End Sub
 End Class

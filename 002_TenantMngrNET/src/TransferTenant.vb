@@ -553,6 +553,9 @@ Public Class TransferTenant
             If updateDataSet(mySQL) = -1 Then
                 Exit Sub
             End If
+            If updateDataSet("Update Tenant_Info Set UnitId = " & ListBox6.Items(ListBox5.SelectedIndex) & " Where TenantId = " & ListBox2.Items(ListBox1.SelectedIndex)) = -1 Then
+                Exit Sub
+            End If
 
             If MoveInImmed.Checked = True Then
                 'STEP 3 - UPDATE TENANT STATUS

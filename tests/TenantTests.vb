@@ -1,0 +1,163 @@
+''' <summary>Jobs 16 to 23: the tenant screens opened from the Tenants menu.</summary>
+<Collection("Program")>
+Public Class TenantTests
+
+    Private strFile As String
+
+    ''' <summary>Unit 1 let to Ann Lee (with her demographics), unit 2 vacant; the main window open.</summary>
+    Private Sub PropertyWithTenant()
+        strFile = NewProperty()
+        Exec("INSERT INTO Units (Address, Unit, Rent, Deposit, Occupied) VALUES ('10 Elm St', '1', 1200, 500, 1)")
+        Exec("INSERT INTO Units (Address, Unit, Rent, Deposit, Occupied) VALUES ('10 Elm St', '2', 900, 400, 0)")
+        Exec("INSERT INTO Units_Account (UnitId, Rent, LeaseBegins, LeaseExpiration, LeaseTerm) VALUES (1, 0, #01/01/2026#, #12/31/2026#, 12)")
+        Exec("INSERT INTO Units_Account (UnitId) VALUES (2)")
+        Exec("INSERT INTO Tenant_Info (UnitId, FirstName, LastName, SSN, OccType) VALUES (1, 'Ann', 'Lee', '123-45-6789', 1)")
+        Exec("INSERT INTO Tenant_UnitInfo (TenantId, UnitId) VALUES (1, 1)")
+        Exec("INSERT INTO Tenant_Demo (TenantId, [Type]) VALUES (1, 'Single - female')")
+        OpenMainWindow()
+    End Sub
+
+    ''' <summary>Fills the Add tenant wizard and goes through its steps with Next.</summary>
+    Private Function AddTenant(ByVal strSSN As String) As List(Of String)
+        ClickItem("mnuAddTenant")
+        Dim frm As AddOccup = AddOccup.DefInstance
+        frm.FirstName.Text = "Bo"
+        frm.LastName.Text = "Park"
+        frm.SSN.Text = strSSN
+        frm.TenantType.SelectedIndex = 2
+        frm.MediaSource.SelectedIndex = 3
+        Return Answering(DialogResult.OK, Sub()
+                                               For i As Integer = 1 To 6
+                                                   If Not frm.IsDisposed Then frm.NextButton.PerformClick()
+                                               Next
+                                           End Sub)
+    End Function
+
+    <Fact>
+    Public Sub AddTenantSavesTheTenantAndDemographicsAndTransferPutsHimInTheMoveInList()
+        PropertyWithTenant()
+        AddTenant("987-65-4321")
+        Assert.Equal("Single - male", Scalar(strFile, "SELECT [Type] FROM Tenant_Demo JOIN Tenant_Info USING (TenantId) WHERE SSN = '987-65-4321'"))
+        Assert.Equal("Newspaper", Scalar(strFile, "SELECT Media FROM Tenant_Demo WHERE TenantId = 2"))
+
+        ClickItem("mnuTransferTenant")
+        Dim frm As TransferTenant = TransferTenant.DefInstance
+        frm.ListBox1.SelectedIndex = frm.ListBox1.Items.IndexOf("Park, Bo  [Potential Tenant]")
+        frm.TransferType.SelectedIndex = 0
+        frm.ListBox5.SelectedIndex = 1
+        Raise(frm.ListBox5, "Click")
+        frm.movein.Value = Today
+        frm.MoveInImmed.Checked = False
+        frm.Save_Button.PerformClick()
+
+        Assert.Equal(2L, Scalar(strFile, "SELECT UnitId FROM Tenant_Info WHERE TenantId = 2"))
+        Assert.Equal(900.0, Scalar(strFile, "SELECT Rent FROM Tenant_UnitInfo WHERE TenantId = 2"))
+        OpenMainWindow()
+        Assert.StartsWith("Bo Park (", Startup.DefInst.ListBox8.Items(0))
+        frm.Close()
+    End Sub
+
+    <Fact>
+    Public Sub AddTenantWithABoldedFieldEmptyIsRefusedAndWritesNothing()
+        PropertyWithTenant()
+        Dim colMessages As List(Of String) = AddTenant("")
+        Assert.Equal("Please ensure that all bolded items have been entered in before continuing.", colMessages.First())
+        Assert.Equal(1L, Scalar(strFile, "SELECT Count(*) FROM Tenant_Info"))
+        AddOccup.DefInstance.Close()
+    End Sub
+
+    <Fact>
+    Public Sub EditTenantSavesChangesAndItsPopupDeletes()
+        PropertyWithTenant()
+        ClickItem("mnuEditTenant")
+        Dim frm As EditOccup = EditOccup.DefInstance
+        frm.ListBox1.SelectedIndex = 0
+        Raise(frm.ListBox1, "Click")
+        ClickPopup("editPopup", "popEditTenant")
+        Assert.Equal("Ann", frm.FirstName.Text)
+        frm.HomePhone.Text = "(555)123-4567"
+        frm.Save_Button.PerformClick()
+        Assert.Equal("(555)123-4567", Scalar(strFile, "SELECT HomePhone FROM Tenant_Info"))
+
+        frm.ListBox1.SelectedIndex = 0
+        Raise(frm.ListBox1, "Click")
+        Answering(DialogResult.Yes, Sub() ClickPopup("editPopup", "popDelTenant"))
+        Assert.Equal(0L, Scalar(strFile, "SELECT Count(*) FROM Tenant_Info"))
+        frm.Close()
+    End Sub
+
+    <Fact>
+    Public Sub DeleteTenantRemovesTheSelectedFormerTenants()
+        PropertyWithTenant()
+        Exec("UPDATE Tenant_Info SET OccType = 2")
+        ClickItem("mnuDelTenant")
+        Dim frm As DelTenant = DelTenant.DefInstance
+        frm.ListBox1.SetSelected(0, True)
+        Answering(DialogResult.Yes, Sub() frm.Save_Button.PerformClick())
+        Assert.Equal(0L, Scalar(strFile, "SELECT Count(*) FROM Tenant_Info"))
+        Assert.Equal(0L, Scalar(strFile, "SELECT Count(*) FROM Tenant_Demo"))
+    End Sub
+
+    <Fact>
+    Public Sub TenantHistoryListsTheAccountAndPrintsIt()
+        PropertyWithTenant()
+        Exec("INSERT INTO Post_Account (UnitId, FirstName, LastName, [Date], [Desc], PostType, Currency) VALUES (1, 'Ann', 'Lee', #11/01/2026#, 'Received a payment', 'Debit', 1200)")
+        ClickItem("mnuHistoryTenant")
+        Dim frm As OccupHistory = OccupHistory.DefInstance
+        frm.UnitNumber.SelectedIndex = 0
+        frm.AddList.SelectedIndex = 0
+        Assert.Equal("Received a payment", frm.ListView1.Items(0).SubItems(1).Text)
+
+        Dim strText As String = Printed(Sub() frm.Print_Button.PerformClick())
+
+        Assert.Contains("11/01/2026  Received a payment", strText)
+        Assert.Contains("Ann Lee [Current]", strText)
+        frm.Close()
+    End Sub
+
+    <Fact>
+    Public Sub LeaseRenewalWritesTheNewLeaseAndPrintsTheAgreement()
+        PropertyWithTenant()
+        ClickItem("mnuRenewTenant")
+        Dim frm As LeaseRenewal = LeaseRenewal.DefInstance
+        frm.UnitNumber.SelectedIndex = 0
+        frm.LeaseTerm.Text = "12"
+        frm.newRent.Text = "1,250.00"
+        frm.newLeaseExpire.Value = #12/31/2027#
+
+        Dim strText As String = Printed(Sub() frm.Save_Button.PerformClick())
+
+        Assert.Equal(1250.0, Scalar(strFile, "SELECT Rent FROM Units WHERE UnitId = 1"))
+        Assert.Equal(#12/31/2027#, Scalar(strFile, "SELECT LeaseExpiration FROM Units_Account WHERE UnitId = 1"))
+        Assert.Contains("Resident(s): Ann Lee", strText)
+        Assert.Contains("$1,250.00", strText)
+    End Sub
+
+    <Fact>
+    Public Sub RentChangeWritesTheUnitsNewRent()
+        PropertyWithTenant()
+        ClickItem("mnuRentTenant")
+        Dim frm As RentChange = RentChange.DefInstance
+        frm.UnitNumber.SelectedIndex = 1
+        Assert.Equal("900.00", frm.oldRent.Text)
+        frm.newRent.Text = "950.00"
+        Answering(DialogResult.OK, Sub() frm.Save_Button.PerformClick())
+        Assert.Equal(950.0, Scalar(strFile, "SELECT Rent FROM Units WHERE UnitId = 2"))
+        frm.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ACommentCardIsSavedAsAProspectsDemographics()
+        PropertyWithTenant()
+        ClickItem("mnuCommTenant")
+        Dim frm As CommentCard = CommentCard.DefInstance
+        frm.firstname.Text = "Cy"
+        frm.lastname.Text = "Moss"
+        frm.MediaSource.SelectedIndex = 0
+        frm.dateneeded.Value = #2/1/2027#
+        frm.Save_Button.PerformClick()
+        Assert.Equal(#2/1/2027#, Scalar(strFile, "SELECT Needed FROM Tenant_Demo WHERE Lastname = 'Moss'"))
+        Assert.True(frm.IsDisposed)
+    End Sub
+
+End Class
