@@ -74,7 +74,13 @@ Module TestSupport
                                                   Case Else
                                                       If objOnForm Is Nothing OrElse Not objForm.Modal Then Continue For
                                                       colSeen.Add(objForm)
-                                                      objOnForm(objForm)
+                                                      ' A timer of its own runs the handler, so this timer goes on answering the dialogs it opens.
+                                                      Dim objOnce As New Timer With {.Interval = 10}
+                                                      AddHandler objOnce.Tick, Sub()
+                                                                                   objOnce.Dispose()
+                                                                                   objOnForm(objForm)
+                                                                               End Sub
+                                                      objOnce.Start()
                                               End Select
                                           Next
                                       End Sub
@@ -87,14 +93,19 @@ Module TestSupport
     ''' <summary>
     ''' Shows the main window with the property the config names. The first time, the window's
     ''' own start runs: the licence check, where the trial's Try is chosen, and the property opens.
+    ''' Other dialogs of the start (the login) go to objOnForm; the messages come back.
     ''' </summary>
-    Public Sub OpenMainWindow()
-        If Startup.DefInst.Created Then
-            Startup.DefInst.processPage()
-            Exit Sub
-        End If
-        Answering(DialogResult.OK, Sub() Startup.DefInst.Show(), Nothing, Sub(f) If TypeOf f Is ActivateProduct Then CType(f, ActivateProduct).MyXPButton2.PerformClick())
-    End Sub
+    Public Function OpenMainWindow(Optional ByVal objOnForm As Action(Of Form) = Nothing) As List(Of String)
+        Dim objHandler As Action(Of Form) = Sub(f)
+                                                If TypeOf f Is ActivateProduct Then
+                                                    CType(f, ActivateProduct).MyXPButton2.PerformClick()
+                                                ElseIf objOnForm IsNot Nothing Then
+                                                    objOnForm(f)
+                                                End If
+                                            End Sub
+        If Startup.DefInst.Created Then Return Answering(DialogResult.OK, Sub() Startup.DefInst.processPage(), Nothing, objHandler)
+        Return Answering(DialogResult.OK, Sub() Startup.DefInst.Show(), Nothing, objHandler)
+    End Function
 
     ''' <summary>Clicks a menu or tool bar item of the main window, as the user does.</summary>
     Public Sub ClickItem(ByVal strName As String)

@@ -21,7 +21,9 @@ Public Class CryptoClass
         Return Convert.ToBase64String(createProvider().CreateEncryptor().TransformFinalBlock(bytText, 0, bytText.Length))
     End Function
 
+    ''' <summary>Empty text (a user saved without transactions) decrypts to empty text.</summary>
     Public Shared Function DecryptTripleDES(ByVal strText As String) As String
+        If strText = "" Then Return ""
         Dim bytText As Byte() = Convert.FromBase64String(strText)
         Return Encoding.UTF8.GetString(createProvider().CreateDecryptor().TransformFinalBlock(bytText, 0, bytText.Length))
     End Function

@@ -500,6 +500,7 @@ Public Class Startup
                     MsgBox("You have not logged in.  You do not have permission to open the property.")
 
                     Me.Close()
+                    End
                 End If
             Else
                 securityTransactions = "All"
