@@ -6,7 +6,8 @@ cd "$(dirname "$0")"
 dotnet build stubs/Installer/Installer.vbproj -nologo -v q
 dotnet build tests/WorkTools.Tests.vbproj -nologo -v q
 out=tests/bin/Debug
-cp ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe* "$out"/
+cp ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/* "$out"/
+rm -f "$out/results.xml"
 set +e
 (cd "$out" && MONO_IOMAP=all xvfb-run -a mono xunit.console.exe WorkTools.Tests.dll -noshadow -parallel none -xml results.xml)
 rc=$?
