@@ -30,6 +30,7 @@ Module TestSupport
         Install()
         Dim strFile As String = Path.Combine(Path.GetTempPath(), "wt-" & Guid.NewGuid().ToString("N") & ".mwt")
         File.Copy(Path.Combine(Application.StartupPath, "Databases", "NewBlank.mwt"), strFile)
+        objConfig.SetAppSetting("DatabaseType", "Access", True)
         objConfig.SetAppSetting("DatabaseName", strFile, True)
         openDatabase(strFile)
         strDatabaseLocation = strFile

@@ -1,0 +1,148 @@
+''' <summary>Jobs 2 to 5 and 9 to 11: security and the login, the SQL Server property, export, the Help menu.</summary>
+<Collection("Program")>
+Public Class SecurityHelpTests
+
+    Private strFile As String
+
+    ''' <summary>Security turned on, with an administrator whose password is "secret".</summary>
+    Private Sub SecuredProperty()
+        strFile = NewProperty()
+        Exec("UPDATE Company_Info SET UseSecurity = 1")
+        Exec("INSERT INTO Users ([User], [Password], UserType, Transactions) VALUES ('admin', '" & CryptoClass.EncryptTripleDES("secret") & "', 'Admin', '" & CryptoClass.EncryptTripleDES("All") & "')")
+    End Sub
+
+    ''' <summary>Answers the login dialog with each password in turn until it closes.</summary>
+    Private Function LogIn(ByVal strUser As String, ByVal ParamArray arrPasswords As String()) As Action(Of Form)
+        Return Sub(f)
+                   Dim dlg As Login = f
+                   For Each strPassword As String In arrPasswords
+                       dlg.userName.Text = strUser
+                       dlg.password.Text = strPassword
+                       dlg.Login_Button.PerformClick()
+                       If Not dlg.Visible Then Exit For
+                   Next
+               End Sub
+    End Function
+
+    <Fact>
+    Public Sub TheLoginRefusesAWrongPasswordAndOpensThePropertyForTheRightOne()
+        SecuredProperty()
+        Dim colMessages As List(Of String) = OpenMainWindow(LogIn("Admin", "guess", "secret"))
+        Assert.Equal("Your user name or password is incorrect.  Please try again.", colMessages.Single())
+        Assert.True(blnLoginSuccess)
+        Assert.Equal("All", securityTransactions)
+        Assert.Equal("@WorkTools [Maple Court]", Startup.DefInst.Text)
+    End Sub
+
+    <Fact>
+    Public Sub AUserAddedInSecurityIsLimitedToTheTransactionsGranted()
+        SecuredProperty()
+        OpenMainWindow(LogIn("admin", "secret"))
+        ClickItem("mnuSecurity")
+        Dim frmSecurity As Security = Security.DefInstance
+        ClickPopup("userPopup", "userAdd")
+        frmSecurity.ListBox1.SelectedIndex = frmSecurity.ListBox1.Items.IndexOf("New User")
+        Raise(frmSecurity.ListBox1, "MouseUp")
+        ClickPopup("userPopup", "userEdit")
+        frmSecurity.userName.Text = "clerk"
+        frmSecurity.password.Text = "pw"
+        frmSecurity.ListBox3.SelectedItem = "EditUnit"
+        Raise(frmSecurity.ListBox3, "DoubleClick")
+        frmSecurity.Save_Button.PerformClick()
+        frmSecurity.Close()
+        Assert.Equal("EditUnit|", CryptoClass.DecryptTripleDES(Scalar(strFile, "SELECT Transactions FROM Users WHERE [User] = 'clerk'")))
+
+        OpenMainWindow(LogIn("clerk", "pw"))
+        Assert.Equal({"You do not have permission to continue."}, Answering(DialogResult.OK, Sub() ClickItem("mnuAddTenant")))
+        Assert.Empty(Answering(DialogResult.OK, Sub() ClickItem("mnuAddUnit")))
+        Unit.DefInstance.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ExportWritesAQifFileOfThePostingsBetweenTwoDates()
+        strFile = NewProperty()
+        Exec("INSERT INTO Post_Account (UnitId, FirstName, LastName, [Date], [Desc], PostType, Currency, CheckNo) VALUES (1, 'Ann', 'Lee', #11/05/2026#, 'Rent', 'Debit', 1200, '101')")
+        Exec("INSERT INTO Post_Account (UnitId, FirstName, LastName, [Date], [Desc], PostType, Currency, CheckNo) VALUES (1, 'Ann', 'Lee', #10/05/2026#, 'Old', 'Debit', 900, '100')")
+        OpenMainWindow()
+        Dim strQif As String = Path.Combine(Path.GetTempPath(), "wt-" & Guid.NewGuid().ToString("N") & ".qif")
+        Answering(DialogResult.OK, Sub() ClickItem("mnuExport"), strQif,
+                  Sub(f)
+                      Dim dlg As ExportItems = f
+                      dlg.StartingDate.Value = #11/1/2026#
+                      dlg.EndingDate.Value = #11/30/2026#
+                      dlg.PopupWindow.PerformClick()
+                      dlg.ExportButton.PerformClick()
+                  End Sub)
+        Assert.Equal({"!Type:Bank", "D11/5'2026", "T-1,200.00", "N101", "PRent", "L", "^"}, File.ReadAllLines(strQif))
+    End Sub
+
+    <Fact>
+    Public Sub ASqlPropertyIsCreatedFoundSelectedAndOpened()
+        NewProperty()
+        OpenMainWindow()
+        Install("SQL")
+        Dim strName As String = "Prop" & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Call New SQLAdmin().createDatabase(strName, "(local)", True)
+        Assert.Contains("(local)", SqlLocator.GetServers())
+
+        Answering(DialogResult.OK, Sub() ClickItem("mnuDBAdmin"), Nothing,
+                  Sub(f)
+                      Dim dlg As SelectDatabase = f
+                      dlg.serverName.Text = "(local)"
+                      dlg.trustedCheck.Checked = True
+                      dlg.MyXPButton1.PerformClick()
+                      dlg.ListBox1.SelectedItem = strName
+                      dlg.selectButton.PerformClick()
+                  End Sub)
+
+        Assert.Contains("Database=" & strName & ";server=(local);", objConfig.GetAppSetting("DatabaseName", True))
+        Assert.Equal("MngrTools", Startup.DefInst.Text)
+        Exec("INSERT INTO Company_Info (CompanyName, LastRentRoll, LastLateFees) VALUES ('Birch Homes', #11/01/2026#, #11/01/2026#)")
+        OpenMainWindow()
+        Assert.Equal("@WorkTools [Birch Homes]", Startup.DefInst.Text)
+        Assert.Equal(#11/1/2026#, dtRentRoll)
+    End Sub
+
+    <Fact>
+    Public Sub TheHelpMenuShowsTheTrialAndTheSplashAndRemembersPopupHelp()
+        NewProperty()
+        OpenMainWindow()
+        Dim frmActivate As ActivateProduct = Nothing
+        Answering(DialogResult.OK, Sub() ClickItem("mnuActivate"), Nothing,
+                  Sub(f)
+                      frmActivate = f
+                      frmActivate.MyXPButton3.PerformClick()
+                  End Sub)
+        Assert.Equal(CStr(30 - intTrialDays) & " Days Left", frmActivate.Progress1.TextItem)
+        frmActivate.Dispose()
+        Dim blnSplash As Boolean
+        Answering(DialogResult.OK, Sub() ClickItem("mnuAbout"), Nothing,
+                  Sub(f)
+                      blnSplash = TypeOf f Is Splash
+                      Raise(f, "Click", EventArgs.Empty)
+                  End Sub)
+        Assert.True(blnSplash)
+
+        ClickItem("mnuPopupHelp")
+        Assert.False(blnPopupHelp)
+        ClickItem("mnuPopupHelp")
+        Assert.True(blnPopupHelp)
+    End Sub
+
+    <Fact>
+    Public Sub TheVisitSiteLinkStartsTheBrowserWithTheSite()
+        NewProperty()
+        OpenMainWindow()
+        Dim strLog As String = Path.Combine(Path.GetTempPath(), "wt-" & Guid.NewGuid().ToString("N") & ".log")
+        Environment.SetEnvironmentVariable("IEXPLORE_LOG", strLog)
+        Environment.SetEnvironmentVariable("PATH", Path.Combine(Root, "stubs") & ":" & Environment.GetEnvironmentVariable("PATH"))
+        Dim objLink As LinkLabel = Startup.DefInst.VisitSite
+        GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(objLink, {New LinkLabelLinkClickedEventArgs(objLink.Links(0))})
+        For i As Integer = 1 To 50
+            If File.Exists(strLog) Then Exit For
+            Threading.Thread.Sleep(100)
+        Next
+        Assert.Equal("http://www.dordetiasoft.com", File.ReadAllText(strLog).Trim())
+    End Sub
+
+End Class
