@@ -145,13 +145,23 @@ Namespace LumiSoft.UI.Controls.WDatePicker
             Format = DateTimePickerFormat.Short
         End Sub
 
-        ''' <summary>The date as short date text, whether or not the control has been shown.</summary>
+        ''' <summary>
+        ''' The date as short date text, whether or not the control has been shown; "" empties
+        ''' the box (shown blank) until a date is set or picked.
+        ''' </summary>
         Public Overrides Property Text() As String
             Get
+                If Format = DateTimePickerFormat.Custom Then Return ""
                 Return Value.ToShortDateString()
             End Get
             Set(ByVal strValue As String)
-                Value = Date.Parse(strValue)
+                If strValue = "" Then
+                    CustomFormat = " "
+                    Format = DateTimePickerFormat.Custom
+                Else
+                    Value = Date.Parse(strValue)
+                    Format = DateTimePickerFormat.Short
+                End If
             End Set
         End Property
         Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
@@ -159,6 +169,7 @@ Namespace LumiSoft.UI.Controls.WDatePicker
         Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
         End Sub
         Protected Overrides Sub OnValueChanged(ByVal e As EventArgs)
+            Format = DateTimePickerFormat.Short
             MyBase.OnValueChanged(e)
             RaiseEvent DateChanged(Me, e)
         End Sub

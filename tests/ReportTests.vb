@@ -13,7 +13,7 @@ Public Class ReportTests
         Return strText
     End Function
 
-    ''' <summary>Unit 1 let to Ann Lee, who gave notice; unit 2 vacant ten days, Bo Park moving in.</summary>
+    ''' <summary>Unit 1 let to Ann Lee, who gave notice; unit 2 vacant ten days, Bo Park moving in; Di Ray to move into unit 1.</summary>
     Private Sub PropertyWithTenants()
         NewProperty()
         Dim strToday As String = Format(Today, "MM/dd/yyyy")
@@ -26,6 +26,8 @@ Public Class ReportTests
         Exec("INSERT INTO Tenant_Info (UnitId, FirstName, LastName, OccType) VALUES (2, 'Bo', 'Park', 0)")
         Exec("INSERT INTO Tenant_UnitInfo (TenantId, UnitId, NoticeGiven, MoveOut) VALUES (1, 1, 'Yes', #01/31/2027#)")
         Exec("INSERT INTO Tenant_UnitInfo (TenantId, UnitId, MoveIn) VALUES (2, 2, #" & strToday & "#)")
+        Exec("INSERT INTO Tenant_Info (UnitId, FirstName, LastName, OccType) VALUES (1, 'Di', 'Ray', 0)")
+        Exec("INSERT INTO Tenant_UnitInfo (TenantId, UnitId, MoveIn) VALUES (3, 1, #02/01/2027#)")
         Exec("INSERT INTO Tenant_Demo (TenantId, Firstname, Lastname, Phone, Media, [Date], Needed) VALUES (2, 'Bo', 'Park', '(555)765-4321', 'Newspaper', #" & strToday & "#, #" & strToday & "#)")
         Exec("UPDATE Company_Info SET Address1 = '1 Main St', City = 'Springfield', State = 'IL', ZipCode = '62701'")
         OpenMainWindow()
@@ -40,7 +42,7 @@ Public Class ReportTests
     <InlineData("SecurityDeposit", "10 Elm St, 1           Ann Lee                Current    500.00       $200.00      300.00")>
     <InlineData("LeaseExpiration", "10 Elm St, 1           Ann Lee              12/31/2026  1,200.00    A            1     1")>
     <InlineData("RentDue", "10 Elm St, 1             Ann Lee                Occupied   1,200.00     0.00         1,400.00")>
-    <InlineData("NoticeGiven", "10 Elm St, 1         01/31/2027  Lee           None                      $1,200.00   1     1      No")>
+    <InlineData("NoticeGiven", "10 Elm St, 1         01/31/2027  Lee           Ray           02/01/2027  $1,200.00   1     1      No")>
     <InlineData("TrafficReport", "Bo Park            (555)765-4321               Newspaper")>
     Public Sub EachReportShowsTheRowsItsBuilderRead(ByVal strReport As String, ByVal strLine As String)
         PropertyWithTenants()

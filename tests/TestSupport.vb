@@ -15,9 +15,11 @@ Module TestSupport
         File.Delete("/msvb43.dll")
         Dim objInfo As New ProcessStartInfo("mono", """" & Path.Combine(Root, "stubs", "Installer", "bin", "Debug", "Installer.exe") & """ " & strType)
         objInfo.UseShellExecute = False
+        objInfo.RedirectStandardOutput = True
+        ' Its output, not its exit code: Mono's timer thread may throw as the process ends.
         Using objProcess As Process = Process.Start(objInfo)
+            Assert.Contains("installed.", objProcess.StandardOutput.ReadToEnd())
             objProcess.WaitForExit()
-            Assert.Equal(0, objProcess.ExitCode)
         End Using
     End Sub
 

@@ -95,7 +95,7 @@ Public Class UnitPaymentTests
         frm.UnitNumber.SelectedIndex = 0
         frm.AddList.SelectedIndex = 0
         frm.RentPaid.Text = "1,000.00"
-        frm.TotalPaid.Text = "1,000.00"
+        Raise(frm.RentPaid, "LostFocus", EventArgs.Empty)
         frm.CheckNo.Text = "101"
         Return frm
     End Function
@@ -179,7 +179,7 @@ Public Class UnitPaymentTests
         frm.AddList.SelectedIndex = 0
         frm.AdjustmentType.SelectedIndex = frm.AdjustmentType.Items.IndexOf("Credit")
         frm.RentPaid.Text = "100.00"
-        frm.TotalPaid.Text = "100.00"
+        Raise(frm.RentPaid, "LostFocus", EventArgs.Empty)
 
         Dim strReceipt As String = Printed(Sub() frm.Command0.PerformClick())
 

@@ -962,7 +962,7 @@ L0:
                     ' There is no TOP here, so each OccType 0 row for the unit adds another
                     ' Param4/Param5 pair inside the same Data element. "None" in Param4 marks a
                     ' unit without one.
-                    retrieveDataSet2("SELECT Tenant_Info.LastName as Name, MoveIn FROM (Tenant_Info INNER JOIN Tenant_UnitInfo ON Tenant_Info.TenantId = Tenant_UnitInfo.TenantId) Where OccType = 0 and UnitId = " & objRows("UnitId") & " order by Tenant_Info.LastName")
+                    retrieveDataSet2("SELECT Tenant_Info.LastName as Name, MoveIn FROM (Tenant_Info INNER JOIN Tenant_UnitInfo ON Tenant_Info.TenantId = Tenant_UnitInfo.TenantId) Where OccType = 0 and Tenant_Info.UnitId = " & objRows("UnitId") & " order by Tenant_Info.LastName")
 
                     If Not objRows2.IsClosed Then
                         Do While objRows2.Read()

@@ -264,6 +264,8 @@ Public Class Startup
             mdiClient1.BackColor = System.Drawing.Color.WhiteSmoke
             Me.Controls.AddRange(New Control() {mdiClient1})
             Me.IsMdiContainer = True
+            ' Mono does not adopt an added MdiClient and makes its own: behind it, children show.
+            mdiClient1.SendToBack()
             Application.DoEvents()
 
             processPage()
