@@ -161,7 +161,7 @@ Namespace DataDynamics.ActiveReports
                 If TypeOf objControl Is Line Then
                     arrLines = {New String("-"c, objControl.Width)}
                 ElseIf TypeOf objControl Is RichTextBox Then
-                    arrLines = arrLines(0).Replace(vbCr, "").Split(ChrW(10))
+                    arrLines = Wrap(arrLines(0).Replace(vbCr, ""), objControl.Width)
                 End If
                 For i As Integer = 0 To arrLines.Length - 1
                     If Not colRows.ContainsKey(objControl.Top + i) Then colRows(objControl.Top + i) = New System.Text.StringBuilder
@@ -174,6 +174,21 @@ Namespace DataDynamics.ActiveReports
                 Next
             Next
             Return colRows.Values.Select(Function(sb) sb.ToString().TrimEnd()).ToList()
+        End Function
+
+        ''' <summary>Rich text's paragraphs broken at spaces into lines of at most intWidth characters.</summary>
+        Private Shared Function Wrap(ByVal strText As String, ByVal intWidth As Integer) As String()
+            Dim colLines As New List(Of String)
+            For Each strLine As String In strText.Split(ChrW(10))
+                Do While strLine.Length > intWidth
+                    Dim intBreak As Integer = strLine.LastIndexOf(" "c, intWidth)
+                    If intBreak <= 0 Then intBreak = intWidth
+                    colLines.Add(strLine.Substring(0, intBreak).TrimEnd())
+                    strLine = strLine.Substring(intBreak).TrimStart()
+                Loop
+                colLines.Add(strLine)
+            Next
+            Return colLines.ToArray()
         End Function
 
         Friend Sub AddToTotals(ByVal ds As DataSources.XMLDataSource, ByVal objRecord As XmlNode)

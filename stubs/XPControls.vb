@@ -144,6 +144,12 @@ Namespace LumiSoft.UI.Controls.WDatePicker
         Public Sub New()
             Format = DateTimePickerFormat.Short
         End Sub
+        ''' <summary>The size the screens give the pickers they size.</summary>
+        Protected Overrides ReadOnly Property DefaultSize() As Size
+            Get
+                Return New Size(104, 20)
+            End Get
+        End Property
 
         ''' <summary>
         ''' The date as short date text, whether or not the control has been shown; "" empties
@@ -177,10 +183,24 @@ Namespace LumiSoft.UI.Controls.WDatePicker
 End Namespace
 
 Namespace mkccontrols.windows.forms.control
+    ''' <summary>A progress bar in ProgressBarColor with TextItem written across it.</summary>
     Public Class mkc_ProgressBar
         Inherits System.Windows.Forms.ProgressBar
         Public ProgressBarColor, BorderColor As Color
         Public Border As BorderStyle
         Public TextItem As String
+        Public Sub New()
+            SetStyle(ControlStyles.UserPaint Or ControlStyles.AllPaintingInWmPaint, True)
+        End Sub
+        Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
+            e.Graphics.Clear(BackColor)
+            Using objBar As New SolidBrush(ProgressBarColor)
+                e.Graphics.FillRectangle(objBar, 0, 0, CInt(Width * (Value - Minimum) / Math.Max(1, Maximum - Minimum)), Height)
+            End Using
+            Using objBorder As New Pen(BorderColor)
+                e.Graphics.DrawRectangle(objBorder, 0, 0, Width - 1, Height - 1)
+            End Using
+            TextRenderer.DrawText(e.Graphics, TextItem, Font, ClientRectangle, ForeColor, TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter)
+        End Sub
     End Class
 End Namespace

@@ -69,7 +69,7 @@ Public Class ReportTests
     Public Sub TheLeaseAgreementHasEveryPlaceholderFilled()
         PropertyWithTenants()
         Exec("INSERT INTO Tenant_Info (UnitId, FirstName, LastName, OccType) VALUES (1, 'Cy', 'Moss', 1)")
-        Dim strText As String = Preview("LeaseRenewalAgreement", "1")
+        Dim strText As String = Preview("LeaseRenewalAgreement", "1").Replace(ChrW(10), " ")
         Assert.Contains("1 Main St", strText)
         Assert.Contains("Springfield, IL 62701", strText)
         Assert.Contains("Resident(s): Ann Lee   Cy Moss", strText)
