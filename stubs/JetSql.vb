@@ -10,7 +10,7 @@ Imports Mono.Data.Sqlite
 Friend Module JetSql
 
     Private ReadOnly rxToken As New Regex("'(?:[^']|'')*'|#[^#]*#|\[[^\]]*\]|[A-Za-z_][A-Za-z0-9_]*|\d+(?:\.\d+)?|\s+|.", RegexOptions.Compiled)
-    Private ReadOnly rxDate As New Regex("^\d{1,2}/\d{1,2}/\d{2,4}( .*)?$", RegexOptions.Compiled)
+    Private ReadOnly rxDate As New Regex("^(\d{1,2}/\d{1,2}/\d{2,4}( .*)?|\d{1,2}:\d{2}(:\d{2})? ?[AP]M)$", RegexOptions.Compiled)
     Private ReadOnly dateCulture As CultureInfo = CultureInfo.GetCultureInfo("en-US")
 
     ''' <summary>
@@ -28,7 +28,7 @@ Friend Module JetSql
     End Function
 
     ''' <summary>
-    ''' Rewrites one statement: #date# and quoted M/d/yyyy dates become ISO text, datevalue(x)
+    ''' Rewrites one statement: #date# and quoted M/d/yyyy dates (or a time alone) become ISO text, datevalue(x)
     ''' becomes x, TOP n becomes LIMIT n, + beside a string literal becomes ||, Table.Column is named
     ''' by its column, and CREATE TABLE
     ''' gets SQLite's auto-increment keys and case-insensitive text columns.

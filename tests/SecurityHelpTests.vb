@@ -97,10 +97,18 @@ Public Class SecurityHelpTests
 
         Assert.Contains("Database=" & strName & ";server=(local);", objConfig.GetAppSetting("DatabaseName", True))
         Assert.Equal("MngrTools", Startup.DefInst.Text)
-        Exec("INSERT INTO Company_Info (CompanyName, LastRentRoll, LastLateFees) VALUES ('Birch Homes', #11/01/2026#, #11/01/2026#)")
-        OpenMainWindow()
+        ' As at a fresh start, the new database has no last rent roll: the wizard saves it as a time alone.
+        dtRentRoll = Nothing
+        Answering(DialogResult.OK, Sub() ClickItem("mnuProperties"), Nothing,
+                  Sub(f)
+                      Dim objSetup As Setup_Wizard = f
+                      objSetup.CoName.Text = "Birch Homes"
+                      objSetup.LateAmt.Text = "30"
+                      objSetup.blnLogon.Checked = False
+                      objSetup.NextButton.PerformClick()
+                  End Sub)
         Assert.Equal("@WorkTools [Birch Homes]", Startup.DefInst.Text)
-        Assert.Equal(#11/1/2026#, dtRentRoll)
+        Assert.Equal(Today, dtRentRoll)
     End Sub
 
     <Fact>
