@@ -26,13 +26,6 @@ Namespace OleDb
             ConnectionString = strConn
         End Sub
 
-        Public ReadOnly Property State() As ConnectionState
-            Get
-                If Sqlite Is Nothing Then Return ConnectionState.Closed
-                Return ConnectionState.Open
-            End Get
-        End Property
-
         Public Sub Open()
             Sqlite = JetSql.OpenSqlite(ConnectionString)
         End Sub
