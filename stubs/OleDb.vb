@@ -46,6 +46,7 @@ Namespace OleDb
         Public CommandText As String
         Public Connection As OleDbConnection
         Public CommandType As CommandType = CommandType.Text
+        Public ReadOnly Parameters As New OleDbParameterCollection
 
         Public Sub New(ByVal strSQL As String, ByVal objConn As OleDbConnection)
             CommandText = strSQL
@@ -54,7 +55,11 @@ Namespace OleDb
 
         Friend Function CreateSqlite() As SqliteCommand
             If Connection Is Nothing OrElse Connection.Sqlite Is Nothing Then Throw New InvalidOperationException("ExecuteReader requires an open and available Connection.")
-            Return New SqliteCommand(JetSql.Translate(CommandText), Connection.Sqlite)
+            Dim objCmd As New SqliteCommand(JetSql.Translate(CommandText), Connection.Sqlite)
+            For Each objValue As Object In Parameters.Values
+                objCmd.Parameters.Add(New SqliteParameter With {.Value = objValue})
+            Next
+            Return objCmd
         End Function
 
         Public Function ExecuteReader() As OleDbDataReader
@@ -76,6 +81,15 @@ Namespace OleDb
         End Function
 
         Public Sub Dispose() Implements IDisposable.Dispose
+        End Sub
+    End Class
+
+    ''' <summary>OLE DB's parameters are positional: each ? of the statement takes the next value, whatever its name.</summary>
+    Public Class OleDbParameterCollection
+        Friend ReadOnly Values As New List(Of Object)
+
+        Public Sub AddWithValue(ByVal strName As String, ByVal objValue As Object)
+            Values.Add(objValue)
         End Sub
     End Class
 

@@ -192,6 +192,15 @@ Namespace mkccontrols.windows.forms.control
         Public Sub New()
             SetStyle(ControlStyles.UserPaint Or ControlStyles.AllPaintingInWmPaint, True)
         End Sub
+        ''' <summary>A value past Maximum (days used past the trial) shows as a full bar.</summary>
+        Public Shadows Property Value() As Integer
+            Get
+                Return MyBase.Value
+            End Get
+            Set(ByVal intValue As Integer)
+                MyBase.Value = Math.Min(intValue, Maximum)
+            End Set
+        End Property
         Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
             e.Graphics.Clear(BackColor)
             Using objBar As New SolidBrush(ProgressBarColor)

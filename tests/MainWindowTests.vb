@@ -95,9 +95,13 @@ Public Class MainWindowTests
     <Fact>
     Public Sub NewPropertyCopiesTheBlankFileOpensItAndRunsTheSetupWizard()
         NewProperty()
+        OpenMainWindow()
+        Answering(DialogResult.OK, Sub() ClickItem("mnuProperties"), Nothing, Sub(f) CType(f, Setup_Wizard).Close_Button.PerformClick())
         Dim strNew As String = Path.Combine(Path.GetTempPath(), "wt-new-" & Guid.NewGuid().ToString("N") & ".mwt")
+        Dim strShown As String = Nothing
         Dim objWizard As Action(Of Form) = Sub(f)
                                                 Dim objSetup As Setup_Wizard = f
+                                                strShown = objSetup.CoName.Text
                                                 objSetup.CoName.Text = "Birch Homes"
                                                 objSetup.LateAmt.Text = "30"
                                                 objSetup.blnLogon.Checked = False
@@ -110,6 +114,28 @@ Public Class MainWindowTests
         Assert.Equal("Birch Homes", Scalar(strNew, "SELECT CompanyName FROM Company_Info"))
         Assert.Equal("@WorkTools [Birch Homes]", Startup.DefInst.Text)
         Assert.True(Startup.DefInst.Visible)
+        ' The new property's wizard started empty, not with the last property's values.
+        Assert.Equal("", strShown)
+
+        ' A Cancel in the file dialog copies nothing over the property just made.
+        Assert.Equal({"You have not selected a filename for the property."}, Answering(DialogResult.OK, Sub() ClickItem("mnuNew")))
+        Assert.Equal("Birch Homes", Scalar(strNew, "SELECT CompanyName FROM Company_Info"))
+    End Sub
+
+    <Fact>
+    Public Sub OpenSwitchesToTheChosenPropertyAndACancelKeepsIt()
+        Dim strFile As String = NewProperty()
+        OpenMainWindow()
+        Dim strOther As String = Path.Combine(Path.GetTempPath(), "wt-" & Guid.NewGuid().ToString("N") & ".mwt")
+        File.Copy(strFile, strOther)
+        Scalar(strOther, "UPDATE Company_Info SET CompanyName = 'Birch Homes'")
+
+        Answering(DialogResult.OK, Sub() ClickItem("mnuOpen"), strOther)
+        Assert.Equal("@WorkTools [Birch Homes]", Startup.DefInst.Text)
+        Assert.Equal(strOther, objConfig.GetAppSetting("DatabaseName", True))
+
+        Assert.Equal({"You have not selected a property to open."}, Answering(DialogResult.OK, Sub() ClickItem("mnuOpen")))
+        Assert.Equal(strOther, strDatabaseLocation)
     End Sub
 
     <Fact>
@@ -120,6 +146,10 @@ Public Class MainWindowTests
 
         Answering(DialogResult.OK, Sub() ClickItem("mnuBackup"), strBackup)
 
+        Assert.Equal(2L, Scalar(strBackup, "SELECT Count(*) FROM Units"))
+        ' A Cancel in the file dialog leaves that backup as it was.
+        Exec("INSERT INTO Units (Address, Unit) VALUES ('10 Elm St', '3')")
+        Assert.Equal({"You have not selected a location to save the backup."}, Answering(DialogResult.OK, Sub() ClickItem("mnuBackup")))
         Assert.Equal(2L, Scalar(strBackup, "SELECT Count(*) FROM Units"))
     End Sub
 

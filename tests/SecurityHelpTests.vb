@@ -35,6 +35,18 @@ Public Class SecurityHelpTests
     End Sub
 
     <Fact>
+    Public Sub AQuoteInTheUserNameNeitherBreaksNorWidensTheLookup()
+        SecuredProperty()
+        Exec("INSERT INTO Users ([User], [Password], UserType, Transactions) VALUES ('O''Brien', '" & CryptoClass.EncryptTripleDES("pw") & "', 'User', '" & CryptoClass.EncryptTripleDES("EditUnit|") & "')")
+        Dim colMessages As List(Of String) = OpenMainWindow(Sub(f)
+                                                                LogIn("x' OR [User] <> '", "secret")(f)
+                                                                LogIn("O'Brien", "pw")(f)
+                                                            End Sub)
+        Assert.Equal("Your user name or password is incorrect.  Please try again.", colMessages.Single())
+        Assert.Equal("EditUnit|", securityTransactions)
+    End Sub
+
+    <Fact>
     Public Sub AUserAddedInSecurityIsLimitedToTheTransactionsGranted()
         SecuredProperty()
         OpenMainWindow(LogIn("admin", "secret"))
@@ -46,16 +58,23 @@ Public Class SecurityHelpTests
         ClickPopup("userPopup", "userEdit")
         frmSecurity.userName.Text = "clerk"
         frmSecurity.password.Text = "pw"
-        frmSecurity.ListBox3.SelectedItem = "EditUnit"
-        Raise(frmSecurity.ListBox3, "DoubleClick")
+        For Each strGrant As String In {"EditUnit", "ApplyCharges", "LeaseExpires"}
+            frmSecurity.ListBox3.SelectedItem = strGrant
+            Raise(frmSecurity.ListBox3, "DoubleClick")
+        Next
         frmSecurity.Save_Button.PerformClick()
         frmSecurity.Close()
-        Assert.Equal("EditUnit|", CryptoClass.DecryptTripleDES(Scalar(strFile, "SELECT Transactions FROM Users WHERE [User] = 'clerk'")))
+        Assert.Equal("ApplyCharges|EditUnit|LeaseExpires|", CryptoClass.DecryptTripleDES(Scalar(strFile, "SELECT Transactions FROM Users WHERE [User] = 'clerk'")))
 
         OpenMainWindow(LogIn("clerk", "pw"))
         Assert.Equal({"You do not have permission to continue."}, Answering(DialogResult.OK, Sub() ClickItem("mnuAddTenant")))
         Assert.Empty(Answering(DialogResult.OK, Sub() ClickItem("mnuAddUnit")))
+        Assert.Empty(Answering(DialogResult.OK, Sub() ClickItem("mnuApplyPayment")))
+        Assert.Empty(Answering(DialogResult.OK, Sub() ClickItem("mnuRenewTenant")))
+        Assert.True(ApplyCharges.DefInstance.Visible AndAlso LeaseRenewal.DefInstance.Visible)
         Unit.DefInstance.Close()
+        ApplyCharges.DefInstance.Close()
+        LeaseRenewal.DefInstance.Close()
     End Sub
 
     <Fact>
@@ -135,6 +154,13 @@ Public Class SecurityHelpTests
         Assert.False(blnPopupHelp)
         ClickItem("mnuPopupHelp")
         Assert.True(blnPopupHelp)
+
+        ' Off, then File > Exit: the registry, as Mono keeps it on disk for the next start, has it.
+        ClickItem("mnuPopupHelp")
+        ClickItem("mnuExit")
+        Assert.Matches("name=""Popup""\s+type=""string"">False<", File.ReadAllText("/etc/mono/registry/LocalMachine/software/dordetia software/@worktools/settings/values.xml"))
+        OpenMainWindow()
+        Assert.False(blnPopupHelp)
     End Sub
 
     <Fact>

@@ -9,7 +9,7 @@ Public Class TenantTests
         strFile = NewProperty()
         Exec("INSERT INTO Units (Address, Unit, Rent, Deposit, Occupied) VALUES ('10 Elm St', '1', 1200, 500, 1)")
         Exec("INSERT INTO Units (Address, Unit, Rent, Deposit, Occupied) VALUES ('10 Elm St', '2', 900, 400, 0)")
-        Exec("INSERT INTO Units_Account (UnitId, Rent, LeaseBegins, LeaseExpiration, LeaseTerm) VALUES (1, 0, #01/01/2026#, #12/31/2026#, 12)")
+        Exec("INSERT INTO Units_Account (UnitId, Rent, LeaseBegins, LeaseExpiration, LeaseTerm, DepositDate) VALUES (1, 0, #01/01/2026#, #12/31/2026#, 12, #01/01/2026#)")
         Exec("INSERT INTO Units_Account (UnitId) VALUES (2)")
         Exec("INSERT INTO Tenant_Info (UnitId, FirstName, LastName, SSN, OccType) VALUES (1, 'Ann', 'Lee', '123-45-6789', 1)")
         Exec("INSERT INTO Tenant_UnitInfo (TenantId, UnitId) VALUES (1, 1)")
@@ -52,9 +52,59 @@ Public Class TenantTests
 
         Assert.Equal(2L, Scalar(strFile, "SELECT UnitId FROM Tenant_Info WHERE TenantId = 2"))
         Assert.Equal(900.0, Scalar(strFile, "SELECT Rent FROM Tenant_UnitInfo WHERE TenantId = 2"))
+        ' The vacant unit's account gets the lease, and rent is accrued from its first month.
+        Dim dtBegins As Date = DateAdd(DateInterval.Month, 1, DateSerial(Today.Year, Today.Month, 1))
+        Assert.Equal(dtBegins, Scalar(strFile, "SELECT RentForMonth FROM Units_Account WHERE UnitId = 2"))
+        Assert.Equal(DateAdd(DateInterval.Month, 12, dtBegins), Scalar(strFile, "SELECT LeaseExpiration FROM Units_Account WHERE UnitId = 2"))
+        Assert.Equal(900.0, Scalar(strFile, "SELECT Rent FROM Units_Account WHERE UnitId = 2"))
         OpenMainWindow()
         Assert.StartsWith("Bo Park (", Startup.DefInst.ListBox8.Items(0))
         frm.Close()
+    End Sub
+
+    ''' <summary>Picks the tenant and the transfer in the Transfer screen as the user does.</summary>
+    Private Function Transfer(ByVal strTenant As String, ByVal strType As String) As TransferTenant
+        ClickItem("mnuTransferTenant")
+        Dim frm As TransferTenant = TransferTenant.DefInstance
+        frm.ListBox1.SelectedIndex = frm.ListBox1.Items.IndexOf(strTenant)
+        frm.TransferType.SelectedIndex = frm.TransferType.Items.IndexOf(strType)
+        Return frm
+    End Function
+
+    <Fact>
+    Public Sub TransfersMoveTenantsBetweenUnitsAndOutVacatingAUnitOnlyWhenNoOneStays()
+        PropertyWithTenant()
+        Exec("INSERT INTO Tenant_Info (UnitId, FirstName, LastName, OccType) VALUES (1, 'Cy', 'Moss', 1)")
+        Exec("INSERT INTO Tenant_UnitInfo (TenantId, UnitId) VALUES (2, 1)")
+        Dim objMove As Action(Of String, Integer) = Sub(strTenant, intUnit)
+                                                        Dim frmMove As TransferTenant = Transfer(strTenant, "Move into another unit")
+                                                        frmMove.ListBox5.SelectedIndex = intUnit
+                                                        Raise(frmMove.ListBox5, "Click")
+                                                        frmMove.Save_Button.PerformClick()
+                                                        frmMove.Close()
+                                                    End Sub
+
+        ' Ann moves to unit 2; Cy stays in unit 1, which keeps its account.
+        objMove("Lee, Ann  [Current Tenant]", 1)
+        Assert.Equal(1L, Scalar(strFile, "SELECT Occupied FROM Units WHERE UnitId = 1"))
+        Assert.Equal(0L, Scalar(strFile, "SELECT Count(*) FROM Units_OldTenants"))
+        Assert.Equal(1L, Scalar(strFile, "SELECT Occupied FROM Units WHERE UnitId = 2"))
+        Assert.Equal(2L, Scalar(strFile, "SELECT UnitId FROM Tenant_Info WHERE TenantId = 1"))
+        Assert.Equal(1L, Scalar(strFile, "SELECT OccType FROM Tenant_Info WHERE TenantId = 1"))
+
+        ' Cy moves out: unit 1 is vacant and its account archived under his id.
+        Dim frm As TransferTenant = Transfer("Moss, Cy  [Current Tenant]", "Move out of unit")
+        frm.Save_Button.PerformClick()
+        frm.Close()
+        Assert.Equal(0L, Scalar(strFile, "SELECT Occupied FROM Units WHERE UnitId = 1"))
+        Assert.Equal("2|", Scalar(strFile, "SELECT TenantIds FROM Units_OldTenants WHERE UnitId = 1"))
+        Assert.Equal(2L, Scalar(strFile, "SELECT OccType FROM Tenant_Info WHERE TenantId = 2"))
+
+        ' Ann, alone in unit 2, moves back to unit 1: unit 2 is left vacant.
+        objMove("Lee, Ann  [Current Tenant]", 0)
+        Assert.Equal(0L, Scalar(strFile, "SELECT Occupied FROM Units WHERE UnitId = 2"))
+        Assert.Equal("1|", Scalar(strFile, "SELECT TenantIds FROM Units_OldTenants WHERE UnitId = 2"))
+        Assert.Equal(1L, Scalar(strFile, "SELECT Occupied FROM Units WHERE UnitId = 1"))
     End Sub
 
     <Fact>

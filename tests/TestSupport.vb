@@ -1,4 +1,5 @@
 Imports System.Reflection
+Imports System.Runtime.InteropServices
 Imports Mono.Data.Sqlite
 
 ''' <summary>
@@ -155,6 +156,79 @@ Module TestSupport
                       f.Close()
                   End Sub)
         Return strText
+    End Function
+
+    <StructLayout(LayoutKind.Sequential, Size:=192)>
+    Private Structure XClientMessageEvent
+        Public Type As Integer
+        Public Serial As IntPtr
+        Public SendEvent As Integer
+        Public Display As IntPtr
+        Public Window As IntPtr
+        Public MessageType As IntPtr
+        Public Format As Integer
+        Public Data0, Data1, Data2, Data3, Data4 As IntPtr
+    End Structure
+
+    Private Declare Function XOpenDisplay Lib "libX11.so.6" (ByVal strName As IntPtr) As IntPtr
+    Private Declare Function XCloseDisplay Lib "libX11.so.6" (ByVal objDisplay As IntPtr) As Integer
+    Private Declare Function XDefaultRootWindow Lib "libX11.so.6" (ByVal objDisplay As IntPtr) As IntPtr
+    Private Declare Function XQueryTree Lib "libX11.so.6" (ByVal objDisplay As IntPtr, ByVal objWindow As IntPtr, ByRef objRoot As IntPtr, ByRef objParent As IntPtr, ByRef ptrChildren As IntPtr, ByRef intCount As Integer) As Integer
+    Private Declare Function XFetchName Lib "libX11.so.6" (ByVal objDisplay As IntPtr, ByVal objWindow As IntPtr, ByRef ptrName As IntPtr) As Integer
+    Private Declare Function XFree Lib "libX11.so.6" (ByVal ptrData As IntPtr) As Integer
+    Private Declare Ansi Function XInternAtom Lib "libX11.so.6" (ByVal objDisplay As IntPtr, ByVal strName As String, ByVal blnOnlyIfExists As Boolean) As IntPtr
+    Private Declare Function XSendEvent Lib "libX11.so.6" (ByVal objDisplay As IntPtr, ByVal objWindow As IntPtr, ByVal blnPropagate As Boolean, ByVal lngMask As IntPtr, ByRef objEvent As XClientMessageEvent) As Integer
+    Private Declare Function XFlush Lib "libX11.so.6" (ByVal objDisplay As IntPtr) As Integer
+    Private Declare Function XGetWindowAttributes Lib "libX11.so.6" (ByVal objDisplay As IntPtr, ByVal objWindow As IntPtr, ByVal ptrAttributes As IntPtr) As Integer
+
+    ''' <summary>The shown window under objWindow with the title, or IntPtr.Zero.</summary>
+    Private Function FindWindow(ByVal objDisplay As IntPtr, ByVal objWindow As IntPtr, ByVal strTitle As String) As IntPtr
+        Dim ptrName As IntPtr
+        If XFetchName(objDisplay, objWindow, ptrName) <> 0 Then
+            Dim strName As String = Marshal.PtrToStringAnsi(ptrName)
+            XFree(ptrName)
+            ' map_state of XWindowAttributes (at byte 92): 2 is shown. This process's own hidden dialogs are not.
+            Dim ptrAttributes As IntPtr = Marshal.AllocHGlobal(256)
+            Dim intMapState As Integer = If(XGetWindowAttributes(objDisplay, objWindow, ptrAttributes) <> 0, Marshal.ReadInt32(ptrAttributes, 92), 0)
+            Marshal.FreeHGlobal(ptrAttributes)
+            If strName = strTitle AndAlso intMapState = 2 Then Return objWindow
+        End If
+        Dim objRoot, objParent, ptrChildren As IntPtr
+        Dim intCount As Integer
+        If XQueryTree(objDisplay, objWindow, objRoot, objParent, ptrChildren, intCount) = 0 Then Return IntPtr.Zero
+        Try
+            For i As Integer = 0 To intCount - 1
+                Dim objFound As IntPtr = FindWindow(objDisplay, Marshal.ReadIntPtr(ptrChildren, i * IntPtr.Size), strTitle)
+                If objFound <> IntPtr.Zero Then Return objFound
+            Next
+        Finally
+            If ptrChildren <> IntPtr.Zero Then XFree(ptrChildren)
+        End Try
+        Return IntPtr.Zero
+    End Function
+
+    ''' <summary>
+    ''' Asks another program's window to close as a window manager does (WM_DELETE_WINDOW, what
+    ''' the title bar's close box and Alt+F4 send), once it shows within intSeconds.
+    ''' </summary>
+    Public Function CloseWindow(ByVal strTitle As String, ByVal intSeconds As Integer) As Boolean
+        Dim objDisplay As IntPtr = XOpenDisplay(IntPtr.Zero)
+        Try
+            For i As Integer = 1 To intSeconds * 10
+                Dim objWindow As IntPtr = FindWindow(objDisplay, XDefaultRootWindow(objDisplay), strTitle)
+                If objWindow <> IntPtr.Zero Then
+                    Dim objEvent As New XClientMessageEvent With {.Type = 33, .Window = objWindow, .Format = 32,
+                        .MessageType = XInternAtom(objDisplay, "WM_PROTOCOLS", False), .Data0 = XInternAtom(objDisplay, "WM_DELETE_WINDOW", False)}
+                    XSendEvent(objDisplay, objWindow, False, IntPtr.Zero, objEvent)
+                    XFlush(objDisplay)
+                    Return True
+                End If
+                Threading.Thread.Sleep(100)
+            Next
+            Return False
+        Finally
+            XCloseDisplay(objDisplay)
+        End Try
     End Function
 
     ''' <summary>The first column of the first row of a query on a property file, read apart from the program.</summary>

@@ -49,10 +49,13 @@ Public Class UnitPaymentTests
         OpenMainWindow()
         ClickItem("mnuAddUnit")
         Dim frm As Unit = Unit.DefInstance
+        ' A click in the empty list opens the popup that adds the first unit.
+        Raise(frm.ListView1, "MouseUp")
+        Assert.True(Startup.DefInst.DotNetBarManager1.ContextMenus("unitPopup").Menu.Visible)
         ClickPopup("unitPopup", "popAddUnit")
         ClickPopup("unitPopup", "popAddUnit")
 
-        SelectRow(frm.ListView1, 0, "Click")
+        SelectRow(frm.ListView1, 0, "MouseUp")
         ClickPopup("unitPopup", "popEditUnit")
         frm.Address.Text = "10 Elm St"
         frm.Floorplan.SelectedIndex = 0
@@ -65,7 +68,7 @@ Public Class UnitPaymentTests
                       CType(f, IncludeInfo).Save_Button.PerformClick()
                   End Sub)
         frm.Save_Button.PerformClick()
-        SelectRow(frm.ListView1, 1, "Click")
+        SelectRow(frm.ListView1, 1, "MouseUp")
         Answering(DialogResult.Yes, Sub() ClickPopup("unitPopup", "popDelUnit"))
 
         Assert.Equal(1L, Scalar(strFile, "SELECT Count(*) FROM Units"))
@@ -79,7 +82,7 @@ Public Class UnitPaymentTests
         PropertyWithTenant()
         ClickItem("mnuAddUnit")
         Dim frm As Unit = Unit.DefInstance
-        SelectRow(frm.ListView1, 0, "Click")
+        SelectRow(frm.ListView1, 0, "MouseUp")
         ClickPopup("unitPopup", "popEditUnit")
         frm.Address.Text = ""
         frm.Rent.Text = "5.00"

@@ -234,7 +234,7 @@ Friend Class AddOccup
                     DataAccess.updateDataSet(strSQL) 'Clean things up if we get an error
                 End If
                 ' The tenant's unit and lease row, which Transfer tenant fills in.
-                DataAccess.updateDataSet("Insert into Tenant_UnitInfo (TenantId) Values (" & lngTenantID & ")")
+                DataAccess.updateDataSet("Insert into Tenant_UnitInfo (TenantId) Values (?)", lngTenantID)
                 Return True
             End If
         Catch ex As Exception

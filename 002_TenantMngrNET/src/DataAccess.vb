@@ -40,7 +40,7 @@ Module DataAccess
         End Try
     End Sub
 
-    Public Function retrieveDataSet(ByVal strSQL As String) As Boolean
+    Public Function retrieveDataSet(ByVal strSQL As String, ByVal ParamArray arrValues() As Object) As Boolean
 
         Dim cmdCommand As OleDb.OleDbCommand
 
@@ -51,6 +51,9 @@ Module DataAccess
             End If
 
             cmdCommand = New OleDb.OleDbCommand(strSQL, objOleDB)
+            For Each objValue As Object In arrValues
+                cmdCommand.Parameters.AddWithValue("?", objValue)
+            Next
 
             If Not IsNothing(objRows) Then
                 If objRows.IsClosed = False Then
@@ -149,7 +152,7 @@ Module DataAccess
 
     End Function
 
-    Public Function updateDataSet(ByVal strSQL As String) As Integer
+    Public Function updateDataSet(ByVal strSQL As String, ByVal ParamArray arrValues() As Object) As Integer
 
         Try
 
@@ -161,6 +164,9 @@ Module DataAccess
             End If
 
             objCommand = New OleDb.OleDbCommand(strSQL, objOleDB)
+            For Each objValue As Object In arrValues
+                objCommand.Parameters.AddWithValue("?", objValue)
+            Next
 
             intRes = objCommand.ExecuteNonQuery()
 
@@ -239,6 +245,7 @@ Module DataAccess
 
             RegKey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey(strLocation, True)
             RegKey.SetValue(strName, strValue)
+            RegKey.Close()
 
         Catch ex As Exception
             handleError(ex, False)

@@ -32,7 +32,7 @@ Public Class Login
 
     Private Sub Login_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Login_Button.Click
         Try
-            retrieveDataSet("Select * From Users Where [User] = '" & userName.Text.Replace("'", "''") & "'")
+            retrieveDataSet("Select * From Users Where [User] = ?", userName.Text)
             If Not objRows.IsClosed Then
                 While objRows.Read()
                     If CryptoClass.DecryptTripleDES(objRows("Password")) = password.Text Then

@@ -61,7 +61,7 @@ Public Class RentChange
     Private Sub UnitNumber_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles UnitNumber.SelectedIndexChanged
         Try
             If UnitNumber.SelectedIndex < 0 Then Exit Sub
-            retrieveDataSet("Select Rent From Units Where UnitId = " & combobox1.Items(UnitNumber.SelectedIndex))
+            retrieveDataSet("Select Rent From Units Where UnitId = ?", combobox1.Items(UnitNumber.SelectedIndex))
             If Not objRows.IsClosed Then
                 Do While objRows.Read
                     oldRent.setText(objRows("Rent"))
@@ -79,7 +79,7 @@ Public Class RentChange
                 MsgBox("Please select a unit and enter in its new rent.")
                 Exit Sub
             End If
-            If updateDataSet("Update Units Set Rent = " & Format(CDbl(newRent.Text), "#########0.00") & " Where UnitId = " & combobox1.Items(UnitNumber.SelectedIndex)) = -1 Then
+            If updateDataSet("Update Units Set Rent = ? Where UnitId = ?", CDbl(newRent.Text), combobox1.Items(UnitNumber.SelectedIndex)) = -1 Then
                 Exit Sub
             End If
             MsgBox("The rent has been changed.")

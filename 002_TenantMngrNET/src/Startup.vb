@@ -110,7 +110,7 @@ Public Class Startup
                     If Not checkPermissions("TransferTenant") Then Exit Sub
                     TransferTenant.DefInstance.Show()
                 Case "mnuRenewTenant"
-                    If Not checkPermissions("LeaseRenewal") Then Exit Sub
+                    If Not checkPermissions("LeaseExpires") Then Exit Sub
                     LeaseRenewal.DefInstance.Show()
                 Case "mnuRentTenant"
                     If Not checkPermissions("RentChange") Then Exit Sub
@@ -122,7 +122,7 @@ Public Class Startup
                     If Not checkPermissions("EnterPayment") Then Exit Sub
                     EnterPayment.DefInstance.Show()
                 Case "mnuApplyPayment"
-                    If Not checkPermissions("ApplyPayment") Then Exit Sub
+                    If Not checkPermissions("ApplyCharges") Then Exit Sub
                     ApplyCharges.DefInstance.Show()
                 Case "mnuCredits"
                     If Not checkPermissions("MonthlyCredit") Then Exit Sub
@@ -231,6 +231,8 @@ Public Class Startup
             Select Case intSerial
                 Case 1
                     'No valid key has been entered
+                    ' A close other than Try or a valid activation ends the program, as Close does.
+                    intProductTry = 2
                     ActivateProduct.DefInst.ShowDialog()
                     ' intProductTry is read after the activation dialog closes. 2 ends the program
                     ' and 1 continues without a message.
@@ -359,6 +361,7 @@ Public Class Startup
                 'Open an existing database
                 OpenDialog.Filter = "@WorkTools Files|*.mwt|All Files|*.*"
                 OpenDialog.InitialDirectory = Application.StartupPath & "\Databases\"
+                OpenDialog.FileName = ""
                 OpenDialog.ShowDialog()
                 If OpenDialog.FileName = "" Then
                     openAccessProperty = "You have not selected a property to open."
@@ -372,10 +375,11 @@ Public Class Startup
 
             ElseIf blnNew = True Then
                 ' SaveDialog is shared with backupFile, which sets Title and OverwritePrompt.
-                ' Filter, InitialDirectory and DefaultExt are reset here; the Title is not.
+                ' Filter, InitialDirectory, DefaultExt and FileName are reset here; the Title is not.
                 SaveDialog.Filter = "@WorkTools Files|*.mwt"
                 SaveDialog.InitialDirectory = Application.StartupPath & "\Databases\"
                 SaveDialog.DefaultExt = "mwt"
+                SaveDialog.FileName = ""
                 SaveDialog.ShowDialog()
 
                 If SaveDialog.FileName = "" Then
@@ -480,6 +484,8 @@ Public Class Startup
             If blnSetup Then
                 'Display the setup for initialization
                 Splash.DefInst.Close()
+                ' A fresh wizard: the one shown before keeps the last property's values.
+                Setup_Wizard.DefInst.Dispose()
                 Setup_Wizard.DefInst.ShowDialog()
                 ' After the wizard only CompanyName and UseSecurity are read again. The rent roll,
                 ' late fee and company id globals keep their earlier values.
@@ -537,6 +543,7 @@ Public Class Startup
             Dim strPath As String = objConfig.GetAppSetting("BackupName", True)
             If strPath = "" Then strPath = Application.StartupPath & "\Databases\Backups\"
             SaveDialog.InitialDirectory = strPath
+            SaveDialog.FileName = ""
             SaveDialog.ShowDialog()
 
             If SaveDialog.FileName = "" Then

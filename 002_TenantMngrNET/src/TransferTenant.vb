@@ -359,7 +359,7 @@ Public Class TransferTenant
                     Call moveOutTenant()
                     Call saveMoveTenantIn()
                 Case "Move out of unit"
-                    Call moveOutUnit()
+                    Call moveOutUnit(ListBox3.Items(ListBox1.SelectedIndex))
             End Select
 
         Catch ex As Exception
@@ -399,8 +399,10 @@ Public Class TransferTenant
                 ' out of the unit and rewrites its account with the new lease, 1 only updates the
                 ' lease and amounts on the existing account, and 2 leaves the account as is. If
                 ' the dialog leaves it untouched, 0 applies. Every case, including 2, goes on to
-                ' the unit and tenant updates below.
+                ' the unit and tenant updates below. A vacant unit's account gets the new lease
+                ' as in 0, with no one to move out.
                 Call TenantFound.DefInstance.ShowDialog()
+            End If
                 Select Case intStep
                     Case 2
 
@@ -409,7 +411,7 @@ Public Class TransferTenant
                     Case 0
                         'If the feedback variable is 0, then...
                         'The user wants to move out the current tenant.
-                        Call moveOutUnit()
+                        If foundTenant Then Call moveOutUnit(ListBox6.Items(ListBox5.SelectedIndex))
 
                         'Collect info about the new tenant that is being moved in.
                         mySQL = "Update Units_Account Set "
@@ -489,8 +491,6 @@ Public Class TransferTenant
 
                 End Select
 
-            End If
-
             ' Unchecked, the unit's Occupied flag and the tenant's OccType stay as they were, but
             ' Tenant_UnitInfo below still gets the new unit and lease.
             If MoveInImmed.Checked = True Then
@@ -553,7 +553,7 @@ Public Class TransferTenant
             If updateDataSet(mySQL) = -1 Then
                 Exit Sub
             End If
-            If updateDataSet("Update Tenant_Info Set UnitId = " & ListBox6.Items(ListBox5.SelectedIndex) & " Where TenantId = " & ListBox2.Items(ListBox1.SelectedIndex)) = -1 Then
+            If updateDataSet("Update Tenant_Info Set UnitId = ? Where TenantId = ?", ListBox6.Items(ListBox5.SelectedIndex), ListBox2.Items(ListBox1.SelectedIndex)) = -1 Then
                 Exit Sub
             End If
 
@@ -593,7 +593,7 @@ Public Class TransferTenant
 
             retrieveDataSet("SELECT Tenant_Info.OccType, Tenant_Info.UnitId, Tenant_Info.TenantId FROM Tenant_UnitInfo " & _
                         "INNER JOIN Tenant_Info ON Tenant_UnitInfo.TenantId = Tenant_Info.TenantId " & _
-                        "WHERE(Tenant_Info.OccType = 1 And UnitId = " & ListBox6.Items(ListBox5.SelectedIndex) & ")")
+                        "WHERE(Tenant_Info.OccType = 1 And Tenant_Info.UnitId = " & ListBox3.Items(ListBox1.SelectedIndex) & ")")
 
             If Not objRows.IsClosed Then
 
@@ -614,7 +614,7 @@ Public Class TransferTenant
                 unitString = ListBox2.Items(ListBox1.SelectedIndex) & "|"
 
                 'Retrieve all info from units_account
-                retrieveDataSet("SELECT * FROM Units_Account Where UnitId = " & ListBox6.Items(ListBox5.SelectedIndex))
+                retrieveDataSet("SELECT * FROM Units_Account Where UnitId = " & ListBox3.Items(ListBox1.SelectedIndex))
                 If Not objRows.IsClosed Then
 
                     While objRows.Read()
@@ -622,7 +622,7 @@ Public Class TransferTenant
                         mySQL = "INSERT INTO Units_OldTenants " & _
                 "(UnitId, deposit, petdeposit, rent, LateFees, Other, leasebegins, leaseterm, LeaseExpiration, DepositDate, WriteOff, Forfiet, Refund, TenantIds)"
                         mySQL = mySQL & "VALUES " & _
-                "(" & ListBox6.Items(ListBox5.SelectedIndex) & _
+                "(" & ListBox3.Items(ListBox1.SelectedIndex) & _
                 ", " & objRows.Item("Deposit") & _
                 ", " & objRows.Item("PetDeposit") & _
                 ", " & objRows.Item("Rent") & _
@@ -647,7 +647,7 @@ Public Class TransferTenant
 
                 'If a unit is deemed unoccupied, no other current tenants, then wipe out Units_Account table...
                 mySQL = "Update Units Set Occupied = 0"
-                mySQL = mySQL & " Where UnitId = " & ListBox6.Items(ListBox5.SelectedIndex)
+                mySQL = mySQL & " Where UnitId = " & ListBox3.Items(ListBox1.SelectedIndex)
 
                 If updateDataSet(mySQL) = -1 Then
                     Exit Sub
@@ -680,7 +680,7 @@ Public Class TransferTenant
                 mySQL = mySQL & ", Forfeit =  0.00 "
                 mySQL = mySQL & ", Refund =  0.00 "
 
-                mySQL = mySQL & " Where UnitId = " & ListBox6.Items(ListBox5.SelectedIndex)
+                mySQL = mySQL & " Where UnitId = " & ListBox3.Items(ListBox1.SelectedIndex)
 
                 If updateDataSet(mySQL) = -1 Then
                     Exit Sub
@@ -694,7 +694,7 @@ Public Class TransferTenant
 
     End Sub
 
-    Private Sub moveOutUnit()
+    Private Sub moveOutUnit(ByVal unitId As Object)
         Try
             Dim mySQL, unitString As String
             mySQL = ""
@@ -703,7 +703,7 @@ Public Class TransferTenant
             'Find the tenant(s) multiple people, move them out
             retrieveDataSet("SELECT Tenant_Info.OccType, Tenant_Info.UnitId, Tenant_Info.TenantId FROM Tenant_UnitInfo " & _
                             "INNER JOIN Tenant_Info ON Tenant_UnitInfo.TenantId = Tenant_Info.TenantId " & _
-                            "WHERE(Tenant_Info.OccType = 1 And UnitId = " & ListBox6.Items(ListBox5.SelectedIndex) & ")")
+                            "WHERE(Tenant_Info.OccType = 1 And Tenant_Info.UnitId = " & unitId & ")")
 
             ' The occupant list must be read before OccType is set to 2 below, because the join
             ' only matches OccType = 1 and afterwards would find no one. With tenants 12 and 15,
@@ -717,14 +717,14 @@ Public Class TransferTenant
             End If
 
             'Retrieve all info from units_account
-            retrieveDataSet("SELECT * FROM Units_Account Where UnitId = " & ListBox6.Items(ListBox5.SelectedIndex))
+            retrieveDataSet("SELECT * FROM Units_Account Where UnitId = " & unitId)
             If Not objRows.IsClosed Then
                 While objRows.Read()
                     'Save all data into Units_OldTenants
                     mySQL = "INSERT INTO Units_OldTenants " & _
             "(UnitId, deposit, petdeposit, rent, LateFees, Other, leasebegins, leaseterm, LeaseExpiration, DepositDate, WriteOff, Forfiet, Refund, TenantIds)"
                     mySQL = mySQL & "VALUES " & _
-            "(" & ListBox6.Items(ListBox5.SelectedIndex) & _
+            "(" & unitId & _
             ", " & objRows.Item("Deposit") & _
             ", " & objRows.Item("PetDeposit") & _
             ", " & objRows.Item("Rent") & _
@@ -749,7 +749,7 @@ Public Class TransferTenant
 
             'Move tenant_info out of this unit...
             mySQL = "Update Tenant_Info Set OccType = 2"
-            mySQL = mySQL & " Where UnitId = " & ListBox6.Items(ListBox5.SelectedIndex)
+            mySQL = mySQL & " Where UnitId = " & unitId
 
             If updateDataSet(mySQL) = -1 Then
                 Exit Sub
@@ -757,7 +757,7 @@ Public Class TransferTenant
 
             'Update Unit_Status to now need new tenants
             mySQL = "Update Units Set Occupied = 0"
-            mySQL = mySQL & " Where UnitId = " & ListBox6.Items(ListBox5.SelectedIndex)
+            mySQL = mySQL & " Where UnitId = " & unitId
 
             If updateDataSet(mySQL) = -1 Then
                 Exit Sub
@@ -791,7 +791,7 @@ Public Class TransferTenant
             mySQL = mySQL & ", Forfeit =  0.00 "
             mySQL = mySQL & ", Refund =  0.00 "
 
-            mySQL = mySQL & " Where UnitId = " & ListBox6.Items(ListBox5.SelectedIndex)
+            mySQL = mySQL & " Where UnitId = " & unitId
 
             If updateDataSet(mySQL) = -1 Then
                 Exit Sub

@@ -86,7 +86,7 @@ Public Class Unit
         End Try
     End Sub
 
-    Private Sub ListView1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListView1.Click
+    Private Sub ListView1_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ListView1.MouseUp
         Dim lngRow As Integer
 
         Try
