@@ -160,14 +160,14 @@ Namespace DataDynamics.ActiveReports
                 Dim arrLines As String() = {If(objControl.Text, "")}
                 If TypeOf objControl Is Line Then
                     arrLines = {New String("-"c, objControl.Width)}
-                ElseIf TypeOf objControl Is RichTextBox Then
+                ElseIf TypeOf objControl Is RichTextBox OrElse TypeOf objControl Is TextBox Then
                     arrLines = Wrap(arrLines(0).Replace(vbCr, ""), objControl.Width)
                 End If
                 For i As Integer = 0 To arrLines.Length - 1
                     If Not colRows.ContainsKey(objControl.Top + i) Then colRows(objControl.Top + i) = New System.Text.StringBuilder
                     Dim sb As System.Text.StringBuilder = colRows(objControl.Top + i)
                     Dim strText As String = arrLines(i).Replace(vbLf, " ")
-                    If Not TypeOf objControl Is RichTextBox AndAlso strText.Length > objControl.Width Then strText = strText.Substring(0, objControl.Width)
+                    If strText.Length > objControl.Width Then strText = strText.Substring(0, objControl.Width)
                     If sb.Length < objControl.Left Then sb.Append(" "c, objControl.Left - sb.Length)
                     sb.Remove(objControl.Left, Math.Min(strText.Length, sb.Length - objControl.Left))
                     sb.Insert(objControl.Left, strText)
@@ -176,7 +176,7 @@ Namespace DataDynamics.ActiveReports
             Return colRows.Values.Select(Function(sb) sb.ToString().TrimEnd()).ToList()
         End Function
 
-        ''' <summary>Rich text's paragraphs broken at spaces into lines of at most intWidth characters.</summary>
+        ''' <summary>A text or rich text box's paragraphs broken at spaces into lines of at most intWidth characters (text boxes grow).</summary>
         Private Shared Function Wrap(ByVal strText As String, ByVal intWidth As Integer) As String()
             Dim colLines As New List(Of String)
             For Each strLine As String In strText.Split(ChrW(10))

@@ -35,17 +35,20 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
-    Public Sub AccrueRentChargesEachOccupiedUnitLessItsCurrentCreditAndMovesTheRollOn()
+    Public Sub AccrueRentChargesEachOccupiedUnitLessItsCurrentCreditsAndMovesTheRollOn()
         Dim strFile As String = PropertyWithUnits()
         Exec("INSERT INTO Units_Credit (UnitId, CreditName, Credit, StartDate, EndDate) VALUES (1, 'Employee', 50, #01/01/2000#, #12/31/2099#)")
+        Exec("INSERT INTO Units_Credit (UnitId, CreditName, Credit, StartDate, EndDate) VALUES (1, 'Parking', 25, #01/01/2000#, #12/31/2099#)")
         OpenMainWindow()
+        ' Unit 2 is vacated after the property was opened.
+        Exec("UPDATE Units SET Occupied = 0 WHERE UnitId = 2")
         Dim dtRoll As Date = dtRentRoll
 
         Dim colMessages As List(Of String) = ClickTask(Startup.DefInst.XpTaskBox1, Startup.DefInst.MyXPButton1)
 
         Assert.StartsWith("Are you sure you want to apply rent to each active unit for the month of ", colMessages.Single())
-        Assert.Equal(700.0, Scalar(strFile, "SELECT Rent FROM Units_Account WHERE UnitId = 1"))
-        Assert.Equal(900.0, Scalar(strFile, "SELECT Rent FROM Units_Account WHERE UnitId = 2"))
+        Assert.Equal(675.0, Scalar(strFile, "SELECT Rent FROM Units_Account WHERE UnitId = 1"))
+        Assert.Equal(0.0, Scalar(strFile, "SELECT Rent FROM Units_Account WHERE UnitId = 2"))
         Assert.Equal(DateAdd(DateInterval.Month, 1, dtRoll), dtRentRoll)
         Assert.Equal(dtRentRoll, Scalar(strFile, "SELECT LastRentRoll FROM Company_Info"))
     End Sub
@@ -85,11 +88,16 @@ Public Class MainWindowTests
         Exec("INSERT INTO Units (Address, Unit, Occupied) VALUES ('10 Elm St', '1', 1)")
         Exec("INSERT INTO Tenant_Info (UnitId, FirstName, LastName, OccType) VALUES (1, 'Ann', 'Lee', 1)")
         Exec("INSERT INTO Tenant_UnitInfo (TenantId, UnitId, MoveOut) VALUES (1, 1, #" & strToday & "#)")
+        Exec("INSERT INTO Tenant_Info (UnitId, FirstName, LastName, OccType) VALUES (1, 'Cy', 'Moss', 1)")
+        Exec("INSERT INTO Tenant_UnitInfo (TenantId, UnitId) VALUES (2, 1)")
         OpenMainWindow()
+        Assert.Equal({"10 Elm St, 1 (Ann Lee)"}, Startup.DefInst.ListBox3.Items.Cast(Of String)())
 
         ClickTask(Startup.DefInst.moveOutTask, Startup.DefInst.MoveOutButton)
 
         Assert.Equal(2L, Scalar(strFile, "SELECT OccType FROM Tenant_Info WHERE TenantId = 1"))
+        ' Her roommate stays.
+        Assert.Equal(1L, Scalar(strFile, "SELECT OccType FROM Tenant_Info WHERE TenantId = 2"))
     End Sub
 
     <Fact>
@@ -112,6 +120,8 @@ Public Class MainWindowTests
         Assert.Equal(strNew, strDatabaseLocation)
         Assert.Equal(strNew, objConfig.GetAppSetting("DatabaseName", True))
         Assert.Equal("Birch Homes", Scalar(strNew, "SELECT CompanyName FROM Company_Info"))
+        ' Its rent roll starts at the first of this month, not at the last property's.
+        Assert.Equal(DateSerial(Today.Year, Today.Month, 1), Scalar(strNew, "SELECT LastRentRoll FROM Company_Info"))
         Assert.Equal("@WorkTools [Birch Homes]", Startup.DefInst.Text)
         Assert.True(Startup.DefInst.Visible)
         ' The new property's wizard started empty, not with the last property's values.
@@ -125,14 +135,24 @@ Public Class MainWindowTests
     <Fact>
     Public Sub OpenSwitchesToTheChosenPropertyAndACancelKeepsIt()
         Dim strFile As String = NewProperty()
-        OpenMainWindow()
         Dim strOther As String = Path.Combine(Path.GetTempPath(), "wt-" & Guid.NewGuid().ToString("N") & ".mwt")
         File.Copy(strFile, strOther)
         Scalar(strOther, "UPDATE Company_Info SET CompanyName = 'Birch Homes'")
+        Exec("INSERT INTO Users ([User], [Password], UserType) VALUES ('boss', '" & CryptoClass.EncryptTripleDES("secret") & "', 'Admin')")
+        OpenMainWindow()
+        Answering(DialogResult.OK, Sub() ClickItem("mnuProperties"), Nothing, Sub(f) CType(f, Setup_Wizard).Close_Button.PerformClick())
 
         Answering(DialogResult.OK, Sub() ClickItem("mnuOpen"), strOther)
         Assert.Equal("@WorkTools [Birch Homes]", Startup.DefInst.Text)
         Assert.Equal(strOther, objConfig.GetAppSetting("DatabaseName", True))
+        ' Its Properties show no administrator: it has none, whatever the first property has.
+        Dim strAdmin As String = Nothing
+        Answering(DialogResult.OK, Sub() ClickItem("mnuProperties"), Nothing,
+                  Sub(f)
+                      strAdmin = CType(f, Setup_Wizard).UserName.Text & CType(f, Setup_Wizard).Password.Text
+                      CType(f, Setup_Wizard).Close_Button.PerformClick()
+                  End Sub)
+        Assert.Equal("", strAdmin)
 
         Assert.Equal({"You have not selected a property to open."}, Answering(DialogResult.OK, Sub() ClickItem("mnuOpen")))
         Assert.Equal(strOther, strDatabaseLocation)
@@ -154,17 +174,30 @@ Public Class MainWindowTests
     End Sub
 
     <Fact>
-    Public Sub TheLateFeesLinkOpensApplyCharges()
-        NewProperty()
+    Public Sub TheLateFeesLinkOpensApplyChargesWhichChargesEachUnitOnceAndEndsTheReminder()
+        Dim strFile As String = PropertyWithUnits()
         Exec("UPDATE Company_Info SET LateChargeDay = 0, LastLateFees = #01/01/2000#")
+        Exec("UPDATE Units_Account SET Rent = 750 WHERE UnitId = 1")
+        Exec("INSERT INTO Tenant_Info (UnitId, FirstName, LastName, OccType) VALUES (1, 'Ann', 'Lee', 1)")
+        Exec("INSERT INTO Tenant_Info (UnitId, FirstName, LastName, OccType) VALUES (1, 'Cy', 'Moss', 1)")
         OpenMainWindow()
         Dim objLink As LinkLabel = If(CStr(Startup.DefInst.DateLink1.Tag) = "LateFees", Startup.DefInst.DateLink1, Startup.DefInst.DateLink2)
         Assert.Equal("It is time to assess late fees.", objLink.Text)
 
         GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(objLink, {New LinkLabelLinkClickedEventArgs(objLink.Links(0))})
 
-        Assert.True(ApplyCharges.DefInstance.Visible)
-        ApplyCharges.DefInstance.Close()
+        Dim frm As ApplyCharges = ApplyCharges.DefInstance
+        Assert.True(frm.Visible)
+        ' Unit 1, with two tenants, is listed and charged once.
+        Assert.Equal(1, frm.ListView1.Items.Count)
+        frm.MyXPButton2.PerformClick()
+        frm.SaveChanges.PerformClick()
+        Assert.Equal(25.0, Scalar(strFile, "SELECT LateFees FROM Units_Account WHERE UnitId = 1"))
+        Assert.False(Startup.DefInst.DateLink1.Visible AndAlso CStr(Startup.DefInst.DateLink1.Tag) = "LateFees")
+        Assert.False(Startup.DefInst.DateLink2.Visible AndAlso CStr(Startup.DefInst.DateLink2.Tag) = "LateFees")
+        ' A later Properties save keeps the date just stamped.
+        Answering(DialogResult.OK, Sub() ClickItem("mnuProperties"), Nothing, Sub(f) CType(f, Setup_Wizard).NextButton.PerformClick())
+        Assert.Equal(Today, CDate(Scalar(strFile, "SELECT LastLateFees FROM Company_Info")).Date)
     End Sub
 
 End Class

@@ -93,6 +93,19 @@ Public Class SecurityHelpTests
                       dlg.ExportButton.PerformClick()
                   End Sub)
         Assert.Equal({"!Type:Bank", "D11/5'2026", "T-1,200.00", "N101", "PRent", "L", "^"}, File.ReadAllLines(strQif))
+
+        ' A path typed into Save to is where the next export goes; the first file stays as it was.
+        Dim strTyped As String = Path.Combine(Path.GetTempPath(), "wt-" & Guid.NewGuid().ToString("N") & ".qif")
+        Answering(DialogResult.OK, Sub() ClickItem("mnuExport"), Nothing,
+                  Sub(f)
+                      Dim dlg As ExportItems = f
+                      dlg.StartingDate.Value = #10/1/2026#
+                      dlg.EndingDate.Value = #10/31/2026#
+                      dlg.FileLocation.Text = strTyped
+                      dlg.ExportButton.PerformClick()
+                  End Sub)
+        Assert.Contains("POld", File.ReadAllLines(strTyped))
+        Assert.Contains("PRent", File.ReadAllLines(strQif))
     End Sub
 
     <Fact>
@@ -104,6 +117,8 @@ Public Class SecurityHelpTests
         Call New SQLAdmin().createDatabase(strName, "(local)", True)
         Assert.Contains("(local)", SqlLocator.GetServers())
 
+        ' As at a fresh start, no rent roll has been read yet.
+        dtRentRoll = Nothing
         Answering(DialogResult.OK, Sub() ClickItem("mnuDBAdmin"), Nothing,
                   Sub(f)
                       Dim dlg As SelectDatabase = f
@@ -116,8 +131,9 @@ Public Class SecurityHelpTests
 
         Assert.Contains("Database=" & strName & ";server=(local);", objConfig.GetAppSetting("DatabaseName", True))
         Assert.Equal("MngrTools", Startup.DefInst.Text)
-        ' As at a fresh start, the new database has no last rent roll: the wizard saves it as a time alone.
-        dtRentRoll = Nothing
+        ' The new database has no Company_Info row: its rent roll starts at the first of this month.
+        Dim dtFirst As Date = DateSerial(Today.Year, Today.Month, 1)
+        Assert.Equal(dtFirst, dtRentRoll)
         Answering(DialogResult.OK, Sub() ClickItem("mnuProperties"), Nothing,
                   Sub(f)
                       Dim objSetup As Setup_Wizard = f
@@ -127,7 +143,7 @@ Public Class SecurityHelpTests
                       objSetup.NextButton.PerformClick()
                   End Sub)
         Assert.Equal("@WorkTools [Birch Homes]", Startup.DefInst.Text)
-        Assert.Equal(Today, dtRentRoll)
+        Assert.Equal(dtFirst, dtRentRoll)
     End Sub
 
     <Fact>

@@ -24,6 +24,7 @@ Public Class TenantTests
         frm.FirstName.Text = "Bo"
         frm.LastName.Text = "Park"
         frm.SSN.Text = strSSN
+        frm.EmpWorkPhone.Text = "(555)222-3333"
         frm.TenantType.SelectedIndex = 2
         frm.MediaSource.SelectedIndex = 3
         Return Answering(DialogResult.OK, Sub()
@@ -39,6 +40,7 @@ Public Class TenantTests
         AddTenant("987-65-4321")
         Assert.Equal("Single - male", Scalar(strFile, "SELECT [Type] FROM Tenant_Demo JOIN Tenant_Info USING (TenantId) WHERE SSN = '987-65-4321'"))
         Assert.Equal("Newspaper", Scalar(strFile, "SELECT Media FROM Tenant_Demo WHERE TenantId = 2"))
+        Assert.Equal("(555)222-3333", Scalar(strFile, "SELECT WorkPhone FROM Tenant_Info WHERE TenantId = 2"))
 
         ClickItem("mnuTransferTenant")
         Dim frm As TransferTenant = TransferTenant.DefInstance
@@ -76,6 +78,8 @@ Public Class TenantTests
         PropertyWithTenant()
         Exec("INSERT INTO Tenant_Info (UnitId, FirstName, LastName, OccType) VALUES (1, 'Cy', 'Moss', 1)")
         Exec("INSERT INTO Tenant_UnitInfo (TenantId, UnitId) VALUES (2, 1)")
+        Exec("INSERT INTO Tenant_Info (UnitId, FirstName, LastName, OccType) VALUES (1, 'Di', 'Ray', 0)")
+        Exec("INSERT INTO Tenant_UnitInfo (TenantId, UnitId) VALUES (3, 1)")
         Dim objMove As Action(Of String, Integer) = Sub(strTenant, intUnit)
                                                         Dim frmMove As TransferTenant = Transfer(strTenant, "Move into another unit")
                                                         frmMove.ListBox5.SelectedIndex = intUnit
@@ -83,6 +87,13 @@ Public Class TenantTests
                                                         frmMove.Save_Button.PerformClick()
                                                         frmMove.Close()
                                                     End Sub
+
+        ' With no unit chosen to move into, Save changes nothing.
+        Dim frmNone As TransferTenant = Transfer("Lee, Ann  [Current Tenant]", "Move into another unit")
+        Assert.Equal({"Please select the unit to move into."}, Answering(DialogResult.OK, Sub() frmNone.Save_Button.PerformClick()))
+        frmNone.Close()
+        Assert.Equal(1L, Scalar(strFile, "SELECT OccType FROM Tenant_Info WHERE TenantId = 1"))
+        Assert.Equal(0L, Scalar(strFile, "SELECT Count(*) FROM Units_OldTenants"))
 
         ' Ann moves to unit 2; Cy stays in unit 1, which keeps its account.
         objMove("Lee, Ann  [Current Tenant]", 1)
@@ -92,13 +103,21 @@ Public Class TenantTests
         Assert.Equal(2L, Scalar(strFile, "SELECT UnitId FROM Tenant_Info WHERE TenantId = 1"))
         Assert.Equal(1L, Scalar(strFile, "SELECT OccType FROM Tenant_Info WHERE TenantId = 1"))
 
-        ' Cy moves out: unit 1 is vacant and its account archived under his id.
+        ' Cy moves out, his notice and move-out date kept: unit 1 is vacant and its account archived
+        ' under his id; Di is still waiting for it.
         Dim frm As TransferTenant = Transfer("Moss, Cy  [Current Tenant]", "Move out of unit")
+        frm.noticegiven.SelectedIndex = frm.noticegiven.Items.IndexOf("Yes")
+        frm.noticedate.Value = #11/30/2026#
+        frm.moveoutdate.Value = #12/31/2026#
         frm.Save_Button.PerformClick()
         frm.Close()
         Assert.Equal(0L, Scalar(strFile, "SELECT Occupied FROM Units WHERE UnitId = 1"))
         Assert.Equal("2|", Scalar(strFile, "SELECT TenantIds FROM Units_OldTenants WHERE UnitId = 1"))
         Assert.Equal(2L, Scalar(strFile, "SELECT OccType FROM Tenant_Info WHERE TenantId = 2"))
+        Assert.Equal(0L, Scalar(strFile, "SELECT OccType FROM Tenant_Info WHERE TenantId = 3"))
+        Assert.Equal("Yes", Scalar(strFile, "SELECT NoticeGiven FROM Tenant_UnitInfo WHERE TenantId = 2"))
+        Assert.Equal(#11/30/2026#, Scalar(strFile, "SELECT NoticeDate FROM Tenant_UnitInfo WHERE TenantId = 2"))
+        Assert.Equal(#12/31/2026#, Scalar(strFile, "SELECT MoveOut FROM Tenant_UnitInfo WHERE TenantId = 2"))
 
         ' Ann, alone in unit 2, moves back to unit 1: unit 2 is left vacant.
         objMove("Lee, Ann  [Current Tenant]", 0)
@@ -126,8 +145,12 @@ Public Class TenantTests
         ClickPopup("editPopup", "popEditTenant")
         Assert.Equal("Ann", frm.FirstName.Text)
         frm.HomePhone.Text = "(555)123-4567"
+        frm.EmpWorkPhone.Text = "(555)222-3333"
+        frm.Notes.Text = "Has a cat"
         frm.Save_Button.PerformClick()
         Assert.Equal("(555)123-4567", Scalar(strFile, "SELECT HomePhone FROM Tenant_Info"))
+        Assert.Equal("(555)222-3333", Scalar(strFile, "SELECT WorkPhone FROM Tenant_Info"))
+        Assert.Equal("Has a cat", Scalar(strFile, "SELECT Notes FROM Tenant_Info"))
 
         frm.ListBox1.SelectedIndex = 0
         Raise(frm.ListBox1, "Click")
@@ -151,12 +174,17 @@ Public Class TenantTests
     <Fact>
     Public Sub TenantHistoryListsTheAccountAndPrintsIt()
         PropertyWithTenant()
+        Exec("INSERT INTO Post_Account (UnitId, FirstName, LastName, [Date], [Desc], PostType, Currency) VALUES (1, 'Ann', 'Lee', #10/01/2026#, 'First payment', 'Debit', 900)")
         Exec("INSERT INTO Post_Account (UnitId, FirstName, LastName, [Date], [Desc], PostType, Currency) VALUES (1, 'Ann', 'Lee', #11/01/2026#, 'Received a payment', 'Debit', 1200)")
+        Exec("INSERT INTO Post_Account (UnitId, FirstName, LastName, [Date], [Desc], PostType, Currency) VALUES (1, 'Ann', 'Lee', #11/15/2026#, 'Adjustment', 'Credit', 50)")
         ClickItem("mnuHistoryTenant")
         Dim frm As OccupHistory = OccupHistory.DefInstance
         frm.UnitNumber.SelectedIndex = 0
         frm.AddList.SelectedIndex = 0
-        Assert.Equal("Received a payment", frm.ListView1.Items(0).SubItems(1).Text)
+        ' Newest first; the credit shows as stored and lowers the balance, and each row's balance
+        ' is the one after it: the newest row's is the current one.
+        Dim arrRows = frm.ListView1.Items.Cast(Of ListViewItem)().Select(Function(r) String.Join("|", r.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(c) c.Text)))
+        Assert.Equal({"11/15/2026|Adjustment||$50.00|$2,050.00", "11/01/2026|Received a payment|$1,200.00||$2,100.00", "10/01/2026|First payment|$900.00||$900.00"}, arrRows)
 
         Dim strText As String = Printed(Sub() frm.Print_Button.PerformClick())
 
@@ -190,6 +218,11 @@ Public Class TenantTests
         Dim frm As RentChange = RentChange.DefInstance
         frm.UnitNumber.SelectedIndex = 1
         Assert.Equal("900.00", frm.oldRent.Text)
+        ' An emptied box shows 0.00 once left: it is refused.
+        frm.newRent.Text = ""
+        Raise(frm.newRent, "Leave", EventArgs.Empty)
+        Assert.Equal({"Please select a unit and enter in its new rent."}, Answering(DialogResult.OK, Sub() frm.Save_Button.PerformClick()))
+        Assert.Equal(900.0, Scalar(strFile, "SELECT Rent FROM Units WHERE UnitId = 2"))
         frm.newRent.Text = "950.00"
         Answering(DialogResult.OK, Sub() frm.Save_Button.PerformClick())
         Assert.Equal(950.0, Scalar(strFile, "SELECT Rent FROM Units WHERE UnitId = 2"))

@@ -32,13 +32,18 @@ Public Class UnitPaymentTests
         SelectRow(frm.ListView1, 0, "MouseUp")
         ClickPopup("floorplanPopup", "popEditFloorplan")
         frm.FloorplanName.Text = "Plan A"
-        frm.Rent.Text = "1,200.00"
+        ' Typed as the user does: cents kept, and an emptied deposit is no deposit.
+        frm.Rent.Text = "795.50"
+        Raise(frm.Rent, "Leave", EventArgs.Empty)
+        frm.Deposit.Text = ""
+        Raise(frm.Deposit, "Leave", EventArgs.Empty)
         frm.Save_Button.PerformClick()
         SelectRow(frm.ListView1, frm.ListView1.FindItemWithText("New Plan").Index, "MouseUp")
         Answering(DialogResult.Yes, Sub() ClickPopup("floorplanPopup", "popDelFloorplan"))
 
         Assert.Equal(1L, Scalar(strFile, "SELECT Count(*) FROM Floorplan"))
-        Assert.Equal(1200.0, Scalar(strFile, "SELECT Rent FROM Floorplan WHERE Floorplan = 'Plan A'"))
+        Assert.Equal(795.5, Scalar(strFile, "SELECT Rent FROM Floorplan WHERE Floorplan = 'Plan A'"))
+        Assert.Equal(0.0, Scalar(strFile, "SELECT Deposit FROM Floorplan WHERE Floorplan = 'Plan A'"))
         frm.Close()
     End Sub
 
@@ -60,13 +65,22 @@ Public Class UnitPaymentTests
         frm.Address.Text = "10 Elm St"
         frm.Floorplan.SelectedIndex = 0
         Assert.Equal("1,200.00", frm.Rent.Text)
-        frm.ListView2.Items(0).Checked = True
-        frm.ListView2.Items(0).Selected = True
-        Answering(DialogResult.OK, Sub() ClickPopup("unitPopup", "popEditInclude"), Nothing,
-                  Sub(f)
-                      CType(f, IncludeInfo).SerialNumber.Text = "SN-1"
-                      CType(f, IncludeInfo).Save_Button.PerformClick()
-                  End Sub)
+        ' Two included items edited one after the other: each dialog shows its own row.
+        frm.TabControl1.SelectedIndex = 1
+        Dim strShown As String = Nothing
+        For Each strSerial As String In {"SN-1", "SN-2"}
+            Dim intRow As Integer = If(strSerial = "SN-1", 0, 1)
+            frm.ListView2.Items(intRow).Checked = True
+            frm.ListView2.SelectedItems.Clear()
+            frm.ListView2.Items(intRow).Selected = True
+            Answering(DialogResult.OK, Sub() ClickPopup("unitPopup", "popEditInclude"), Nothing,
+                      Sub(f)
+                          strShown = CType(f, IncludeInfo).SerialNumber.Text
+                          CType(f, IncludeInfo).SerialNumber.Text = strSerial
+                          CType(f, IncludeInfo).Save_Button.PerformClick()
+                      End Sub)
+        Next
+        Assert.Equal("", strShown)
         frm.Save_Button.PerformClick()
         SelectRow(frm.ListView1, 1, "MouseUp")
         Answering(DialogResult.Yes, Sub() ClickPopup("unitPopup", "popDelUnit"))
@@ -74,6 +88,7 @@ Public Class UnitPaymentTests
         Assert.Equal(1L, Scalar(strFile, "SELECT Count(*) FROM Units"))
         Assert.Equal(1200.0, Scalar(strFile, "SELECT Rent FROM Units WHERE Address = '10 Elm St'"))
         Assert.Equal("SN-1", Scalar(strFile, "SELECT SerialNumber FROM Units_IncludedItems WHERE UnitId = 1 AND Include = '" & frm.ListView2.Items(0).Text & "'"))
+        Assert.Equal("SN-2", Scalar(strFile, "SELECT SerialNumber FROM Units_IncludedItems WHERE UnitId = 1 AND Include = '" & frm.ListView2.Items(1).Text & "'"))
         frm.Close()
     End Sub
 
@@ -104,15 +119,18 @@ Public Class UnitPaymentTests
     End Function
 
     <Fact>
-    Public Sub APaymentLowersTheBalancePostsAndPrintsItsReceipt()
+    Public Sub APaymentLowersTheBalancePostsOnItsDateAndPrintsItsReceipt()
         PropertyWithTenant()
         Dim frm As EnterPayment = PaymentScreen()
+        Assert.Equal(Today, frm.DatePayment.Value.Date)
+        frm.DatePayment.Value = Today.AddDays(-14)
         frm.Amount.Text = "1,000.00"
 
         Dim strReceipt As String = Printed(Sub() frm.Command0.PerformClick())
 
         Assert.Equal(200.0, Scalar(strFile, "SELECT Rent FROM Units_Account WHERE UnitId = 1"))
         Assert.Equal(1000.0, Scalar(strFile, "SELECT Currency FROM Post_Account WHERE FirstName = 'Ann'"))
+        Assert.Equal(Today.AddDays(-14), Scalar(strFile, "SELECT [Date] FROM Post_Account"))
         Assert.Contains("10 Elm St, 1             Ann Lee [Current]          $1,000.00", strReceipt)
         Assert.Contains("Check No:   101", strReceipt)
         frm.Close()
@@ -174,10 +192,12 @@ Public Class UnitPaymentTests
     End Sub
 
     <Fact>
-    Public Sub AnAdjustmentCreditLowersTheBalanceAndPrintsItsReceipt()
+    Public Sub AnAdjustmentCreditLowersTheBalancePostsOnItsDateAndPrintsItsReceipt()
         PropertyWithTenant()
         ClickItem("mnuAdjustments")
         Dim frm As Adjustments = Adjustments.DefInstance
+        Assert.Equal(Today, frm.DatePayment.Value.Date)
+        frm.DatePayment.Value = Today.AddDays(-14)
         frm.UnitNumber.SelectedIndex = 0
         frm.AddList.SelectedIndex = 0
         frm.AdjustmentType.SelectedIndex = frm.AdjustmentType.Items.IndexOf("Credit")
@@ -188,6 +208,7 @@ Public Class UnitPaymentTests
 
         Assert.Equal(1100.0, Scalar(strFile, "SELECT Rent FROM Units_Account"))
         Assert.Equal("Credit", Scalar(strFile, "SELECT PostType FROM Post_Account"))
+        Assert.Equal(Today.AddDays(-14), Scalar(strFile, "SELECT [Date] FROM Post_Account"))
         Assert.Contains("Adjustment Receipt", strReceipt)
         Assert.Contains("$100.00", strReceipt)
         frm.Close()

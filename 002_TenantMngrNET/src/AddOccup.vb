@@ -201,6 +201,7 @@ Friend Class AddOccup
                 strSQL = strSQL & ", AltZip = '" & sqlQuote(AltZip.Text) & "'"
                 strSQL = strSQL & ", HomePhone = '" & sqlQuote(HomePhone.Text) & "'"
                 strSQL = strSQL & ", CellPhone = '" & sqlQuote(CellPhone.Text) & "'"
+                strSQL = strSQL & ", WorkPhone = '" & sqlQuote(EmpWorkPhone.Text) & "'"
                 strSQL = strSQL & ", Employer = '" & sqlQuote(EmpCompany.Text) & "'"
                 strSQL = strSQL & ", EmpAddr1 = '" & sqlQuote(EmpAddr1.Text) & "'"
                 strSQL = strSQL & ", EmpCity = '" & sqlQuote(EmpCity.Text) & "'"

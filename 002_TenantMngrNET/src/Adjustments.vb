@@ -26,6 +26,7 @@ Public Class Adjustments
             Me.Left = 0
             Me.Top = 0
             UnitFound = False
+            Me.DatePayment.Text = Format(Today, "MM/dd/yyyy")
             retrieveDataSet("Select * From Units order by [Unit]")
             If Not objRows.IsClosed Then
                 While objRows.Read()
@@ -211,7 +212,7 @@ Public Class Adjustments
 
             ' Apostrophes in names are doubled so the SQL string literal stays closed. Example:
             ' O'Neil becomes O''Neil.
-            Dim insert As String = "Insert into Post_Account (UnitId, FirstName, LastName, [Date], [Desc], PostType, Currency, CheckNo) VALUES (" & ComboBox1.Items(Me.UnitNumber.SelectedIndex) & ", '" & Replace(Me.FirstName, "'", "''") & "', '" & Replace(Me.LastName, "'", "''") & "', '" & Format(Now, "MM/dd/yyyy") & "', 'Received a payment from " & Replace(Me.FirstName, "'", "''") & " " & Replace(Me.LastName, "'", "''") & ".', '" & strType & "', " & CDec(Me.TotalPaid.Text) & ", '') "
+            Dim insert As String = "Insert into Post_Account (UnitId, FirstName, LastName, [Date], [Desc], PostType, Currency, CheckNo) VALUES (" & ComboBox1.Items(Me.UnitNumber.SelectedIndex) & ", '" & Replace(Me.FirstName, "'", "''") & "', '" & Replace(Me.LastName, "'", "''") & "', '" & Format(CDate(Me.DatePayment.Text), "MM/dd/yyyy") & "', 'Received a payment from " & Replace(Me.FirstName, "'", "''") & " " & Replace(Me.LastName, "'", "''") & ".', '" & strType & "', " & CDec(Me.TotalPaid.Text) & ", '') "
 
             If DataAccess.updateDataSet(insert) = -1 Then
                 Return False

@@ -48,8 +48,8 @@ Public Class ApplyCharges
             'initialize the variables
             Me.UnitFound = False
 
-            'retrieve the data
-            retrieveDataSet("SELECT Units.Address + ', ' + Units.Unit AS Addr, Units.Rent, Units.UnitID, Units_Account.Rent + Units_Account.Deposit + Units_Account.PetDeposit + Units_Account.LateFees + Units_Account.Other AS TotalAmt FROM ((Tenant_Info INNER JOIN Units ON Tenant_Info.UnitId = Units.UnitId) INNER JOIN Units_Account ON Units.UnitId = Units_Account.UnitId) WHERE (Tenant_Info.OccType = 1) ORDER BY units.Address, units.unit")
+            'retrieve the data, one row per unit however many current tenants it has
+            retrieveDataSet("SELECT DISTINCT Units.Address + ', ' + Units.Unit AS Addr, Units.Rent, Units.UnitID, Units_Account.Rent + Units_Account.Deposit + Units_Account.PetDeposit + Units_Account.LateFees + Units_Account.Other AS TotalAmt, Units.Address, Units.Unit FROM ((Tenant_Info INNER JOIN Units ON Tenant_Info.UnitId = Units.UnitId) INNER JOIN Units_Account ON Units.UnitId = Units_Account.UnitId) WHERE (Tenant_Info.OccType = 1) ORDER BY units.Address, units.unit")
             If Not objRows.IsClosed Then
                 Do While objRows.Read
                     Dim HomeAddr As String = objRows("Addr")
@@ -151,6 +151,8 @@ Public Class ApplyCharges
                 If updateDataSet(Str) = -1 Then
                     Exit Sub
                 End If
+                dtLateFees = Now
+                Startup.DefInst.determineDateLinks()
             End If
             'close this window
             Me.Close()

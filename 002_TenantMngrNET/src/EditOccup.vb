@@ -200,6 +200,7 @@ Partial Public Class EditOccup
             strSQL = strSQL & ", AltZip = '" & sqlText(Me.AltZip.Text) & "'"
             strSQL = strSQL & ", HomePhone = '" & sqlText(Me.HomePhone.Text) & "'"
             strSQL = strSQL & ", CellPhone = '" & sqlText(Me.CellPhone.Text) & "'"
+            strSQL = strSQL & ", WorkPhone = '" & sqlText(Me.EmpWorkPhone.Text) & "'"
             strSQL = strSQL & ", Employer = '" & sqlText(Me.EmpCompany.Text) & "'"
             strSQL = strSQL & ", EmpAddr1 = '" & sqlText(Me.EmpAddr1.Text) & "'"
             strSQL = strSQL & ", EmpCity = '" & sqlText(Me.EmpCity.Text) & "'"
@@ -210,6 +211,7 @@ Partial Public Class EditOccup
             strSQL = strSQL & ", Lic1 = '" & sqlText(Me.License1.Text) & "'"
             strSQL = strSQL & ", Lic2 = '" & sqlText(Me.License2.Text) & "'"
             strSQL = strSQL & ", DriverLicense = '" & sqlText(Me.DriverLic.Text) & "'"
+            strSQL = strSQL & ", Notes = '" & sqlText(Me.Notes.Text) & "'"
 
             strSQL = strSQL & " Where TenantId = " & intSelectedItem
 

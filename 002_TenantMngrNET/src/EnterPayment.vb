@@ -64,6 +64,7 @@ Friend Class EnterPayment
 
 			'Initialize our form variable to FALSE since we haven't verified a unit number yet.
 			UnitFound = False
+			DatePayment.Text = Format(Today, "MM/dd/yyyy")
 
 			retrieveDataSet("Select * From Units order by [Unit]")
 			' retrieveDataSet leaves its results in the shared reader objRows. Each handler must
@@ -256,9 +257,8 @@ Friend Class EnterPayment
 			Dim strSql As String
 
 			' Apostrophes in the names and the check number are doubled for the SQL string
-			' literals. The posting date is taken from Now, not from DatePayment, and the amount
-			' posted is TotalPaid.
-			strSql = "Insert into Post_Account (UnitId, FirstName, LastName, [Date], [Desc], PostType, Currency, CheckNo) VALUES (" & ComboBox1.Items(UnitNumber.SelectedIndex) & ", '" & Replace(FirstName, "'", "''") & "', '" & Replace(LastName, "'", "''") & "', '" & Format(Now, "MM/dd/yyyy") & "', '" & "Received a payment from " & Replace(FirstName, "'", "''") & " " & Replace(LastName, "'", "''") & ".', " & "'Debit', " & CDec(TotalPaid.Text) & ", '" & Replace(CheckNo.Text, "'", "''") & "') "
+			' literals. The posting date is DatePayment, and the amount posted is TotalPaid.
+			strSql = "Insert into Post_Account (UnitId, FirstName, LastName, [Date], [Desc], PostType, Currency, CheckNo) VALUES (" & ComboBox1.Items(UnitNumber.SelectedIndex) & ", '" & Replace(FirstName, "'", "''") & "', '" & Replace(LastName, "'", "''") & "', '" & Format(CDate(DatePayment.Text), "MM/dd/yyyy") & "', '" & "Received a payment from " & Replace(FirstName, "'", "''") & " " & Replace(LastName, "'", "''") & ".', " & "'Debit', " & CDec(TotalPaid.Text) & ", '" & Replace(CheckNo.Text, "'", "''") & "') "
 
 			If updateDataSet(strSql) = -1 Then
 				SavePostAccount = False

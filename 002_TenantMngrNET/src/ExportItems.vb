@@ -32,7 +32,7 @@ Public Class ExportItems
 #End Region
 
     ''' <summary>
-    ''' Only the save dialog sets this; text typed into FileLocation is never read.
+    ''' The save dialog fills FileLocation, and exportQIF reads the box, typed text included.
     ''' </summary>
     Dim strLocation As String
 
@@ -62,6 +62,7 @@ Public Class ExportItems
     ''' </summary>
     Private Function exportQIF() As Boolean
         Try
+            strLocation = FileLocation.Text
             If strLocation = "" Then
                 MsgBox("Please select the location where you want to save the exported file.")
                 exportQIF = False

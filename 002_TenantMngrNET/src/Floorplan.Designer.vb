@@ -291,7 +291,7 @@ Partial Class Floorplan
         Me.BalloonTip1.SetBalloonText(Me.Rent, "Enter in the rent associated with this floorplan.")
         Me.Rent.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Rent.Location = New System.Drawing.Point(120, 304)
-        Me.Rent.MaskType = AcctControls.MaskedTextBox.MaskedTypes.Number
+        Me.Rent.MaskType = AcctControls.MaskedTextBox.MaskedTypes.Currency
         Me.Rent.MaxLength = 10
         Me.Rent.Name = "Rent"
         Me.Rent.Size = New System.Drawing.Size(80, 20)
@@ -328,7 +328,7 @@ Partial Class Floorplan
         Me.BalloonTip1.SetBalloonText(Me.Deposit, "Enter in the deposit associated with this floorplan.")
         Me.Deposit.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Deposit.Location = New System.Drawing.Point(120, 328)
-        Me.Deposit.MaskType = AcctControls.MaskedTextBox.MaskedTypes.Number
+        Me.Deposit.MaskType = AcctControls.MaskedTextBox.MaskedTypes.Currency
         Me.Deposit.MaxLength = 10
         Me.Deposit.Name = "Deposit"
         Me.Deposit.Size = New System.Drawing.Size(80, 20)

@@ -160,23 +160,23 @@ Friend Class OccupHistory
             DataAccess.retrieveDataSet("Select * From Post_Account where UnitId = " _
                 & AddCombo1.Items.Item(UnitNumber.SelectedIndex) _
                 & " And LastName = '" & Replace("" & ListBox2.Items.Item(AddList.SelectedIndex), "'", "''") _
-                & "' And FirstName = '" & Replace("" & ListBox1.Items.Item(AddList.SelectedIndex), "'", "''") & "' order by [Date] Desc")
+                & "' And FirstName = '" & Replace("" & ListBox1.Items.Item(AddList.SelectedIndex), "'", "''") & "' order by [Date], PostId")
 
             Dim itemList As ListViewItem
 
             ' If there are no records, then ignore the code
             If Not Global_Variables.objRows.IsClosed Then
 
-                ' Rows come newest first and the total starts at zero on every selection, so each
-                ' balance is that row plus every newer row. Example: newest a debit of 500, then a
-                ' credit stored as -200, gives balances $500.00 then $300.00.
+                ' Rows come oldest first and each is put at the top of the list, so the list shows the
+                ' newest first and each row's balance is the balance after that posting. Example: a
+                ' debit of 500, then a credit of 200, gives balances $500.00 then $300.00.
                 Dim decTotal As Decimal
 
                 ' Go through and add items to the listview
                 While Global_Variables.objRows.Read()
 
                     ' Add the date column
-                    itemList = Me.ListView1.Items.Add((Format(Global_Variables.objRows.Item("Date"), "MM/dd/yyyy")))
+                    itemList = Me.ListView1.Items.Insert(0, (Format(Global_Variables.objRows.Item("Date"), "MM/dd/yyyy")))
 
                     ' Add the description column
                     itemList.SubItems.Add(Global_Variables.objRows.Item("Desc"))
@@ -188,12 +188,10 @@ Friend Class OccupHistory
                         ' The blank debit cell keeps the credit under its header; subitems fill
                         ' Debit, Credit, Balance in that order.
                         itemList.SubItems.Add("")
-                        ' Credits are stored as negative amounts and flipped only for display, so
-                        ' both branches add Currency unchanged to the total.
-                        itemList.SubItems.Add(Format(Global_Variables.objRows.Item("Currency") * -1, "$###,###,##0.00"))
+                        itemList.SubItems.Add(Format(Global_Variables.objRows.Item("Currency"), "$###,###,##0.00"))
 
                         ' The total going down.
-                        decTotal = decTotal + Global_Variables.objRows.Item("Currency")
+                        decTotal = decTotal - Global_Variables.objRows.Item("Currency")
 
                     Else
 

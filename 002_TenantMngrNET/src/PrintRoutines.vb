@@ -522,12 +522,13 @@ L0:
             strXMLBlock = ""                                    'Create the XML Header for the report
             strXMLBlock = strXMLBlock & "<ParamBlock>"
 
-            ' AND binds tighter than OR here, so the DateDue test only pairs with Other > 0. A row
-            ' with any positive Rent, Deposit or LateFees is listed whatever its DateDue.
+            ' Only current tenants are listed. Inside the brackets AND binds tighter than OR, so
+            ' the DateDue test only pairs with Other > 0. A row with any positive Rent, Deposit or
+            ' LateFees is listed whatever its DateDue.
             ' PetDeposit counts toward Total but not toward the filter. The date literal comes
             ' from Format, whose "/" is the current culture's date separator, and it has to parse
             ' under datevalue.
-            retrieveDataSet("SELECT Tenant_Info.FirstName + ' ' + Tenant_Info.LastName AS Name, Units.Address + ', ' + Units.Unit AS Addr, Units_Account.Rent, Units_Account.Deposit, Units_Account.PetDeposit, Units_Account.LateFees, Units_Account.Other, Units_Account.Rent + Units_Account.PetDeposit + Units_Account.Deposit + Units_Account.LateFees + Units_Account.Other AS Total FROM ((Units_Account INNER JOIN Tenant_Info ON Units_Account.UnitId = Tenant_Info.UnitId) INNER JOIN Units ON Units_Account.UnitId = Units.UnitId) WHERE (Units_Account.Rent > 0) OR (Units_Account.Deposit > 0) OR (Units_Account.LateFees > 0) OR (Units_Account.Other > 0) And DateDue < datevalue('" & Format(Now(), "MM/dd/yyyy") & "')")
+            retrieveDataSet("SELECT Tenant_Info.FirstName + ' ' + Tenant_Info.LastName AS Name, Units.Address + ', ' + Units.Unit AS Addr, Units_Account.Rent, Units_Account.Deposit, Units_Account.PetDeposit, Units_Account.LateFees, Units_Account.Other, Units_Account.Rent + Units_Account.PetDeposit + Units_Account.Deposit + Units_Account.LateFees + Units_Account.Other AS Total FROM ((Units_Account INNER JOIN Tenant_Info ON Units_Account.UnitId = Tenant_Info.UnitId) INNER JOIN Units ON Units_Account.UnitId = Units.UnitId) WHERE Tenant_Info.OccType = 1 AND ((Units_Account.Rent > 0) OR (Units_Account.Deposit > 0) OR (Units_Account.LateFees > 0) OR (Units_Account.Other > 0) And DateDue < datevalue('" & Format(Now(), "MM/dd/yyyy") & "'))")
             If Not objRows.IsClosed Then
                 Do While objRows.Read()
 
@@ -731,10 +732,11 @@ L0:
             strXMLBlock = ""                                    'Create the XML Header for the report
             strXMLBlock = strXMLBlock & "<ParamBlock>"
 
-            ' DepOwed is the unit's deposit minus the deposit paid, e.g. 500 - 200 = 300. A
-            ' negative value means more was paid than the unit's deposit. OccType < 2 takes 0 and
+            ' Units_Account.Deposit is what is still owed: Transfer writes the full deposit there
+            ' and Enter payment subtracts what is paid, so DepPaid is the unit's deposit minus it,
+            ' e.g. 500 - 300 = 200. OccType < 2 takes 0 and
             ' 1, which are labeled Potential and Current below.
-            retrieveDataSet("SELECT Tenant_Info.FirstName + ' ' + Tenant_Info.LastName AS Name, OccType, (Units.Deposit - Units_Account.Deposit) AS DepOwed, Units_Account.Deposit AS DepPaid, Units.Deposit, Units.Address + ', ' + Units.Unit AS Addr FROM Units INNER JOIN (Tenant_Info INNER JOIN Units_Account ON Tenant_Info.UnitId = Units_Account.UnitId) ON Units.UnitId = Units_Account.UnitId WHERE (((Tenant_Info.OccType)<2)) order by address, unit")
+            retrieveDataSet("SELECT Tenant_Info.FirstName + ' ' + Tenant_Info.LastName AS Name, OccType, (Units.Deposit - Units_Account.Deposit) AS DepPaid, Units_Account.Deposit AS DepOwed, Units.Deposit, Units.Address + ', ' + Units.Unit AS Addr FROM Units INNER JOIN (Tenant_Info INNER JOIN Units_Account ON Tenant_Info.UnitId = Units_Account.UnitId) ON Units.UnitId = Units_Account.UnitId WHERE (((Tenant_Info.OccType)<2)) order by address, unit")
             If Not objRows.IsClosed Then
                 Do While objRows.Read()
 

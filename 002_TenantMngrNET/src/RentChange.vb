@@ -75,7 +75,8 @@ Public Class RentChange
 
     Private Sub Save_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Save_Button.Click
         Try
-            If UnitNumber.SelectedIndex < 0 Or newRent.Text = "" Then
+            ' The money box shows an emptied entry as 0.00.
+            If UnitNumber.SelectedIndex < 0 OrElse newRent.Text = "" OrElse CDbl(newRent.Text) = 0 Then
                 MsgBox("Please select a unit and enter in its new rent.")
                 Exit Sub
             End If

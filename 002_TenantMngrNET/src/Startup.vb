@@ -85,6 +85,7 @@ Public Class Startup
                     backupFile()
                 Case "mnuProperties"
                     If Not checkPermissions("All") Then Exit Sub
+                    Setup_Wizard.DefInst.Dispose()
                     Setup_Wizard.DefInst.ShowDialog()
                 Case "mnuExit"
                     Me.Close()
@@ -456,6 +457,8 @@ Public Class Startup
             ' The name is cleared and newSetup set first, so an empty table leaves them in that
             ' state.
             strCompanyName = ""
+            dtRentRoll = CDate(Format(Now, "MM/01/yyyy"))
+            dtLateFees = Today
             ' The form stays hidden while settings load; processPage shows it again in its
             ' Finally.
             Me.Visible = False
@@ -633,16 +636,16 @@ Public Class Startup
             Me.ListBox3.Items.Clear()
             Me.ListBox4.Items.Clear()
             ' Access reads #...# date literals month first, and the fixed MM/dd/yyyy format keeps
-            ' today's date independent of the current culture. There is one row per tenant, so
-            ' ListBox4 can hold the same UnitId more than once.
-            sql = "SELECT [Address]+', '+[Unit] AS Addr, Units.UnitId, [FirstName]+' '+[LastName] AS Name FROM (Units INNER JOIN Tenant_Info ON Units.UnitId = Tenant_Info.UnitId) INNER JOIN Tenant_UnitInfo ON Tenant_Info.TenantId = Tenant_UnitInfo.TenantId WHERE MoveOut = #" & Format(Now, "MM/dd/yyyy") & "# order by Address, Unit, LastName, FirstName"
+            ' today's date independent of the current culture. There is one row per tenant, and
+            ' ListBox4 holds its TenantId.
+            sql = "SELECT [Address]+', '+[Unit] AS Addr, Tenant_Info.TenantId, [FirstName]+' '+[LastName] AS Name FROM (Units INNER JOIN Tenant_Info ON Units.UnitId = Tenant_Info.UnitId) INNER JOIN Tenant_UnitInfo ON Tenant_Info.TenantId = Tenant_UnitInfo.TenantId WHERE MoveOut = #" & Format(Now, "MM/dd/yyyy") & "# order by Address, Unit, LastName, FirstName"
 
             retrieveDataSet(sql)
 
             If Not objRows.IsClosed Then
                 While objRows.Read()
                     strAddress = objRows.Item("Addr") & " (" & objRows.Item("Name") & ")"
-                    lngUnitId = objRows.Item("UnitId")
+                    lngUnitId = objRows.Item("TenantId")
                     ListBox3.Items.Add(strAddress)
                     ListBox4.Items.Add(lngUnitId)
                 End While
@@ -757,9 +760,9 @@ Public Class Startup
                         1, dtRentRoll), "MM"))) & ", " & Format(DateAdd(DateInterval.Month, _
                         1, dtRentRoll), "yyyy") & "?", 36, "MngrTools") = 6 Then
 
-                ' ListBox2 holds the UnitIds of occupied units as loaded by
-                ' retrieveUnitInformation, so only units in that list are considered; it is not
-                ' reloaded here.
+                ' ListBox2 holds the UnitIds of occupied units, reloaded here so that units moved
+                ' in or out since the property was opened are counted as they are now.
+                Call retrieveUnitInformation()
                 For i = 0 To ListBox2.Items.Count - 1
                     strRent = "0"
                     blnWritten = False
@@ -785,15 +788,14 @@ Public Class Startup
                     If blnWritten Then
                         blnReturn = True
                         curRent = 0
-                        ' Only credits whose StartDate to EndDate range covers today count. If
-                        ' several rows match, the last one read replaces the others rather than
-                        ' adding to them.
+                        ' Only credits whose StartDate to EndDate range covers today count, and
+                        ' they are added up.
                         sql = "SELECT * FROM Units_Credit WHERE unitid = " & ListBox2.Items.Item(i) & " AND (StartDate <= #" & Format(Now, "MM/dd/yyyy") & "#) AND (#" & Format(Now, "MM/dd/yyyy") & "# <= EndDate)"
                         retrieveDataSet2(sql)
 
                         If Not objRows2.IsClosed Then
                             While objRows2.Read()
-                                curRent = objRows2.Item("Credit")
+                                curRent = curRent + objRows2.Item("Credit")
                             End While
                             objRows2.Close()
                         End If
@@ -853,7 +855,7 @@ Public Class Startup
         End Try
     End Sub
 
-    Private Sub determineDateLinks()
+    Friend Sub determineDateLinks()
         Try
             Dim blnDateLink1 As Boolean = False
             Dim blnDateLink2 As Boolean = False
@@ -929,11 +931,9 @@ Public Class Startup
                 For i = 0 To ListBox4.Items.Count - 1
                     sql = "Update Tenant_Info Set "
                     sql = sql & "OccType = 2"
-                    ' The update is keyed by UnitId, so every Tenant_Info row in a listed unit
-                    ' gets OccType 2, not only the names shown. A unit with several tenants moving
-                    ' out today appears several times and is updated again each time.
-                    sql = sql & " Where UnitId = " & ListBox4.Items.Item(i)
-                    ' A failed update stops the loop without reloading the list, so units already
+                    ' Only the tenants listed move out; roommates who stay keep their OccType.
+                    sql = sql & " Where TenantId = " & ListBox4.Items.Item(i)
+                    ' A failed update stops the loop without reloading the list, so tenants already
                     ' handled stay listed.
                     If updateDataSet(sql) = -1 Then
                         Exit Sub

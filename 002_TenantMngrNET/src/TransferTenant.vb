@@ -352,6 +352,11 @@ Public Class TransferTenant
                 Case "Move into unit"
                     Call saveMoveTenantIn()
                 Case "Move into another unit"
+                    ' Nothing changes until the unit to move into is chosen.
+                    If ListBox5.SelectedIndex = -1 Then
+                        MsgBox("Please select the unit to move into.")
+                        Exit Sub
+                    End If
                     ' moveOutTenant runs first so that its OccType = 2 is overwritten by the
                     ' OccType = 1 that saveMoveTenantIn writes when MoveInImmed is checked. In the
                     ' other order the tenant would end as a past tenant. Each sub handles its own
@@ -361,6 +366,11 @@ Public Class TransferTenant
                 Case "Move out of unit"
                     Call moveOutUnit(ListBox3.Items(ListBox1.SelectedIndex))
             End Select
+
+            ' The Move-out tab's notice and move-out date go to the tenant's Tenant_UnitInfo row.
+            If TransferTab.TabPages.Contains(TabPage4) Then
+                updateDataSet("Update Tenant_UnitInfo Set NoticeGiven = ?, NoticeDate = ?, MoveOut = ? Where TenantId = ?", noticegiven.Text, CDate(noticedate.Text), CDate(moveoutdate.Text), ListBox2.Items(ListBox1.SelectedIndex))
+            End If
 
         Catch ex As Exception
             Call handleError(ex, True)
@@ -749,7 +759,7 @@ Public Class TransferTenant
 
             'Move tenant_info out of this unit...
             mySQL = "Update Tenant_Info Set OccType = 2"
-            mySQL = mySQL & " Where UnitId = " & unitId
+            mySQL = mySQL & " Where OccType = 1 And UnitId = " & unitId
 
             If updateDataSet(mySQL) = -1 Then
                 Exit Sub

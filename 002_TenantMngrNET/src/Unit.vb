@@ -472,6 +472,17 @@ Public Class Unit
                 End If
 
             Next
+            ' The dialog shows the row being edited, sub-items 1 to 7 in dialog order.
+            Dim objItem As ListViewItem = ListView2.Items(CInt(intInclude))
+            With IncludeInfo.DefInstance
+                .Acquired.Text = objItem.SubItems(1).Text
+                .warrantyExpires.Text = objItem.SubItems(2).Text
+                .WarrantyWork.Text = objItem.SubItems(3).Text
+                .SerialNumber.Text = objItem.SubItems(4).Text
+                .ModelNumber.Text = objItem.SubItems(5).Text
+                .InHouse.Text = objItem.SubItems(6).Text
+                .Color.Text = objItem.SubItems(7).Text
+            End With
             IncludeInfo.DefInstance.ShowDialog()
         Catch ex As Exception
             ErrorHandler.handleError(ex, True)
