@@ -454,8 +454,8 @@ Public Class Startup
         Try
             'Create the company name - don't want to forget this
             newSetup = True
-            ' The name is cleared and newSetup set first, so an empty table leaves them in that
-            ' state.
+            ' The name is cleared, the rent roll starts at the first of this month, late fees at
+            ' today, and newSetup is set first, so an empty table (a new property) leaves them so.
             strCompanyName = ""
             dtRentRoll = CDate(Format(Now, "MM/01/yyyy"))
             dtLateFees = Today
