@@ -630,7 +630,7 @@ Public Class Startup
         Try
             Dim sql As String
             Dim strAddress As String
-            Dim lngUnitId As String
+            Dim lngTenantId As String
 
             'Clear out the old list and retrieve again
             Me.ListBox3.Items.Clear()
@@ -645,9 +645,9 @@ Public Class Startup
             If Not objRows.IsClosed Then
                 While objRows.Read()
                     strAddress = objRows.Item("Addr") & " (" & objRows.Item("Name") & ")"
-                    lngUnitId = objRows.Item("TenantId")
+                    lngTenantId = objRows.Item("TenantId")
                     ListBox3.Items.Add(strAddress)
-                    ListBox4.Items.Add(lngUnitId)
+                    ListBox4.Items.Add(lngTenantId)
                 End While
                 objRows.Close()
             End If
