@@ -103,19 +103,43 @@ Public Class MainWindowTests
     <Fact>
     Public Sub NewPropertyCopiesTheBlankFileOpensItAndRunsTheSetupWizard()
         NewProperty()
-        OpenMainWindow()
+        Exec("UPDATE Company_Info SET UseSecurity = 1")
+        Exec("INSERT INTO Users ([User], [Password], UserType, Transactions) VALUES ('boss', '" & CryptoClass.EncryptTripleDES("secret") & "', 'Admin', '" & CryptoClass.EncryptTripleDES("All") & "')")
+        OpenMainWindow(Sub(f)
+                           CType(f, Login).userName.Text = "boss"
+                           CType(f, Login).password.Text = "secret"
+                           CType(f, Login).Login_Button.PerformClick()
+                       End Sub)
         Answering(DialogResult.OK, Sub() ClickItem("mnuProperties"), Nothing, Sub(f) CType(f, Setup_Wizard).Close_Button.PerformClick())
-        Dim strNew As String = Path.Combine(Path.GetTempPath(), "wt-new-" & Guid.NewGuid().ToString("N") & ".mwt")
+        ' From the secured property, File > New with its wizard closed opens the new one without a Login
+        ' (one shown is closed as logged in, so that the assertion reports it).
+        Dim blnLogin As Boolean
         Dim strShown As String = Nothing
+        Answering(DialogResult.OK, Sub() ClickItem("mnuNew"), Path.Combine(Path.GetTempPath(), "wt-" & Guid.NewGuid().ToString("N") & ".mwt"),
+                  Sub(f)
+                      blnLogin = blnLogin OrElse TypeOf f Is Login
+                      If TypeOf f Is Login Then blnLoginSuccess = True : f.Close() Else strShown = CType(f, Setup_Wizard).CoName.Text : CType(f, Setup_Wizard).Close_Button.PerformClick()
+                  End Sub)
+        Assert.False(blnLogin)
+        Assert.Equal("MngrTools", Startup.DefInst.Text)
+
+        Dim strNew As String = Path.Combine(Path.GetTempPath(), "wt-new-" & Guid.NewGuid().ToString("N") & ".mwt")
+        Dim colStayed As New List(Of Boolean)
         Dim objWizard As Action(Of Form) = Sub(f)
                                                 Dim objSetup As Setup_Wizard = f
-                                                strShown = objSetup.CoName.Text
+                                                ' Each of its own checks shows its message and leaves the wizard open.
+                                                objSetup.NextButton.PerformClick()
+                                                colStayed.Add(objSetup.DialogResult = DialogResult.None)
                                                 objSetup.CoName.Text = "Birch Homes"
                                                 objSetup.LateAmt.Text = "30"
+                                                objSetup.blnLogon.Checked = True
+                                                objSetup.NextButton.PerformClick()
+                                                colStayed.Add(objSetup.DialogResult = DialogResult.None)
                                                 objSetup.blnLogon.Checked = False
                                                 objSetup.NextButton.PerformClick()
                                             End Sub
-        Answering(DialogResult.OK, Sub() ClickItem("mnuNew"), strNew, objWizard)
+        Assert.Equal({"Please make sure that you have entered in the name of your company.", "Please enter in the administrative username for this file."}, Answering(DialogResult.OK, Sub() ClickItem("mnuNew"), strNew, objWizard))
+        Assert.Equal({True, True}, colStayed)
 
         Assert.Equal(strNew, strDatabaseLocation)
         Assert.Equal(strNew, objConfig.GetAppSetting("DatabaseName", True))
@@ -196,7 +220,11 @@ Public Class MainWindowTests
         Assert.False(Startup.DefInst.DateLink1.Visible AndAlso CStr(Startup.DefInst.DateLink1.Tag) = "LateFees")
         Assert.False(Startup.DefInst.DateLink2.Visible AndAlso CStr(Startup.DefInst.DateLink2.Tag) = "LateFees")
         ' A later Properties save keeps the date just stamped.
-        Answering(DialogResult.OK, Sub() ClickItem("mnuProperties"), Nothing, Sub(f) CType(f, Setup_Wizard).NextButton.PerformClick())
+        Answering(DialogResult.OK, Sub() ClickItem("mnuProperties"), Nothing,
+                  Sub(f)
+                      CType(f, Setup_Wizard).blnLogon.Checked = False
+                      CType(f, Setup_Wizard).NextButton.PerformClick()
+                  End Sub)
         Assert.Equal(Today, CDate(Scalar(strFile, "SELECT LastLateFees FROM Company_Info")).Date)
     End Sub
 

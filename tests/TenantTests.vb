@@ -102,6 +102,8 @@ Public Class TenantTests
         Assert.Equal(1L, Scalar(strFile, "SELECT Occupied FROM Units WHERE UnitId = 2"))
         Assert.Equal(2L, Scalar(strFile, "SELECT UnitId FROM Tenant_Info WHERE TenantId = 1"))
         Assert.Equal(1L, Scalar(strFile, "SELECT OccType FROM Tenant_Info WHERE TenantId = 1"))
+        ' The Move-out tab, left at its defaults, is not written for a move to another unit.
+        Assert.IsType(Of DBNull)(Scalar(strFile, "SELECT MoveOut FROM Tenant_UnitInfo WHERE TenantId = 1"))
 
         ' Cy moves out, his notice and move-out date kept: unit 1 is vacant and its account archived
         ' under his id; Di is still waiting for it.
@@ -124,6 +126,33 @@ Public Class TenantTests
         Assert.Equal(0L, Scalar(strFile, "SELECT Occupied FROM Units WHERE UnitId = 2"))
         Assert.Equal("1|", Scalar(strFile, "SELECT TenantIds FROM Units_OldTenants WHERE UnitId = 2"))
         Assert.Equal(1L, Scalar(strFile, "SELECT Occupied FROM Units WHERE UnitId = 1"))
+
+        ' Di moves into unit 1, where Ann lives: each Tenant Found button closes it and applies its choice.
+        Dim objMoveIn As Func(Of String, Boolean) = Function(strButton)
+                                                        Dim frmIn As TransferTenant = Transfer("Ray, Di  [Potential Tenant]", "Move into unit")
+                                                        frmIn.ListBox5.SelectedIndex = 0
+                                                        Raise(frmIn.ListBox5, "Click")
+                                                        frmIn.leasebegins.Value = #2/1/2027#
+                                                        frmIn.MoveInImmed.Checked = False
+                                                        Dim blnClosed As Boolean
+                                                        Answering(DialogResult.OK, Sub() frmIn.Save_Button.PerformClick(), Nothing,
+                                                                  Sub(f)
+                                                                      Dim objClosing As FormClosingEventHandler = Sub() blnClosed = True
+                                                                      AddHandler f.FormClosing, objClosing
+                                                                      CType(f.Controls.Find(strButton, True)(0), Button).PerformClick()
+                                                                      RemoveHandler f.FormClosing, objClosing
+                                                                      If Not blnClosed Then f.DialogResult = DialogResult.Cancel
+                                                                  End Sub)
+                                                        frmIn.Close()
+                                                        Return blnClosed
+                                                    End Function
+        Assert.True(objMoveIn("MyXPButton2"))
+        Assert.NotEqual(#2/1/2027#, Scalar(strFile, "SELECT LeaseBegins FROM Units_Account WHERE UnitId = 1"))
+        Assert.True(objMoveIn("MyXPButton1"))
+        Assert.Equal(#2/1/2027#, Scalar(strFile, "SELECT LeaseBegins FROM Units_Account WHERE UnitId = 1"))
+        Assert.Equal(1L, Scalar(strFile, "SELECT OccType FROM Tenant_Info WHERE TenantId = 1"))
+        Assert.True(objMoveIn("MoveTenantOut"))
+        Assert.Equal(2L, Scalar(strFile, "SELECT OccType FROM Tenant_Info WHERE TenantId = 1"))
     End Sub
 
     <Fact>

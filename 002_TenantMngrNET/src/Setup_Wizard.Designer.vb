@@ -109,7 +109,6 @@ Partial Class Setup_Wizard
         Me.NextButton.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.NextButton.BtnShape = MyXPButton.emunType.BtnShape.Rectangle
         Me.NextButton.BtnStyle = MyXPButton.emunType.XPStyle.Default
-        Me.NextButton.DialogResult = System.Windows.Forms.DialogResult.OK
         Me.NextButton.Location = New System.Drawing.Point(400, 328)
         Me.NextButton.Name = "NextButton"
         Me.NextButton.Size = New System.Drawing.Size(80, 24)

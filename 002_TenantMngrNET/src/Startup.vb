@@ -454,9 +454,11 @@ Public Class Startup
         Try
             'Create the company name - don't want to forget this
             newSetup = True
-            ' The name is cleared, the rent roll starts at the first of this month, late fees at
-            ' today, and newSetup is set first, so an empty table (a new property) leaves them so.
+            ' The name is cleared, security is off, the rent roll starts at the first of this month,
+            ' late fees at today, and newSetup is set first, so an empty table (a new property)
+            ' leaves them so.
             strCompanyName = ""
+            blnUseSecurity = False
             dtRentRoll = CDate(Format(Now, "MM/01/yyyy"))
             dtLateFees = Today
             ' The form stays hidden while settings load; processPage shows it again in its

@@ -40,13 +40,16 @@ Public Class TenantFound
         ' Steps 0, 1 and 2 follow the buttons from top to bottom; keep them matched to
         ' TransferTenant's step numbers.
         TransferTenant.DefInstance.intStep = 0
+        Me.Close()
     End Sub
 
     Private Sub MyXPButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyXPButton1.Click
         TransferTenant.DefInstance.intStep = 1
+        Me.Close()
     End Sub
 
     Private Sub MyXPButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyXPButton2.Click
         TransferTenant.DefInstance.intStep = 2
+        Me.Close()
     End Sub
 End Class

@@ -365,12 +365,9 @@ Public Class TransferTenant
                     Call saveMoveTenantIn()
                 Case "Move out of unit"
                     Call moveOutUnit(ListBox3.Items(ListBox1.SelectedIndex))
+                    ' The Move-out tab's notice and move-out date go to the tenant's Tenant_UnitInfo row.
+                    updateDataSet("Update Tenant_UnitInfo Set NoticeGiven = ?, NoticeDate = ?, MoveOut = ? Where TenantId = ?", noticegiven.Text, CDate(noticedate.Text), CDate(moveoutdate.Text), ListBox2.Items(ListBox1.SelectedIndex))
             End Select
-
-            ' The Move-out tab's notice and move-out date go to the tenant's Tenant_UnitInfo row.
-            If TransferTab.TabPages.Contains(TabPage4) Then
-                updateDataSet("Update Tenant_UnitInfo Set NoticeGiven = ?, NoticeDate = ?, MoveOut = ? Where TenantId = ?", noticegiven.Text, CDate(noticedate.Text), CDate(moveoutdate.Text), ListBox2.Items(ListBox1.SelectedIndex))
-            End If
 
         Catch ex As Exception
             Call handleError(ex, True)
