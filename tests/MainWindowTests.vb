@@ -102,14 +102,8 @@ Public Class MainWindowTests
 
     <Fact>
     Public Sub NewPropertyCopiesTheBlankFileOpensItAndRunsTheSetupWizard()
-        NewProperty()
-        Exec("UPDATE Company_Info SET UseSecurity = 1")
-        Exec("INSERT INTO Users ([User], [Password], UserType, Transactions) VALUES ('boss', '" & CryptoClass.EncryptTripleDES("secret") & "', 'Admin', '" & CryptoClass.EncryptTripleDES("All") & "')")
-        OpenMainWindow(Sub(f)
-                           CType(f, Login).userName.Text = "boss"
-                           CType(f, Login).password.Text = "secret"
-                           CType(f, Login).Login_Button.PerformClick()
-                       End Sub)
+        SecuredProperty()
+        OpenMainWindow(LogIn("admin", "secret"))
         Answering(DialogResult.OK, Sub() ClickItem("mnuProperties"), Nothing, Sub(f) CType(f, Setup_Wizard).Close_Button.PerformClick())
         ' From the secured property, File > New with its wizard closed opens the new one without a Login
         ' (one shown is closed as logged in, so that the assertion reports it).
@@ -117,8 +111,7 @@ Public Class MainWindowTests
         Dim strShown As String = Nothing
         Answering(DialogResult.OK, Sub() ClickItem("mnuNew"), Path.Combine(Path.GetTempPath(), "wt-" & Guid.NewGuid().ToString("N") & ".mwt"),
                   Sub(f)
-                      blnLogin = blnLogin OrElse TypeOf f Is Login
-                      If TypeOf f Is Login Then blnLoginSuccess = True : f.Close() Else strShown = CType(f, Setup_Wizard).CoName.Text : CType(f, Setup_Wizard).Close_Button.PerformClick()
+                      If TypeOf f Is Login Then blnLogin = True : blnLoginSuccess = True : f.Close() Else strShown = CType(f, Setup_Wizard).CoName.Text : CType(f, Setup_Wizard).Close_Button.PerformClick()
                   End Sub)
         Assert.False(blnLogin)
         Assert.Equal("MngrTools", Startup.DefInst.Text)

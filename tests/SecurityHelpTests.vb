@@ -4,29 +4,9 @@ Public Class SecurityHelpTests
 
     Private strFile As String
 
-    ''' <summary>Security turned on, with an administrator whose password is "secret".</summary>
-    Private Sub SecuredProperty()
-        strFile = NewProperty()
-        Exec("UPDATE Company_Info SET UseSecurity = 1")
-        Exec("INSERT INTO Users ([User], [Password], UserType, Transactions) VALUES ('admin', '" & CryptoClass.EncryptTripleDES("secret") & "', 'Admin', '" & CryptoClass.EncryptTripleDES("All") & "')")
-    End Sub
-
-    ''' <summary>Answers the login dialog with each password in turn until it closes.</summary>
-    Private Function LogIn(ByVal strUser As String, ByVal ParamArray arrPasswords As String()) As Action(Of Form)
-        Return Sub(f)
-                   Dim dlg As Login = f
-                   For Each strPassword As String In arrPasswords
-                       dlg.userName.Text = strUser
-                       dlg.password.Text = strPassword
-                       dlg.Login_Button.PerformClick()
-                       If Not dlg.Visible Then Exit For
-                   Next
-               End Sub
-    End Function
-
     <Fact>
     Public Sub TheLoginRefusesAWrongPasswordAndOpensThePropertyForTheRightOne()
-        SecuredProperty()
+        strFile = SecuredProperty()
         Dim colMessages As List(Of String) = OpenMainWindow(LogIn("Admin", "guess", "secret"))
         Assert.Equal("Your user name or password is incorrect.  Please try again.", colMessages.Single())
         Assert.True(blnLoginSuccess)
@@ -36,7 +16,7 @@ Public Class SecurityHelpTests
 
     <Fact>
     Public Sub AQuoteInTheUserNameNeitherBreaksNorWidensTheLookup()
-        SecuredProperty()
+        strFile = SecuredProperty()
         Exec("INSERT INTO Users ([User], [Password], UserType, Transactions) VALUES ('O''Brien', '" & CryptoClass.EncryptTripleDES("pw") & "', 'User', '" & CryptoClass.EncryptTripleDES("EditUnit|") & "')")
         Dim colMessages As List(Of String) = OpenMainWindow(Sub(f)
                                                                 LogIn("x' OR [User] <> '", "secret")(f)
@@ -48,7 +28,7 @@ Public Class SecurityHelpTests
 
     <Fact>
     Public Sub AUserAddedInSecurityIsLimitedToTheTransactionsGranted()
-        SecuredProperty()
+        strFile = SecuredProperty()
         OpenMainWindow(LogIn("admin", "secret"))
         ClickItem("mnuSecurity")
         Dim frmSecurity As Security = Security.DefInstance

@@ -44,6 +44,27 @@ Module TestSupport
         Return strFile
     End Function
 
+    ''' <summary>A new property with security turned on, and an administrator whose password is "secret".</summary>
+    Public Function SecuredProperty() As String
+        Dim strFile As String = NewProperty()
+        Exec("UPDATE Company_Info SET UseSecurity = 1")
+        Exec("INSERT INTO Users ([User], [Password], UserType, Transactions) VALUES ('admin', '" & CryptoClass.EncryptTripleDES("secret") & "', 'Admin', '" & CryptoClass.EncryptTripleDES("All") & "')")
+        Return strFile
+    End Function
+
+    ''' <summary>Answers the login dialog with each password in turn until it closes.</summary>
+    Public Function LogIn(ByVal strUser As String, ByVal ParamArray arrPasswords As String()) As Action(Of Form)
+        Return Sub(f)
+                   Dim dlg As Login = f
+                   For Each strPassword As String In arrPasswords
+                       dlg.userName.Text = strUser
+                       dlg.password.Text = strPassword
+                       dlg.Login_Button.PerformClick()
+                       If Not dlg.Visible Then Exit For
+                   Next
+               End Sub
+    End Function
+
     ''' <summary>Runs a statement through the program's own data access; it must succeed.</summary>
     Public Sub Exec(ByVal strSQL As String)
         Assert.NotEqual(-1, updateDataSet(strSQL))
