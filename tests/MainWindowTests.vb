@@ -124,12 +124,13 @@ Public Class MainWindowTests
                                                 objSetup.NextButton.PerformClick()
                                                 colStayed.Add(objSetup.DialogResult = DialogResult.None)
                                                 objSetup.CoName.Text = "Birch Homes"
-                                                objSetup.LateAmt.Text = "30"
                                                 objSetup.blnLogon.Checked = True
                                                 objSetup.NextButton.PerformClick()
                                                 colStayed.Add(objSetup.DialogResult = DialogResult.None)
                                                 objSetup.blnLogon.Checked = False
                                                 objSetup.NextButton.PerformClick()
+                                                ' A save refused without a message would leave it open: it is closed, so that the assertions report.
+                                                If objSetup.Visible Then objSetup.Close_Button.PerformClick()
                                             End Sub
         Assert.Equal({"Please make sure that you have entered in the name of your company.", "Please enter in the administrative username for this file."}, Answering(DialogResult.OK, Sub() ClickItem("mnuNew"), strNew, objWizard))
         Assert.Equal({True, True}, colStayed)
@@ -137,6 +138,8 @@ Public Class MainWindowTests
         Assert.Equal(strNew, strDatabaseLocation)
         Assert.Equal(strNew, objConfig.GetAppSetting("DatabaseName", True))
         Assert.Equal("Birch Homes", Scalar(strNew, "SELECT CompanyName FROM Company_Info"))
+        ' Late Charge Amount was left empty: no late charge.
+        Assert.Equal(0.0, Scalar(strNew, "SELECT LateCharge FROM Company_Info"))
         ' Its rent roll starts at the first of this month, not at the last property's.
         Assert.Equal(DateSerial(Today.Year, Today.Month, 1), Scalar(strNew, "SELECT LastRentRoll FROM Company_Info"))
         Assert.Equal("@WorkTools [Birch Homes]", Startup.DefInst.Text)

@@ -147,6 +147,7 @@ Public Class Setup_Wizard
                 Return False
             End If
 
+            If LateAmt.Text = "" Then LateAmt.Text = "0.00"
             strSQL = "INSERT INTO Company_Info (CompanyName, Address1, Address2, City, State, ZipCode, WorkPhone, FaxPhone, Email, LateCharge, LateChargeDay, UseSecurity, LastRentRoll, LastLateFees) "
             strSQL = strSQL & "Values('" & CoName.Text.Replace("'", "''") & "', '" & CoAddr1.Text.Replace("'", "''") & "', '" & CoAddr2.Text.Replace("'", "''") & "', '" & CoCity.Text.Replace("'", "''") & "', '" & objState.Text.Replace("'", "''") & "', '" & ZipCode.Text.Replace("'", "''") & "', '" & CoPhone.Text.Replace("'", "''") & "', '" & CoFax.Text.Replace("'", "''") & "', '" & CoEmail.Text.Replace("'", "''") & "', " & LateAmt.Text & ", " & LateDay.Value & ", " & strUseSecurity & ", #" & dtRentRoll & "#, #" & dtLateFees & "# )"
             If updateDataSet(strSQL) = -1 Then
