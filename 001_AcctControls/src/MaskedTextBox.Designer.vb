@@ -7,6 +7,9 @@ Partial Public Class MaskedTextBox
             If Not (components Is Nothing) Then
                 components.Dispose()
             End If
+            If Not (ErrProv Is Nothing) Then
+                ErrProv.Dispose()
+            End If
         End If
         MyBase.Dispose(disposing)
     End Sub
