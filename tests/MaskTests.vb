@@ -30,7 +30,7 @@ Public Class MaskTests
     <InlineData(MaskedTextBox.MaskedTypes.Phone, "5551234567", "(555)123-4567")>
     <InlineData(MaskedTextBox.MaskedTypes.SSN, "012345678", "012-34-5678")>
     <InlineData(MaskedTextBox.MaskedTypes.Number, "1234567", "1,234,567")>
-    <InlineData(MaskedTextBox.MaskedTypes.ZipCode, "02134", "2134")>
+    <InlineData(MaskedTextBox.MaskedTypes.ZipCode, "02134", "02134")>
     Public Sub LeavingTheBoxFormatsWhatWasTyped(ByVal objMask As MaskedTextBox.MaskedTypes, ByVal strTyped As String, ByVal strShown As String)
         Dim box As New TypedBox With {.MaskType = objMask}
         box.Leave(strTyped)

@@ -127,8 +127,8 @@ Partial Public Class MaskedTextBox
                 Else
                     dVal = CDec(Value)
                 End If
-                ' Zero and empty input also give an empty string here.
-                Value = Format(dVal, "############")
+                ' Empty input gives an empty string here, and leading zeros are kept.
+                Value = Format(dVal, "############").PadLeft(Len(Value), "0"c)
 
         End Select
 
@@ -137,8 +137,8 @@ Partial Public Class MaskedTextBox
     End Sub
 
     Protected Overrides Sub OnKeyUp(ByVal e As System.Windows.Forms.KeyEventArgs)
-        ' The base is not called, so KeyUp handlers on this control never fire.
         e.Handled = True
+        MyBase.OnKeyUp(e)
     End Sub
 
     Protected Overrides Sub OnKeyPress(ByVal e As System.Windows.Forms.KeyPressEventArgs)
@@ -177,6 +177,7 @@ Partial Public Class MaskedTextBox
                 End Select
         End Select
 
+        MyBase.OnKeyPress(e)
     End Sub
 
     Protected Overrides Sub OnEnter(ByVal e As System.EventArgs)
@@ -202,12 +203,13 @@ Partial Public Class MaskedTextBox
             Case MaskedTypes.Number
         End Select
 
+        MyBase.OnEnter(e)
     End Sub
 
     Protected Overrides Sub OnLeave(ByVal e As System.EventArgs)
 
         ' If the text is not numeric, the assignment to num fails, num stays 0, and the formatting
-        ' below still runs.
+        ' below still runs, except for ZipCode, which is then left as typed.
         On Error Resume Next
 
         Dim num As Decimal, tmpDate As String
@@ -222,7 +224,9 @@ Partial Public Class MaskedTextBox
             Case MaskedTypes.Currency
                 Me.Text = Format(num, "###,###,##0.00")
             Case MaskedTypes.ZipCode
-                Me.Text = Format(num, "#########")
+                If IsNumeric(Me.Text) Then
+                    Me.Text = Format(num, "#########").PadLeft(Len(Me.Text), "0"c)
+                End If
             Case MaskedTypes.Percent
                 Me.Text = Format(num, "#0.00")
             Case MaskedTypes.MaskDt
@@ -281,12 +285,13 @@ Partial Public Class MaskedTextBox
                 Me.Text = Format(num, "###,###,###,###")
         End Select
 1:
+        MyBase.OnLeave(e)
     End Sub
 
     Protected Overrides Sub OnEnabledChanged(ByVal e As System.EventArgs)
-        ' Keeps the window background even when disabled. The base is not called, so
-        ' EnabledChanged handlers never fire.
+        ' Keeps the window background even when disabled.
         MyBase.BackColor = SystemColors.Window
+        MyBase.OnEnabledChanged(e)
 
     End Sub
 
