@@ -179,12 +179,14 @@ Friend Class AddOccup
                 Return False
             Else
                 strSQL = "Insert into Tenant_Info (SSN, FirstName, LastName, SetupDate) Values ('" & sqlQuote(SSN.Text) & "', '" & sqlQuote(FirstName.Text) & "', '" & sqlQuote(LastName.Text) & "', '" & dtTime & "')"
-                DataAccess.updateDataSet(strSQL)
+                If DataAccess.updateDataSet(strSQL) = -1 Then
+                    Return False
+                End If
                 ' The new row is found again by SSN plus both names. If several rows match, the
-                ' loop leaves the TenantId of the last one read.
+                ' loop leaves the highest TenantId, the row just inserted.
                 DataAccess.retrieveDataSet("Select TenantId From Tenant_Info Where SSN = '" & sqlQuote(SSN.Text) & "' and " & _
                 "FirstName = '" & sqlQuote(FirstName.Text) & "' and " & _
-                "LastName = '" & sqlQuote(LastName.Text) & "' ")
+                "LastName = '" & sqlQuote(LastName.Text) & "' Order By TenantId")
                 ' If no row is read, lngTenantID stays 0, and the update and cleanup deletes below
                 ' then target TenantId = 0.
                 If Global_Variables.objRows.IsClosed = False Then
@@ -233,6 +235,7 @@ Friend Class AddOccup
                 If DataAccess.updateDataSet(strSQL) = -1 Then
                     strSQL = "Delete from Tenant_Info Where TenantId = " & lngTenantID
                     DataAccess.updateDataSet(strSQL) 'Clean things up if we get an error
+                    Return False
                 End If
                 ' The tenant's unit and lease row, which Transfer tenant fills in.
                 DataAccess.updateDataSet("Insert into Tenant_UnitInfo (TenantId) Values (?)", lngTenantID)
