@@ -87,10 +87,16 @@ Public Class Adjustments
     Private Sub UnitNumber_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles UnitNumber.SelectedIndexChanged
         Dim Occu As String
         Try
+            If Me.UnitNumber.SelectedIndex < 0 Then
+                Exit Sub
+            End If
             retrieveDataSet("Select * From Tenant_Info where UnitId = " & ComboBox1.Items(Me.UnitNumber.SelectedIndex))
             Me.AddList.Items.Clear()
             ListBox1.Items.Clear()
             ListBox2.Items.Clear()
+            ' No resident is selected in the new list, so Save and Print wait for one.
+            Command0.Visible = False
+            Command1.Visible = False
             If Not objRows.IsClosed Then
                 While objRows.Read()
                     If objRows.Item("OccType") = 0 Then
@@ -212,7 +218,7 @@ Public Class Adjustments
 
             ' Apostrophes in names are doubled so the SQL string literal stays closed. Example:
             ' O'Neil becomes O''Neil.
-            Dim insert As String = "Insert into Post_Account (UnitId, FirstName, LastName, [Date], [Desc], PostType, Currency, CheckNo) VALUES (" & ComboBox1.Items(Me.UnitNumber.SelectedIndex) & ", '" & Replace(Me.FirstName, "'", "''") & "', '" & Replace(Me.LastName, "'", "''") & "', '" & Format(CDate(Me.DatePayment.Text), "MM/dd/yyyy") & "', 'Received a payment from " & Replace(Me.FirstName, "'", "''") & " " & Replace(Me.LastName, "'", "''") & ".', '" & strType & "', " & CDec(Me.TotalPaid.Text) & ", '') "
+            Dim insert As String = "Insert into Post_Account (UnitId, FirstName, LastName, [Date], [Desc], PostType, Currency, CheckNo) VALUES (" & ComboBox1.Items(Me.UnitNumber.SelectedIndex) & ", '" & Replace(Me.FirstName, "'", "''") & "', '" & Replace(Me.LastName, "'", "''") & "', '" & CDate(Me.DatePayment.Text).ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "', 'Received a payment from " & Replace(Me.FirstName, "'", "''") & " " & Replace(Me.LastName, "'", "''") & ".', '" & strType & "', " & CDec(Me.TotalPaid.Text).ToString(System.Globalization.CultureInfo.InvariantCulture) & ", '') "
 
             If DataAccess.updateDataSet(insert) = -1 Then
                 Return False
