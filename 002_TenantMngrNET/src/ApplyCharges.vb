@@ -141,6 +141,11 @@ Public Class ApplyCharges
                 If updateDataSet(Str) = -1 Then
                     Exit Sub
                 End If
+                ' A saved unit's charges are cleared so that saving again does not re-add them.
+                ListView1.Items(x).SubItems(3).Text = "0.00"
+                ListView1.Items(x).SubItems(4).Text = "0.00"
+                ListView1.Items(x).SubItems(5).Text = "0.00"
+                ListView1.Items(x).SubItems(6).Text = "0.00"
             Next
             ' LastLateFees is stamped only after Apply Late Fees was clicked, even if no unit
             ' qualified.
