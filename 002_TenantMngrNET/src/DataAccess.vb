@@ -47,7 +47,7 @@ Module DataAccess
         Try
 
             If dp.Decrypt(retrieveRegKey("Software\DordeTia Software\@WorkTools\Settings", "Type"), DataProtection.Store.USE_LOCAL_MACHINE_STORE) = "SQL" Then
-                strSQL = strSQL.Replace("#", "'")
+                strSQL = convertDateDelimiters(strSQL)
             End If
 
             cmdCommand = New OleDb.OleDbCommand(strSQL, objOleDB)
@@ -119,7 +119,7 @@ Module DataAccess
         Try
 
             If dp.Decrypt(retrieveRegKey("Software\DordeTia Software\@WorkTools\Settings", "Type"), DataProtection.Store.USE_LOCAL_MACHINE_STORE) = "SQL" Then
-                strSQL = strSQL.Replace("#", "'")
+                strSQL = convertDateDelimiters(strSQL)
             End If
 
             cmdCommand = New OleDb.OleDbCommand(strSQL, objOleDB2)
@@ -160,7 +160,7 @@ Module DataAccess
             Dim intRes As Integer
 
             If dp.Decrypt(retrieveRegKey("Software\DordeTia Software\@WorkTools\Settings", "Type"), DataProtection.Store.USE_LOCAL_MACHINE_STORE) = "SQL" Then
-                strSQL = strSQL.Replace("#", "'")
+                strSQL = convertDateDelimiters(strSQL)
             End If
 
             objCommand = New OleDb.OleDbCommand(strSQL, objOleDB)
@@ -225,7 +225,7 @@ Module DataAccess
             Dim RegKey As Microsoft.Win32.RegistryKey
             Dim strTemp As String
 
-            RegKey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey(strLocation, True)
+            RegKey = Microsoft.Win32.Registry.LocalMachine.OpenSubKey(strLocation)
             strTemp = RegKey.GetValue(strName, "")
             RegKey.Close()
 
@@ -252,4 +252,20 @@ Module DataAccess
         End Try
 
     End Sub
+
+    Private Function convertDateDelimiters(ByVal strSQL As String) As String
+        Dim sb As New System.Text.StringBuilder(strSQL.Length)
+        Dim blnInString As Boolean = False
+        For Each c As Char In strSQL
+            If c = "'"c Then
+                blnInString = Not blnInString
+            End If
+            If c = "#"c AndAlso Not blnInString Then
+                sb.Append("'"c)
+            Else
+                sb.Append(c)
+            End If
+        Next
+        Return sb.ToString()
+    End Function
 End Module
