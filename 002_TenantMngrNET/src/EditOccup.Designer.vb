@@ -548,7 +548,7 @@ Partial Class EditOccup
         Me.EmpWorkPhone.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.EmpWorkPhone.Location = New System.Drawing.Point(128, 272)
         Me.EmpWorkPhone.MaskType = AcctControls.MaskedTextBox.MaskedTypes.Phone
-        Me.EmpWorkPhone.MaxLength = 11
+        Me.EmpWorkPhone.MaxLength = 12
         Me.EmpWorkPhone.Name = "EmpWorkPhone"
         Me.EmpWorkPhone.Size = New System.Drawing.Size(128, 20)
         Me.EmpWorkPhone.TabIndex = 11
