@@ -97,12 +97,17 @@ Friend Class EnterPayment
 
 			Dim TypeName As String
 
-			'Okay, let's find the tenants associated with this apartment unit
-			retrieveDataSet("Select * From Tenant_Info where UnitId = " & ComboBox1.Items(UnitNumber.SelectedIndex))
-
 			AddList.Items.Clear()
 			ListBox1.Items.Clear()
 			ListBox2.Items.Clear()
+			' No resident is selected in the new list, so Save and Print wait for one.
+			Command0.Visible = False
+			Command1.Visible = False
+
+			If UnitNumber.SelectedIndex < 0 Then Exit Sub
+
+			'Okay, let's find the tenants associated with this apartment unit
+			retrieveDataSet("Select * From Tenant_Info where UnitId = " & ComboBox1.Items(UnitNumber.SelectedIndex))
 
 			If Not objRows.IsClosed Then
 				Do While objRows.Read
@@ -220,7 +225,7 @@ Friend Class EnterPayment
 
 			'Set the deposit date only if there was any amount taken off of rent.
 			If Val(Strip_Char(RentPaid.Text)) > 0 Then
-				strSql = strSql & "DepositDate = #" & CStr(Today) & "#, "
+				strSql = strSql & "DepositDate = #" & Today.ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#, "
 			End If
 
 			'Reset the date.  Here, we want to see whether we've paid the FULL amount due.  That
@@ -228,7 +233,7 @@ Friend Class EnterPayment
 			If Val(Strip_Char(RentPaid.Text)) = Val(Strip_Char(_Label2_0.Text)) Then
 				' This is the first day of next month. A payment made on 15 March sets DateDue to
 				' 04/01; on 31 January, DateAdd gives the end of February, so the result is 02/01.
-				strSql = strSql & "DateDue = #" & Format(DateAdd(DateInterval.Month, 1, Today), "MM/01/yyyy") & "#, "
+				strSql = strSql & "DateDue = #" & DateAdd(DateInterval.Month, 1, Today).ToString("MM/01/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "#, "
 			End If
 
 			' LateFees is appended last so the optional date clauses above can each end with ", "
@@ -258,7 +263,7 @@ Friend Class EnterPayment
 
 			' Apostrophes in the names and the check number are doubled for the SQL string
 			' literals. The posting date is DatePayment, and the amount posted is TotalPaid.
-			strSql = "Insert into Post_Account (UnitId, FirstName, LastName, [Date], [Desc], PostType, Currency, CheckNo) VALUES (" & ComboBox1.Items(UnitNumber.SelectedIndex) & ", '" & Replace(FirstName, "'", "''") & "', '" & Replace(LastName, "'", "''") & "', '" & Format(CDate(DatePayment.Text), "MM/dd/yyyy") & "', '" & "Received a payment from " & Replace(FirstName, "'", "''") & " " & Replace(LastName, "'", "''") & ".', " & "'Debit', " & CDec(TotalPaid.Text) & ", '" & Replace(CheckNo.Text, "'", "''") & "') "
+			strSql = "Insert into Post_Account (UnitId, FirstName, LastName, [Date], [Desc], PostType, Currency, CheckNo) VALUES (" & ComboBox1.Items(UnitNumber.SelectedIndex) & ", '" & Replace(FirstName, "'", "''") & "', '" & Replace(LastName, "'", "''") & "', '" & CDate(DatePayment.Text).ToString("MM/dd/yyyy", System.Globalization.CultureInfo.InvariantCulture) & "', '" & "Received a payment from " & Replace(FirstName, "'", "''") & " " & Replace(LastName, "'", "''") & ".', " & "'Debit', " & Str(CDec(TotalPaid.Text)) & ", '" & Replace(CheckNo.Text, "'", "''") & "') "
 
 			If updateDataSet(strSql) = -1 Then
 				SavePostAccount = False
