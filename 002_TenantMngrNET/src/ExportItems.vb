@@ -61,6 +61,7 @@ Public Class ExportItems
     ''' exception.
     ''' </summary>
     Private Function exportQIF() As Boolean
+        Dim objBTXT As IO.StreamWriter = Nothing
         Try
             strLocation = FileLocation.Text
             If strLocation = "" Then
@@ -68,7 +69,7 @@ Public Class ExportItems
                 exportQIF = False
                 Exit Function
             End If
-            Dim objBTXT As IO.StreamWriter = IO.File.CreateText(strLocation)
+            objBTXT = IO.File.CreateText(strLocation)
             Dim strData As String
             objBTXT.WriteLine("!Type:Bank")
             ' Jet date literals between # signs are read month first, so the invariant culture
@@ -109,6 +110,11 @@ Public Class ExportItems
             exportQIF = True
         Catch ex As Exception
             exportQIF = False
+            If Global_Variables.objRows IsNot Nothing AndAlso Not Global_Variables.objRows.IsClosed Then
+                Global_Variables.objRows.Close()
+            End If
+            If objBTXT IsNot Nothing Then objBTXT.Close()
+            ErrorHandler.handleError(ex, True)
         End Try
     End Function
 
