@@ -9,7 +9,7 @@ Module Formatting
         If dol > 0 Then Mid$(hld_str, dol) = " "
 
         comma = InStr(hld_str, ",")
-        If comma > 0 Then Mid$(hld_str, comma) = " "
+        If comma > 0 Then hld_str = Replace(hld_str, ",", "")
 
         Strip_Char = hld_str
 
