@@ -103,6 +103,9 @@ Public Class LeaseRenewal
             ' combobox1 holds each unit's UnitId at the same index as its display text in
             ' UnitNumber, so the selected index gives the key. retrieveSettings must fill both
             ' lists in the same order.
+            If Me.UnitNumber.SelectedIndex < 0 Then
+                Exit Sub
+            End If
             strSQL = "Select * From Tenant_Info Where UnitId = " & Me.combobox1.Items(Me.UnitNumber.SelectedIndex)
             retrieveDataSet(strSQL)
             If Not objRows.IsClosed Then
