@@ -101,7 +101,11 @@ Public Class MonthlyCredit
         Try
 
 
-            If ListView1.Items.Count > 0 Then
+            If blnEditingFloorplan = True Then
+                ' Keep the credit being edited selected until it is saved or cancelled.
+            ElseIf ListView1.Items.Count > 0 Then
+                intSelected = 0
+                intIndex = -1
                 Dim i As Integer
                 For i = 0 To ListView1.Items.Count - 1
                     If ListView1.Items(i).Selected = True Then
