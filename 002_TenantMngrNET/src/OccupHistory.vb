@@ -156,6 +156,9 @@ Friend Class OccupHistory
             ' Get rid of everything in the list
             ListView1.Items.Clear()
 
+            ' Nothing more to show while no tenant is selected
+            If AddList.SelectedIndex < 0 Then Exit Sub
+
             ' Collect the transactions done with this tenant
             DataAccess.retrieveDataSet("Select * From Post_Account where UnitId = " _
                 & AddCombo1.Items.Item(UnitNumber.SelectedIndex) _
