@@ -55,6 +55,7 @@ Public Class SQLAdmin
 
             conn.Close()
             conn = Nothing
+            Return True
 
         Catch ex As Exception
             handleError(ex, True)
@@ -108,7 +109,7 @@ Public Class SQLAdmin
             Return strReturn
 
         Catch ex As Exception
-            Return ""
+            Throw
         End Try
     End Function
 
