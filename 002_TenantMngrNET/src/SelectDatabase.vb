@@ -110,8 +110,9 @@ Public Class SelectDatabase
 
             Dim objCommand As OleDbCommand
 
-            Dim objReader As OleDbDataReader
+            Dim objReader As OleDbDataReader = Nothing
 
+            Try
             'Open connection with sql server.
             objConnectWork.Open()
 
@@ -138,7 +139,10 @@ Public Class SelectDatabase
             objCommand = Nothing 'catch to be sure that we are flushing out this info
 
             'End namedreader's session tied to selected connection.
-            objConnectWork.Close()
+            Finally
+                If Not objReader Is Nothing Then objReader.Close()
+                objConnectWork.Close()
+            End Try
 
             'kill the connection object
             objConnectWork = Nothing
