@@ -101,6 +101,7 @@ Public Class Setup_Wizard
         Dim strPassword As String
         Dim strEncrypt As String
         Dim strTrans As String
+        Dim strLateAmt As String
 
         Try
             If CoName.Text = "" Then
@@ -142,14 +143,16 @@ Public Class Setup_Wizard
                 strUseSecurity = "0"
             End If
 
+            If LateAmt.Text = "" Then LateAmt.Text = "0.00"
+            strLateAmt = CDec(LateAmt.Text).ToString(System.Globalization.CultureInfo.InvariantCulture)
+
             strSQL = "Delete From Company_Info"
             If updateDataSet(strSQL) = -1 Then
                 Return False
             End If
 
-            If LateAmt.Text = "" Then LateAmt.Text = "0.00"
             strSQL = "INSERT INTO Company_Info (CompanyName, Address1, Address2, City, State, ZipCode, WorkPhone, FaxPhone, Email, LateCharge, LateChargeDay, UseSecurity, LastRentRoll, LastLateFees) "
-            strSQL = strSQL & "Values('" & CoName.Text.Replace("'", "''") & "', '" & CoAddr1.Text.Replace("'", "''") & "', '" & CoAddr2.Text.Replace("'", "''") & "', '" & CoCity.Text.Replace("'", "''") & "', '" & objState.Text.Replace("'", "''") & "', '" & ZipCode.Text.Replace("'", "''") & "', '" & CoPhone.Text.Replace("'", "''") & "', '" & CoFax.Text.Replace("'", "''") & "', '" & CoEmail.Text.Replace("'", "''") & "', " & LateAmt.Text & ", " & LateDay.Value & ", " & strUseSecurity & ", #" & dtRentRoll & "#, #" & dtLateFees & "# )"
+            strSQL = strSQL & "Values('" & CoName.Text.Replace("'", "''") & "', '" & CoAddr1.Text.Replace("'", "''") & "', '" & CoAddr2.Text.Replace("'", "''") & "', '" & CoCity.Text.Replace("'", "''") & "', '" & objState.Text.Replace("'", "''") & "', '" & ZipCode.Text.Replace("'", "''") & "', '" & CoPhone.Text.Replace("'", "''") & "', '" & CoFax.Text.Replace("'", "''") & "', '" & CoEmail.Text.Replace("'", "''") & "', " & strLateAmt & ", " & LateDay.Value & ", " & strUseSecurity & ", #" & dtRentRoll & "#, #" & dtLateFees & "# )"
             If updateDataSet(strSQL) = -1 Then
                 Return False
             End If
