@@ -31,6 +31,7 @@ Public Class MaskTests
     <InlineData(MaskedTextBox.MaskedTypes.SSN, "012345678", "012-34-5678")>
     <InlineData(MaskedTextBox.MaskedTypes.Number, "1234567", "1,234,567")>
     <InlineData(MaskedTextBox.MaskedTypes.ZipCode, "02134", "02134")>
+    <InlineData(MaskedTextBox.MaskedTypes.ZipCode, "02134-1234", "02134-1234")>
     Public Sub LeavingTheBoxFormatsWhatWasTyped(ByVal objMask As MaskedTextBox.MaskedTypes, ByVal strTyped As String, ByVal strShown As String)
         Dim box As New TypedBox With {.MaskType = objMask}
         box.Leave(strTyped)

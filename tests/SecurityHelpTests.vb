@@ -124,6 +124,16 @@ Public Class SecurityHelpTests
                   End Sub)
         Assert.Equal("@WorkTools [Birch Homes]", Startup.DefInst.Text)
         Assert.Equal(dtFirst, dtRentRoll)
+        ' Saved again with a # in the name and a late charge shown with a thousands separator.
+        Answering(DialogResult.OK, Sub() ClickItem("mnuProperties"), Nothing,
+                  Sub(f)
+                      Dim objSetup As Setup_Wizard = f
+                      objSetup.CoName.Text = "Birch Homes #2"
+                      objSetup.LateAmt.Text = "1,500.00"
+                      objSetup.NextButton.PerformClick()
+                      If objSetup.Visible Then objSetup.Close_Button.PerformClick()
+                  End Sub)
+        Assert.Equal("@WorkTools [Birch Homes #2]", Startup.DefInst.Text)
     End Sub
 
     <Fact>

@@ -139,12 +139,17 @@ Public Class UnitPaymentTests
     <Fact>
     Public Sub APaymentWhoseAmountDiffersFromItsTotalIsRefused()
         PropertyWithTenant()
+        Exec("INSERT INTO Units (Address, Unit, Rent) VALUES ('10 Elm St', '2', 900)")
         Dim frm As EnterPayment = PaymentScreen()
         frm.Amount.Text = "900.00"
         Dim colMessages As List(Of String) = Answering(DialogResult.OK, Sub() frm.Command0.PerformClick())
         Assert.Equal("Please ensure that the amount received and total paid equal.", colMessages.Single())
         Assert.Equal(1200.0, Scalar(strFile, "SELECT Rent FROM Units_Account"))
         Assert.Equal(0L, Scalar(strFile, "SELECT Count(*) FROM Post_Account"))
+        ' Another unit chosen: no resident is selected, so there is nothing to save under Ann's name.
+        Assert.True(frm.Command0.Visible)
+        frm.UnitNumber.SelectedIndex = 1
+        Assert.False(frm.Command0.Visible)
         frm.Close()
     End Sub
 
@@ -176,7 +181,10 @@ Public Class UnitPaymentTests
         ClickPopup("creditPopup", "popAddCredit")
         ClickPopup("creditPopup", "popAddCredit")
         SelectRow(frm.ListView1, 0, "MouseUp")
+        Dim objEdited As Object = frm.ListView1.Items(0).Tag
         ClickPopup("creditPopup", "popEditCredit")
+        ' A click on the other credit while editing does not make the save overwrite it.
+        SelectRow(frm.ListView1, 1, "MouseUp")
         frm.CreditName.Text = "Employee"
         frm.CreditAmt.Text = "50.00"
         frm.StartDate.Value = #1/1/2026#
@@ -187,6 +195,7 @@ Public Class UnitPaymentTests
 
         Assert.Equal(1L, Scalar(strFile, "SELECT Count(*) FROM Units_Credit"))
         Assert.Equal(50.0, Scalar(strFile, "SELECT Credit FROM Units_Credit WHERE CreditName = 'Employee'"))
+        Assert.Equal(objEdited, Scalar(strFile, "SELECT CreditId FROM Units_Credit WHERE CreditName = 'Employee'"))
         Assert.Equal(#1/1/2026#, Scalar(strFile, "SELECT StartDate FROM Units_Credit"))
         frm.Close()
     End Sub
