@@ -3,7 +3,7 @@ Imports AcctControls
 Public Class MonthlyCredit
     Inherits System.Windows.Forms.Form
     Private UnitFound As Boolean
-    Private blnEditingFloorplan As Boolean = False
+    Private blnEditingCredit As Boolean = False
 
     Private intSelected As Long
     Private intIndex As Integer
@@ -101,7 +101,7 @@ Public Class MonthlyCredit
         Try
 
 
-            If blnEditingFloorplan = True Then
+            If blnEditingCredit = True Then
                 ' Keep the credit being edited selected until it is saved or cancelled.
             ElseIf ListView1.Items.Count > 0 Then
                 intSelected = 0
@@ -134,7 +134,7 @@ Public Class MonthlyCredit
         Try
             Save_Button.Visible = False
             Close_Button.Text = "Close"
-            blnEditingFloorplan = False
+            blnEditingCredit = False
             intSelected = 0
             intIndex = -1
             ListView1.Items.Clear()
@@ -207,7 +207,7 @@ Public Class MonthlyCredit
 
             Save_Button.Visible = True
             Close_Button.Text = "Cancel"
-            blnEditingFloorplan = True
+            blnEditingCredit = True
             ' Save writes back to this same CreditId, so intSelected must not change while
             ' editing.
             retrieveDataSet("Select * From Units_Credit WHERE CreditId = " & CStr(intSelected))
@@ -254,11 +254,11 @@ Public Class MonthlyCredit
 
             ' While editing, this button acts as Cancel and only clears the fields. It closes the
             ' form only when not editing.
-            If blnEditingFloorplan = True Then
+            If blnEditingCredit = True Then
                 If MsgBox("Are you sure you wish to cancel editing this credit?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question) = MsgBoxResult.Yes Then
                     Save_Button.Visible = False
                     Close_Button.Text = "Close"
-                    blnEditingFloorplan = False
+                    blnEditingCredit = False
                     intSelected = 0
                     CreditName.Text = ""
                     FirstName.Text = ""
