@@ -1,4 +1,4 @@
-''' <summary>Job 1 to the main window, and the main window's own tasks (jobs 6 to 8, 12, 39 to 42).</summary>
+''' <summary>The start to the main window, and the main window's own tasks.</summary>
 <Collection("Program")>
 Public Class MainWindowTests
 

@@ -1,4 +1,4 @@
-''' <summary>Jobs 29 to 38 and the lease agreement: each report built, laid out and shown in the preview.</summary>
+''' <summary>The reports and the lease agreement: each report built, laid out and shown in the preview.</summary>
 <Collection("Program")>
 Public Class ReportTests
 

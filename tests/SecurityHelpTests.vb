@@ -1,4 +1,4 @@
-''' <summary>Jobs 2 to 5 and 9 to 11: security and the login, the SQL Server property, export, the Help menu.</summary>
+''' <summary>Security and the login, the SQL Server property, export, the Help menu.</summary>
 <Collection("Program")>
 Public Class SecurityHelpTests
 

@@ -1,4 +1,4 @@
-''' <summary>Job 1 up to the licence: the trial that starts on the first run, and a wrong serial refused.</summary>
+''' <summary>Start up to the licence: the trial that starts on the first run, and a wrong serial refused.</summary>
 <Collection("Program")>
 Public Class StartTests
 

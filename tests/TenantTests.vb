@@ -1,4 +1,4 @@
-''' <summary>Jobs 16 to 23: the tenant screens opened from the Tenants menu.</summary>
+''' <summary>The tenant screens opened from the Tenants menu.</summary>
 <Collection("Program")>
 Public Class TenantTests
 

@@ -1,4 +1,4 @@
-''' <summary>Jobs 14, 15 and 24 to 28: the unit and payment screens opened from the menu.</summary>
+''' <summary>The unit and payment screens opened from the menu.</summary>
 <Collection("Program")>
 Public Class UnitPaymentTests
 
