@@ -283,14 +283,13 @@ Friend Class EnterPayment
 			UnitNumber.SelectedIndex = -1
 			AddList.Items.Clear()
 
-			'UPDATE # 5 - AUGUST 2008
 			'ALL OF THESE FIELDS WILL RESET TO "0.00" NOT "0".
 			RentPaid.Text = "0.00"
 			DepositPaid.Text = "0.00"
 			LateCharge.Text = "0.00"
 			OtherPaid.Text = "0.00"
 			TotalPaid.Text = "0.00"
-			'UPDATE #3 ALL OF THE FIELDS BESIDES THE LABELS (WHICH ARE READ ONLY) AND THE ADD-LIST ARE SUPPOSED TO BE CLEARED
+			'ALL OF THE FIELDS BESIDES THE LABELS (WHICH ARE READ ONLY) AND THE ADD-LIST ARE SUPPOSED TO BE CLEARED
 			CheckNo.Text = ""
 			_Label2_0.Text = "$0.00"
 			_Label2_1.Text = "$0.00"
