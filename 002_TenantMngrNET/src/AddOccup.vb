@@ -148,8 +148,8 @@ Friend Class AddOccup
    Private Sub Close_Button_Click(ByVal sender As System.Object, _
                          ByVal e As System.EventArgs) Handles Close_Button.Click
       Try
-         ' 36 is YesNo (4) plus Question (32). The wizard closes only on Yes.
-         If MsgBox("Are you sure you wish to cancel this wizard?", 36) = vbYes Then Me.Close()
+         ' The wizard closes only on Yes.
+         If MsgBox("Are you sure you wish to cancel this wizard?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question) = vbYes Then Me.Close()
       Catch ex As Exception
 
       End Try

@@ -176,9 +176,8 @@ Public Class Unit
     Private Sub Close_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Close_Button.Click
         Try
             If blnEditingUnits Then
-                ' 36 is Yes/No buttons (4) plus the question icon (32). Answering No leaves
-                ' editing in progress.
-                If MsgBox("Are you sure you wish to cancel editing this unit?", 36) = vbYes Then
+                ' Answering No leaves editing in progress.
+                If MsgBox("Are you sure you wish to cancel editing this unit?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question) = vbYes Then
                     clearFields()
                     Exit Sub
                 End If
@@ -445,7 +444,7 @@ Public Class Unit
         Try
             ' intIndex must come from a list click. After a reset it is -1, the lookup throws, and
             ' the error goes to the handler.
-            If MsgBox("Are you sure that you want to delete this unit, " & ListView1.Items(intIndex).Text & "?", 36) = vbYes Then
+            If MsgBox("Are you sure that you want to delete this unit, " & ListView1.Items(intIndex).Text & "?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question) = vbYes Then
                 strQuery = "DELETE FROM Units WHERE UnitId = " & intSelected
                 DataAccess.updateDataSet(strQuery)
                 strQuery = "DELETE FROM Units_IncludedItems WHERE UnitId = " & intSelected
