@@ -113,33 +113,32 @@ Public Class SelectDatabase
             Dim objReader As OleDbDataReader = Nothing
 
             Try
-            'Open connection with sql server.
-            objConnectWork.Open()
+                'Open connection with sql server.
+                objConnectWork.Open()
 
-            Dim dbName As String
-            ' The list is cleared only after the connection opens, so a failed connection leaves
-            ' the previous list in place.
-            ListBox1.Items.Clear()
-            objCommand = New OleDbCommand("SELECT CATALOG_NAME FROM INFORMATION_SCHEMA.SCHEMATA", objConnectWork)
-            objReader = objCommand.ExecuteReader()
+                Dim dbName As String
+                ' The list is cleared only after the connection opens, so a failed connection leaves
+                ' the previous list in place.
+                ListBox1.Items.Clear()
+                objCommand = New OleDbCommand("SELECT CATALOG_NAME FROM INFORMATION_SCHEMA.SCHEMATA", objConnectWork)
+                objReader = objCommand.ExecuteReader()
 
-            If objReader.IsClosed = False Then
-                While objReader.Read
-                    dbName = CType(objReader.Item("CATALOG_NAME"), String)
-                    ' Only property databases are listed. The SQL Server system databases and the
-                    ' Northwind sample are skipped by name, and the comparison is case-sensitive.
-                    If dbName <> "master" And dbName <> "model" And dbName <> "msdb" And dbName <> "Northwind" And dbName <> "tempdb" Then
-                        ListBox1.Items.Add(dbName)
-                    End If
-                End While
-                objReader.Close()
-            End If
+                If objReader.IsClosed = False Then
+                    While objReader.Read
+                        dbName = CType(objReader.Item("CATALOG_NAME"), String)
+                        ' Only property databases are listed. The SQL Server system databases and the
+                        ' Northwind sample are skipped by name, and the comparison is case-sensitive.
+                        If dbName <> "master" And dbName <> "model" And dbName <> "msdb" And dbName <> "Northwind" And dbName <> "tempdb" Then
+                            ListBox1.Items.Add(dbName)
+                        End If
+                    End While
+                    objReader.Close()
+                End If
 
-            'end the recordset
-            objCommand = Nothing 'catch to be sure that we are flushing out this info
-
-            'End namedreader's session tied to selected connection.
+                'end the recordset
+                objCommand = Nothing 'catch to be sure that we are flushing out this info
             Finally
+                'End namedreader's session tied to selected connection.
                 If Not objReader Is Nothing Then objReader.Close()
                 objConnectWork.Close()
             End Try
