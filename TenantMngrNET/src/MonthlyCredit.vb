@@ -101,10 +101,10 @@ Public Class MonthlyCredit
         Try
 
 
-            If blnEditingCredit = True Then
-                ' Keep the credit being edited selected until it is saved or cancelled.
-            ElseIf ListView1.Items.Count > 0 Then
+            ' While a credit is being edited, Save keeps writing to it, whatever row is clicked.
+            If blnEditingCredit = False Then
                 intSelected = 0
+                ' An intIndex of -1 hides Edit and Delete in the context menu.
                 intIndex = -1
                 Dim i As Integer
                 For i = 0 To ListView1.Items.Count - 1
@@ -115,10 +115,6 @@ Public Class MonthlyCredit
                         intIndex = i
                     End If
                 Next
-            Else
-                intSelected = 0
-                ' An intIndex of -1 hides Edit and Delete in the context menu.
-                intIndex = -1
             End If
             EditContextMenu()
         Catch myException As Exception
