@@ -3,13 +3,11 @@ Module Formatting
     Public Function Strip_Char(ByVal hld_str As String) As String
 
         Dim dol As Long
-        Dim comma As Long
 
         dol = InStr(hld_str, "$")
         If dol > 0 Then Mid$(hld_str, dol) = " "
 
-        comma = InStr(hld_str, ",")
-        If comma > 0 Then hld_str = Replace(hld_str, ",", "")
+        hld_str = Replace(hld_str, ",", "")
 
         Strip_Char = hld_str
 
