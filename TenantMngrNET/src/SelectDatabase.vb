@@ -132,7 +132,6 @@ Public Class SelectDatabase
                             ListBox1.Items.Add(dbName)
                         End If
                     End While
-                    objReader.Close()
                 End If
 
                 'end the recordset
