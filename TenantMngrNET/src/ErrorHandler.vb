@@ -3,6 +3,9 @@ Module ErrorHandler
     Public Function handleError(ByVal e As System.Exception, Optional ByVal blnMsg As Boolean = True)
 
         Try
+            ' The file log comes first, so an event log that refuses the source does not lose it.
+            writeFile(e.StackTrace & " : " & e.Message)
+
             Dim sInfoSource As String
             Dim sInfoLogName As String
             Dim sLogTitle As String
@@ -19,8 +22,6 @@ Module ErrorHandler
 
             ' Write a message to the event log.
             oEventLog.WriteEntry(sLogTitle, EventLogEntryType.Error)
-
-            writeFile(e.StackTrace & " : " & e.Message)
 
         Catch ex As Exception
 
