@@ -12,9 +12,8 @@ Public Class LeaseRenewalReport
 
 #Region "ActiveReports Designer generated code"
     Private Sub InitializeReport()
-        ' Resolves the layout resource relative to this type, so the name must match the embedded
-        ' layout file.
-        LoadLayout(Me.GetType(), "LeaseRenewal.rpx")
+        ' The layout resource is named by the root namespace and the embedded layout file.
+        LoadLayout(Me.GetType(), "TenantMngr.NET.LeaseRenewal.rpx")
     End Sub
 #End Region
 
