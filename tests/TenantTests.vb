@@ -7,7 +7,7 @@ Public Class TenantTests
     ''' <summary>Unit 1 let to Ann Lee (with her demographics), unit 2 vacant; the main window open.</summary>
     Private Sub PropertyWithTenant()
         strFile = NewProperty()
-        Exec("INSERT INTO Units (Address, Unit, Rent, Deposit, Occupied) VALUES ('10 Elm St', '1', 1200, 500, 1)")
+        Exec("INSERT INTO Units (Address, Unit, Rent, Deposit, Occupied) VALUES ('10 Elm & Oak', '1', 1200, 500, 1)")
         Exec("INSERT INTO Units (Address, Unit, Rent, Deposit, Occupied) VALUES ('10 Elm St', '2', 900, 400, 0)")
         Exec("INSERT INTO Units_Account (UnitId, Rent, LeaseBegins, LeaseExpiration, LeaseTerm, DepositDate) VALUES (1, 0, #01/01/2026#, #12/31/2026#, 12, #01/01/2026#)")
         Exec("INSERT INTO Units_Account (UnitId) VALUES (2)")

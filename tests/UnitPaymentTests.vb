@@ -7,7 +7,7 @@ Public Class UnitPaymentTests
     ''' <summary>Unit 1 (rent 1200 owed) let to Ann Lee; the main window open.</summary>
     Private Sub PropertyWithTenant()
         strFile = NewProperty()
-        Exec("INSERT INTO Units (Address, Unit, Rent, Occupied) VALUES ('10 Elm St', '1', 1200, 1)")
+        Exec("INSERT INTO Units (Address, Unit, Rent, Occupied) VALUES ('10 Elm & Oak', '1', 1200, 1)")
         Exec("INSERT INTO Units_Account (UnitId, Rent) VALUES (1, 1200)")
         Exec("INSERT INTO Tenant_Info (UnitId, FirstName, LastName, OccType) VALUES (1, 'Ann', 'Lee', 1)")
         OpenMainWindow()
@@ -131,7 +131,7 @@ Public Class UnitPaymentTests
         Assert.Equal(200.0, Scalar(strFile, "SELECT Rent FROM Units_Account WHERE UnitId = 1"))
         Assert.Equal(1000.0, Scalar(strFile, "SELECT Currency FROM Post_Account WHERE FirstName = 'Ann'"))
         Assert.Equal(Today.AddDays(-14), Scalar(strFile, "SELECT [Date] FROM Post_Account"))
-        Assert.Contains("10 Elm St, 1             Ann Lee [Current]          $1,000.00", strReceipt)
+        Assert.Contains("10 Elm & Oak, 1          Ann Lee [Current]          $1,000.00", strReceipt)
         Assert.Contains("Check No:   101", strReceipt)
         frm.Close()
     End Sub

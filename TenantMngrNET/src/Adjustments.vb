@@ -156,8 +156,8 @@ Public Class Adjustments
             Dim strData As String = ""
             strData += "<ParamBlock>"
             strData += "<Data>"
-            strData += "<Param1>" & Me.UnitNumber.Text & "</Param1>"
-            strData = strData & ("<Param2>" & AddList.SelectedItem & "</Param2>")
+            strData += "<Param1>" & safeData(Me.UnitNumber.Text) & "</Param1>"
+            strData = strData & ("<Param2>" & safeData(AddList.SelectedItem) & "</Param2>")
 
             strData += "<Param3>" & Format(CDec(Me.RentPaid.Text), "$###,###,##0.00") & "</Param3>"
             strData += "<Param4>" & Format(CDec(Me.DepositPaid.Text), "$###,###,##0.00") & "</Param4>"

@@ -188,10 +188,10 @@ Friend Class EnterPayment
 
             'For each parameter, we will have to set up a tag encased between our params.
 
-            paramBlock = paramBlock & "<Param1>" & UnitNumber.Text & "</Param1>"    'FullName
+            paramBlock = paramBlock & "<Param1>" & safeData(UnitNumber.Text) & "</Param1>"    'FullName
             ' Param1 carries the unit text and Param2 the selected resident line, including its
             ' [type] suffix.
-            paramBlock = paramBlock & "<Param2>" & CStr(AddList.SelectedItem) & "</Param2>"  'Unit Num
+            paramBlock = paramBlock & "<Param2>" & safeData(CStr(AddList.SelectedItem)) & "</Param2>"  'Unit Num
             paramBlock = paramBlock & "<Param3>" & Format(CDec(RentPaid.Text), "$###,###,##0.00") & "</Param3>"				   'Rent Due
             paramBlock = paramBlock & "<Param4>" & Format(CDec(DepositPaid.Text), "$###,###,##0.00") & "</Param4>"				   'Deposit Due
             paramBlock = paramBlock & "<Param5>" & Format(CDec(LateCharge.Text), "$###,###,##0.00") & "</Param5>"					   'Late Charge

@@ -265,7 +265,7 @@ Friend Class OccupHistory
 
         ' Prints the history the list shows through the report preview, as View payments does:
         ' the unit and resident as the heading, one row per entry with its debit or credit.
-        Dim strParams As String = "<ExtraData><Field1>" & UnitNumber.Text & "</Field1><Field2>" & AddList.Text & "</Field2></ExtraData><ParamBlock>"
+        Dim strParams As String = "<ExtraData><Field1>" & safeData(UnitNumber.Text) & "</Field1><Field2>" & safeData(AddList.Text) & "</Field2></ExtraData><ParamBlock>"
         For Each objRow As ListViewItem In ListView1.Items
             strParams &= "<Data><Param1>" & objRow.Text & "</Param1><Param2>" & objRow.SubItems(1).Text & "</Param2>"
             If objRow.SubItems(2).Text <> "" Then

@@ -90,16 +90,16 @@ L0:
     End Function
 
     ''' <summary>
-    ''' Only "&amp;" is rewritten, as "&amp;amp;". Every other character passes through unchanged.
+    ''' Only "&amp;" and "&lt;" are rewritten, as "&amp;amp;" and "&amp;lt;". Every other character passes through unchanged.
     ''' </summary>
-    Public Function safeData(ByRef strText As String) As String
+    Public Function safeData(ByVal strText As String) As String
 
         'this function is used to sanitize/encode the Data for the xml
         'document so that it won't mess with the xml
 
         On Error Resume Next
 
-        Return Replace(strText, "&", "&amp;")
+        Return Replace(Replace(strText, "&", "&amp;"), "<", "&lt;")
 
     End Function
 #End Region
@@ -452,7 +452,7 @@ L0:
                 Do While objRows.Read()
 
                     strXMLBlock = strXMLBlock & "<Data>"
-                    strXMLBlock = strXMLBlock & "<Param1>" & objRows("Addr") & "</Param1>"
+                    strXMLBlock = strXMLBlock & "<Param1>" & safeData(objRows("Addr").ToString) & "</Param1>"
                     ' "$###,###,##0.00" turns 1234.5 into "$1,234.50" and zero into "$0.00". The
                     ' pattern without "$" gives "1,234.50".
                     strXMLBlock = strXMLBlock & "<Param2>" & Format(objRows("Rent"), "$###,###,##0.00") & "</Param2>"
@@ -490,8 +490,8 @@ L0:
                 Do While objRows.Read()
 
                     strXMLBlock = strXMLBlock & "<Data>"
-                    strXMLBlock = strXMLBlock & "<Param1>" & objRows("Name") & "</Param1>"
-                    strXMLBlock = strXMLBlock & "<Param2>" & objRows("Addr") & "</Param2>"
+                    strXMLBlock = strXMLBlock & "<Param1>" & safeData(objRows("Name").ToString) & "</Param1>"
+                    strXMLBlock = strXMLBlock & "<Param2>" & safeData(objRows("Addr").ToString) & "</Param2>"
                     strXMLBlock = strXMLBlock & "<Param3>" & Format(objRows("LeaseBegins"), "MM/dd/yyyy") & "</Param3>"
                     strXMLBlock = strXMLBlock & "<Param4>" & Format(objRows("LeaseExpiration"), "MM/dd/yyyy") & "</Param4>"
                     strXMLBlock = strXMLBlock & "<Param5>" & objRows("LeaseTerm") & "</Param5>"
@@ -533,8 +533,8 @@ L0:
                 Do While objRows.Read()
 
                     strXMLBlock = strXMLBlock & "<Data>"
-                    strXMLBlock = strXMLBlock & "<Param1>" & objRows("Name") & "</Param1>"
-                    strXMLBlock = strXMLBlock & "<Param2>" & objRows("Addr") & "</Param2>"
+                    strXMLBlock = strXMLBlock & "<Param1>" & safeData(objRows("Name").ToString) & "</Param1>"
+                    strXMLBlock = strXMLBlock & "<Param2>" & safeData(objRows("Addr").ToString) & "</Param2>"
                     strXMLBlock = strXMLBlock & "<Param3>" & Format(objRows("Rent"), "###,###,##0.00") & "</Param3>"
                     strXMLBlock = strXMLBlock & "<Param4>" & Format(objRows("Deposit"), "###,###,##0.00") & "</Param4>"
                     strXMLBlock = strXMLBlock & "<Param5>" & Format(objRows("PetDeposit"), "###,###,##0.00") & "</Param5>"
@@ -708,7 +708,7 @@ L0:
                     ' This column is square feet divided by rent, e.g. 900 / 1200 = 0.75. That is
                     ' the reverse of RentSqFt in the unit report.
                     strXMLBlock = strXMLBlock & "<Param6>" & Format(objRows("SquareFoot") / objRows("Rent"), "###,###,##0.00") & "</Param6>"
-                    strXMLBlock = strXMLBlock & "<Param7>" & objRows("Comments") & "</Param7>"
+                    strXMLBlock = strXMLBlock & "<Param7>" & safeData(objRows("Comments").ToString) & "</Param7>"
                     strXMLBlock = strXMLBlock & "</Data>"
 
                 Loop
@@ -741,8 +741,8 @@ L0:
                 Do While objRows.Read()
 
                     strXMLBlock = strXMLBlock & "<Data>"
-                    strXMLBlock = strXMLBlock & "<Param1>" & objRows("Addr") & "</Param1>"
-                    strXMLBlock = strXMLBlock & "<Param2>" & objRows("Name") & "</Param2>"
+                    strXMLBlock = strXMLBlock & "<Param1>" & safeData(objRows("Addr").ToString) & "</Param1>"
+                    strXMLBlock = strXMLBlock & "<Param2>" & safeData(objRows("Name").ToString) & "</Param2>"
                     If objRows("OccType") = 0 Then
                         strXMLBlock = strXMLBlock & "<Param3>" & "Potential" & "</Param3>"
                     Else
@@ -782,7 +782,7 @@ L0:
                     Dim dteVacate As Date
 
                     strXMLBlock = strXMLBlock & "<Data>"
-                    strXMLBlock = strXMLBlock & "<Param1>" & objRows("Addr") & "</Param1>"
+                    strXMLBlock = strXMLBlock & "<Param1>" & safeData(objRows("Addr").ToString) & "</Param1>"
                     strXMLBlock = strXMLBlock & "<Param2>" & Format(objRows("Rent"), "$###,###,##0.00") & "</Param2>"
 
                     ' A null VacateDate falls back to now, which makes the days-vacant figure 0.
@@ -804,7 +804,7 @@ L0:
                         Do While objRows2.Read()
                             bolNoRes = True
                             strXMLBlock = strXMLBlock & "<Param4>" & Format(objRows2("MoveIn"), "MM/dd/yyyy") & "</Param4>"
-                            strXMLBlock = strXMLBlock & "<Param5>" & objRows2("Name") & "</Param5>"
+                            strXMLBlock = strXMLBlock & "<Param5>" & safeData(objRows2("Name").ToString) & "</Param5>"
                         Loop
                         objRows2.Close()
                     End If
@@ -853,8 +853,8 @@ L0:
                 Do While objRows.Read()
 
                     strXMLBlock = strXMLBlock & "<Data>"
-                    strXMLBlock = strXMLBlock & "<Param1>" & objRows("Addr") & "</Param1>"
-                    strXMLBlock = strXMLBlock & "<Param2>" & objRows("Name") & "</Param2>"
+                    strXMLBlock = strXMLBlock & "<Param1>" & safeData(objRows("Addr").ToString) & "</Param1>"
+                    strXMLBlock = strXMLBlock & "<Param2>" & safeData(objRows("Name").ToString) & "</Param2>"
                     strXMLBlock = strXMLBlock & "<Param3>" & Format(objRows("LeaseExpiration"), "MM/dd/yyyy") & "</Param3>"
                     strXMLBlock = strXMLBlock & "<Param4>" & Format(objRows("Rent"), "###,###,##0.00") & "</Param4>"
                     strXMLBlock = strXMLBlock & "<Param5>" & objRows("Floorplan") & "</Param5>"
@@ -891,8 +891,8 @@ L0:
                 Do While objRows.Read()
 
                     strXMLBlock = strXMLBlock & "<Data>"
-                    strXMLBlock = strXMLBlock & "<Param1>" & objRows("Addr") & "</Param1>"
-                    strXMLBlock = strXMLBlock & "<Param2>" & objRows("Name") & "</Param2>"
+                    strXMLBlock = strXMLBlock & "<Param1>" & safeData(objRows("Addr").ToString) & "</Param1>"
+                    strXMLBlock = strXMLBlock & "<Param2>" & safeData(objRows("Name").ToString) & "</Param2>"
                     ' OccType 0 rows print as Vacant with zero amounts, so account figures only
                     ' appear for OccType 1.
                     If objRows("OccType") = 0 Then
@@ -955,9 +955,9 @@ L0:
                 Do While objRows.Read()
 
                     strXMLBlock = strXMLBlock & "<Data>"
-                    strXMLBlock = strXMLBlock & "<Param1>" & objRows("Addr") & "</Param1>"
+                    strXMLBlock = strXMLBlock & "<Param1>" & safeData(objRows("Addr").ToString) & "</Param1>"
                     strXMLBlock = strXMLBlock & "<Param2>" & Format(objRows("MoveOut"), "MM/dd/yyyy") & "</Param2>"
-                    strXMLBlock = strXMLBlock & "<Param3>" & objRows("Name") & "</Param3>"
+                    strXMLBlock = strXMLBlock & "<Param3>" & safeData(objRows("Name").ToString) & "</Param3>"
 
                     Dim bolNoRes As Boolean = False
 
@@ -969,7 +969,7 @@ L0:
                     If Not objRows2.IsClosed Then
                         Do While objRows2.Read()
                             bolNoRes = True
-                            strXMLBlock = strXMLBlock & "<Param4>" & objRows2("Name") & "</Param4>"
+                            strXMLBlock = strXMLBlock & "<Param4>" & safeData(objRows2("Name").ToString) & "</Param4>"
                             strXMLBlock = strXMLBlock & "<Param5>" & Format(objRows2("MoveIn"), "MM/dd/yyyy") & "</Param5>"
                         Loop
                         objRows2.Close()
@@ -1042,14 +1042,14 @@ L0:
                         ' Data element.
                         If Not objRows2.IsClosed Then
                             Do While objRows2.Read()
-                                strXMLBlock = strXMLBlock & "<Param2>" & objRows2("name") & "</Param2>"
+                                strXMLBlock = strXMLBlock & "<Param2>" & safeData(objRows2("name").ToString) & "</Param2>"
                                 strXMLBlock = strXMLBlock & "<Param3>" & objRows2("homephone") & "</Param3>"
                             Loop
                             objRows2.Close()
                         End If
 
                     Else
-                        strXMLBlock = strXMLBlock & "<Param2>" & objRows("name") & "</Param2>"
+                        strXMLBlock = strXMLBlock & "<Param2>" & safeData(objRows("name").ToString) & "</Param2>"
                         strXMLBlock = strXMLBlock & "<Param3>" & objRows("phone") & "</Param3>"
                     End If
 

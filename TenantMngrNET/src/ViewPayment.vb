@@ -184,8 +184,8 @@ Public Class ViewPayment
             ' ExtraData carries the report heading: the unit's display text and the resident's
             ' full name.
             strParams = strParams & "<ExtraData>"
-            strParams += "<Field1>" & UnitNumber.SelectedItem.Text & "</Field1>"
-            strParams += "<Field2>" & FirstName & " " & LastName & "</Field2>"
+            strParams += "<Field1>" & safeData(UnitNumber.SelectedItem.Text) & "</Field1>"
+            strParams += "<Field2>" & safeData(FirstName & " " & LastName) & "</Field2>"
             strParams += "</ExtraData>"
 
             strParams += "<ParamBlock>"
