@@ -78,7 +78,7 @@ Public Class ReportTests
         PropertyWithTenants()
         Exec("INSERT INTO Tenant_Info (UnitId, FirstName, LastName, OccType) VALUES (1, 'Cy', 'Moss', 1)")
         Dim strText As String = Preview("LeaseRenewalAgreement", "1").Replace(ChrW(10), " ")
-        Assert.Contains("1 Main St", strText)
+        Assert.Contains("1 Main St Suite 2 & 3", strText)
         Assert.Contains("Springfield, IL 62701", strText)
         Assert.Contains("Resident(s): Ann & Al Lee   Cy Moss", strText)
         Assert.Contains("Premises: 1234 Evergreen Terrace Boulevard, Unit 101", strText)

@@ -601,11 +601,11 @@ L0:
             retrieveDataSet("Select * From Company_Info where CompanyName = '" & Replace(strCompanyName, "'", "''") & "'")
             If Not objRows.IsClosed Then
                 Do While objRows.Read()
-                    strFile = strFile.Replace("\{BusAddr1\}", safeData(CType(objRows("Address1"), String)))
-                    strFile = strFile.Replace("\{BusAddr2\}", safeData(CType(objRows("Address2"), String)))
-                    strFile = strFile.Replace("\{BusCity\}", safeData(CType(objRows("City"), String)))
-                    strFile = strFile.Replace("\{BusState\}", safeData(CType(objRows("State"), String)))
-                    strFile = strFile.Replace("\{BusZipCode\}", safeData(CType(objRows("ZipCode"), String)))
+                    strFile = strFile.Replace("\{BusAddr1\}", CType(objRows("Address1"), String))
+                    strFile = strFile.Replace("\{BusAddr2\}", CType(objRows("Address2"), String))
+                    strFile = strFile.Replace("\{BusCity\}", CType(objRows("City"), String))
+                    strFile = strFile.Replace("\{BusState\}", CType(objRows("State"), String))
+                    strFile = strFile.Replace("\{BusZipCode\}", CType(objRows("ZipCode"), String))
                 Loop
                 objRows.Close()
             End If
@@ -616,8 +616,8 @@ L0:
             retrieveDataSet("Select Address, Unit, Units_Account.Rent, LeaseBegins, LeaseExpiration, LeaseTerm FROM Units INNER JOIN Units_Account ON Units.UnitId = Units_Account.UnitId where Units.UnitId = " & CLng(Val(strUnitId)))
             If Not objRows.IsClosed Then
                 Do While objRows.Read()
-                    strFile = strFile.Replace("\{Address\}", safeData(CType(objRows("Address"), String)))
-                    strFile = strFile.Replace("\{Unit\}", safeData(CType(objRows("Unit"), String)))
+                    strFile = strFile.Replace("\{Address\}", CType(objRows("Address"), String))
+                    strFile = strFile.Replace("\{Unit\}", CType(objRows("Unit"), String))
                     strFile = strFile.Replace("\{Rent\}", Format(objRows("Rent"), "$###,###,##0.00"))
                     strFile = strFile.Replace("\{LeaseExpiration\}", Format(objRows("LeaseExpiration"), "MM/dd/yyy"))
                     strFile = strFile.Replace("\{LeaseTerm\}", CType(objRows("LeaseTerm"), String))
