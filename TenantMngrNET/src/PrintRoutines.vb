@@ -90,7 +90,8 @@ L0:
     End Function
 
     ''' <summary>
-    ''' Only "&amp;" and "&lt;" are rewritten, as "&amp;amp;" and "&amp;lt;". Every other character passes through unchanged.
+    ''' Only "&amp;" and "&lt;" are rewritten, as "&amp;amp;" and "&amp;lt;". Every other character
+    ''' passes through unchanged.
     ''' </summary>
     Public Function safeData(ByVal strText As String) As String
 
